@@ -1,0 +1,18 @@
+#!/bin/bash
+# Installs what the program needs, builds everything and runs the tests.
+set -e
+cd "$(dirname "$0")"
+need=""
+for p in mono-complete xvfb xauth sqlite3 fonts-noto-cjk; do
+  dpkg -s $p >/dev/null 2>&1 || need="$need $p"
+done
+if [ -n "$need" ]; then
+  apt-get update -q
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -q $need
+fi
+dotnet build tests/tests.vbproj -nologo -v q
+runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
+export MONO_IOMAP=all
+xvfb-run -a mono "$runner/xunit.console.exe" tests/bin/Debug/net48/zenvatro.Tests.dll -noshadow | tee /tmp/zenvatro-tests.log
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/echo "tests: $((\1-\2-\3-\4)) passed, $((\2+\3)) failed, \4 skipped"/p' /tmp/zenvatro-tests.log | sh
+grep -q 'Errors: 0, Failed: 0' /tmp/zenvatro-tests.log
