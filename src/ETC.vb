@@ -150,7 +150,7 @@ Module ETC
 
     End Sub
 
-    Public Sub SetComboItemsEx(ByRef prmCmb As System.Windows.Forms.ComboBox _
+    <Runtime.CompilerServices.Extension()> Public Sub SetComboItemsEx(ByRef prmCmb As System.Windows.Forms.ComboBox _
                                           , ByRef prmBI() As BoxItem _
                                           , Optional ByVal prmSelectedIdx As Integer = 0 _
                                           , Optional ByVal prmCopy要否 As Boolean = True)
@@ -197,7 +197,7 @@ Module ETC
 
 #Region "リストボックス"
 
-    Public Sub SetLstItemsEx(ByRef prmCmb As System.Windows.Forms.ListBox, ByVal prmBI() As BoxItem)
+    <Runtime.CompilerServices.Extension()> Public Sub SetLstItemsEx(ByRef prmCmb As System.Windows.Forms.ListBox, ByVal prmBI() As BoxItem)
 
         With prmCmb.Items
             .Clear()

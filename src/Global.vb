@@ -168,7 +168,9 @@ Public Module Global変数
     Friend G_Dt2CellType As New Hashtable(20)
 
     ''' <summary>
-    ''' All values stay below 100, because AlignEx treats any value of 100 or more as a PF code.
+    ''' The types stay below 100, because AlignEx treats any value of 100 or more as a PF code. The
+    ''' Japanese names and R4 to Flg are other names of these values; the drop-down names are the
+    ''' PF codes of their lists.
     ''' </summary>
     Public Enum DT
         Chr = 0 '文字
@@ -189,6 +191,38 @@ Public Module Global変数
         'others'
         Gen = 60
 
+        '別名'
+        汎用 = Gen
+        文字 = Str
+        数値 = Int
+        金額 = Com
+        少数 = Dbl
+        有無 = Bol
+        ｵﾌﾟｼｮﾝ = Opt
+        ボタン = Btn
+        R4 = Dbl
+        R8 = Dbl
+        Num = Com
+        Days = Dte
+        Flg = Bol
+
+        'ドロップダウン'
+        事業費区分 = PF.事業費区分
+        事業資金処理区分 = PF.事業資金処理区分
+        消費税処理区分 = PF.消費税処理区分
+        営業費処理区分 = PF.営業費処理区分
+        不定期収支区分 = PF.不定期収支区分
+        返済方法 = PF.返済方法
+        減価償却方法 = PF.減価償却方法
+
+    End Enum
+
+    ''' <summary>
+    ''' Column types for clsShtDataDB.AddHead, as DT values.
+    ''' </summary>
+    Public Enum FpSpread型
+        整数_型 = DT.Int
+        非固定サイズ = DT.Str
     End Enum
 
     ''' <summary>

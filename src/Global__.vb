@@ -128,7 +128,7 @@ Module Spread共通
         End Try
     End Sub
 
-    Public Sub ClearEx(ByRef prmSheet As FarPoint.Win.Spread.SheetView, Optional ByVal prmDataOnly As Boolean = True)
+    <Runtime.CompilerServices.Extension()> Public Sub ClearEx(ByRef prmSheet As FarPoint.Win.Spread.SheetView, Optional ByVal prmDataOnly As Boolean = True)
         Try
             Call RowHeaderColorClearEx(prmSheet)
             With prmSheet
@@ -152,7 +152,7 @@ Module Spread共通
     ''' Returns True when every cell from prmCol1 to prmCol2 in the row has empty text, ignoring
     ''' columns in prm除外cols. If prmCol1 &gt; prmCol2, the result is True.
     ''' </summary>
-    Public Function 行データは皆無かEx(ByRef prmSheet As SheetView, ByVal prmRow As Integer, ByVal prmCol1 As Integer, ByVal prmCol2 As Integer, Optional ByVal prm除外cols() As Integer = Nothing) As Boolean
+    <Runtime.CompilerServices.Extension()> Public Function 行データは皆無かEx(ByRef prmSheet As SheetView, ByVal prmRow As Integer, ByVal prmCol1 As Integer, ByVal prmCol2 As Integer, Optional ByVal prm除外cols() As Integer = Nothing) As Boolean
         'フラグを作成
         'TRUE：データなし
         'FALSE：データあり
@@ -169,7 +169,7 @@ Module Spread共通
     End Function
 
     'Spreadのデータの存在する最終行のインデックスを返す
-    Public Function GetUsedLastRowEx(ByVal prmSheet As FarPoint.Win.Spread.SheetView, ByVal prmNonEmptyItemFlag As NonEmptyItemFlag, ByVal prmSafeMode As Boolean, ByVal ParamArray chkCol() As Integer) As Integer
+    <Runtime.CompilerServices.Extension()> Public Function GetUsedLastRowEx(ByVal prmSheet As FarPoint.Win.Spread.SheetView, ByVal prmNonEmptyItemFlag As NonEmptyItemFlag, ByVal prmSafeMode As Boolean, ByVal ParamArray chkCol() As Integer) As Integer
         ' Stays -1 when the sheet has no data rows, or in safe mode when no checked column has
         ' text.
         GetUsedLastRowEx = -1

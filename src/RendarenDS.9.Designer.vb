@@ -26,6 +26,105 @@ Partial Public Class RendarenDS
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tbl敷金保証金"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 物件番号Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column物件番号
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 行番号Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column行番号
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 名称Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column名称
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 処理区分Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column処理区分
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 連動行Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column連動行
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 金額Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column金額
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 導入年Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column導入年
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 工事年稼働率Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column工事年稼働率
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Default ReadOnly Property Item(ByVal index As Integer) As tbl敷金保証金Row
             Get
                 Return CType(Me.Rows(index),tbl敷金保証金Row)
@@ -691,6 +790,477 @@ Partial Public Class RendarenDS
                 Return Me.column帳票フォント
             End Get
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 帳票フォントサイズColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column帳票フォントサイズ
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 帳票太Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column帳票太
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 帳票斜Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column帳票斜
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property グラフ表題Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnグラフ表題
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property グラフフォントColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnグラフフォント
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property グラフフォントサイズColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnグラフフォントサイズ
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property グラフ太Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnグラフ太
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property グラフ斜Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnグラフ斜
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 消費税計算Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column消費税計算
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 消費税税込入力Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column消費税税込入力
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 消費税区分Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column消費税区分
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 事業税計算Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column事業税計算
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 当期利益累計Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column当期利益累計
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 留保金累計Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column留保金累計
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 不定期営業収入個別表示Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column不定期営業収入個別表示
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 不定期営業支出個別表示Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column不定期営業支出個別表示
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 不定期営業外収入個別表示Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column不定期営業外収入個別表示
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 不定期営業外支出個別表示Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column不定期営業外支出個別表示
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property その他課税所得個別表示Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnその他課税所得個別表示
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 手元資金個別表示Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column手元資金個別表示
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 敷金個別表示Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column敷金個別表示
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 長期借入金個別表示Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column長期借入金個別表示
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 不定期営業収入名称Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column不定期営業収入名称
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 不定期営業支出名称Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column不定期営業支出名称
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 不定期営業外収入名称Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column不定期営業外収入名称
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 不定期営業外支出名称Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column不定期営業外支出名称
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property その他課税所得名称Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnその他課税所得名称
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 手元資金名称Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column手元資金名称
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 敷金名称Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column敷金名称
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 長期借入金名称Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column長期借入金名称
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 敷金営業収入稼働率連動Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column敷金営業収入稼働率連動
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 稼働率表示Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column稼働率表示
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 事業収支計算保存Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column事業収支計算保存
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 短期預金利息Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column短期預金利息
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 短期借入利息Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column短期借入利息
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 消費税率Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column消費税率
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property みなし仕入率Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnみなし仕入率
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 法人税率Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column法人税率
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 法人住民税率Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column法人住民税率
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 還付消費税等Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column還付消費税等
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 土地取得費項目名Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column土地取得費項目名
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 建築工事費等項目名Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column建築工事費等項目名
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 開業費等項目名Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column開業費等項目名
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property その他項目名Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnその他項目名
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 稼働率ファイル名Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column稼働率ファイル名
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 作成日Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column作成日
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property 修正日Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column修正日
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tbl物件基本情報RowChanging As tbl物件基本情報RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tbl物件基本情報RowChanged As tbl物件基本情報RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tbl物件基本情報RowDeleting As tbl物件基本情報RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tbl物件基本情報RowDeleted As tbl物件基本情報RowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.column物件番号 = MyBase.Columns("物件番号")
+            Me.column物件名 = MyBase.Columns("物件名")
+            Me.column計画番号 = MyBase.Columns("計画番号")
+            Me.column物件区分CD = MyBase.Columns("物件区分CD")
+            Me.column計画名称 = MyBase.Columns("計画名称")
+            Me.column建築住所1 = MyBase.Columns("建築住所1")
+            Me.column建築住所2 = MyBase.Columns("建築住所2")
+            Me.column建築主体 = MyBase.Columns("建築主体")
+            Me.column施主区分 = MyBase.Columns("施主区分")
+            Me.column計算年 = MyBase.Columns("計算年")
+            Me.column不定期収支設定年 = MyBase.Columns("不定期収支設定年")
+            Me.column建築構造 = MyBase.Columns("建築構造")
+            Me.column用途地域 = MyBase.Columns("用途地域")
+            Me.column防火区分 = MyBase.Columns("防火区分")
+            Me.column地区1 = MyBase.Columns("地区1")
+            Me.column地区2 = MyBase.Columns("地区2")
+            Me.column地区3 = MyBase.Columns("地区3")
+            Me.column地区4 = MyBase.Columns("地区4")
+            Me.column地区5 = MyBase.Columns("地区5")
+            Me.column敷地面積 = MyBase.Columns("敷地面積")
+            Me.column建蔽率 = MyBase.Columns("建蔽率")
+            Me.column容積率 = MyBase.Columns("容積率")
+            Me.column建築面積 = MyBase.Columns("建築面積")
+            Me.column延床面積 = MyBase.Columns("延床面積")
+            Me.column建築工事費単価 = MyBase.Columns("建築工事費単価")
+            Me.column地上階数 = MyBase.Columns("地上階数")
+            Me.column地下階数 = MyBase.Columns("地下階数")
+            Me.column駐車台数 = MyBase.Columns("駐車台数")
+            Me.column専有面積 = MyBase.Columns("専有面積")
+            Me.column帳票表題 = MyBase.Columns("帳票表題")
+            Me.column帳票フォント = MyBase.Columns("帳票フォント")
+            Me.column帳票フォントサイズ = MyBase.Columns("帳票フォントサイズ")
+            Me.column帳票太 = MyBase.Columns("帳票太")
+            Me.column帳票斜 = MyBase.Columns("帳票斜")
+            Me.columnグラフ表題 = MyBase.Columns("グラフ表題")
+            Me.columnグラフフォント = MyBase.Columns("グラフフォント")
+            Me.columnグラフフォントサイズ = MyBase.Columns("グラフフォントサイズ")
+            Me.columnグラフ太 = MyBase.Columns("グラフ太")
+            Me.columnグラフ斜 = MyBase.Columns("グラフ斜")
+            Me.column消費税計算 = MyBase.Columns("消費税計算")
+            Me.column消費税税込入力 = MyBase.Columns("消費税税込入力")
+            Me.column消費税区分 = MyBase.Columns("消費税区分")
+            Me.column事業税計算 = MyBase.Columns("事業税計算")
+            Me.column当期利益累計 = MyBase.Columns("当期利益累計")
+            Me.column留保金累計 = MyBase.Columns("留保金累計")
+            Me.column不定期営業収入個別表示 = MyBase.Columns("不定期営業収入個別表示")
+            Me.column不定期営業支出個別表示 = MyBase.Columns("不定期営業支出個別表示")
+            Me.column不定期営業外収入個別表示 = MyBase.Columns("不定期営業外収入個別表示")
+            Me.column不定期営業外支出個別表示 = MyBase.Columns("不定期営業外支出個別表示")
+            Me.columnその他課税所得個別表示 = MyBase.Columns("その他課税所得個別表示")
+            Me.column手元資金個別表示 = MyBase.Columns("手元資金個別表示")
+            Me.column敷金個別表示 = MyBase.Columns("敷金個別表示")
+            Me.column長期借入金個別表示 = MyBase.Columns("長期借入金個別表示")
+            Me.column不定期営業収入名称 = MyBase.Columns("不定期営業収入名称")
+            Me.column不定期営業支出名称 = MyBase.Columns("不定期営業支出名称")
+            Me.column不定期営業外収入名称 = MyBase.Columns("不定期営業外収入名称")
+            Me.column不定期営業外支出名称 = MyBase.Columns("不定期営業外支出名称")
+            Me.columnその他課税所得名称 = MyBase.Columns("その他課税所得名称")
+            Me.column手元資金名称 = MyBase.Columns("手元資金名称")
+            Me.column敷金名称 = MyBase.Columns("敷金名称")
+            Me.column長期借入金名称 = MyBase.Columns("長期借入金名称")
+            Me.column敷金営業収入稼働率連動 = MyBase.Columns("敷金営業収入稼働率連動")
+            Me.column稼働率表示 = MyBase.Columns("稼働率表示")
+            Me.column事業収支計算保存 = MyBase.Columns("事業収支計算保存")
+            Me.column短期預金利息 = MyBase.Columns("短期預金利息")
+            Me.column短期借入利息 = MyBase.Columns("短期借入利息")
+            Me.column消費税率 = MyBase.Columns("消費税率")
+            Me.columnみなし仕入率 = MyBase.Columns("みなし仕入率")
+            Me.column法人税率 = MyBase.Columns("法人税率")
+            Me.column法人住民税率 = MyBase.Columns("法人住民税率")
+            Me.column還付消費税等 = MyBase.Columns("還付消費税等")
+            Me.column土地取得費項目名 = MyBase.Columns("土地取得費項目名")
+            Me.column建築工事費等項目名 = MyBase.Columns("建築工事費等項目名")
+            Me.column開業費等項目名 = MyBase.Columns("開業費等項目名")
+            Me.columnその他項目名 = MyBase.Columns("その他項目名")
+            Me.column稼働率ファイル名 = MyBase.Columns("稼働率ファイル名")
+            Me.column作成日 = MyBase.Columns("作成日")
+            Me.column修正日 = MyBase.Columns("修正日")
+        End Sub
         
     End Class
     

@@ -181,7 +181,7 @@ Public Class clsシステムデータ
             DpfDataFill(syscon, Me.m_tbl法人事業税率, "select * from tbl税率表 where テーブル名='法人事業税' order by 行番号 DESC", CommandType.Text)
             DpfDataFill(syscon, Me.m_tbl基本計算値, "select * from tbl基本計算値", CommandType.Text)
             '' 基本計算値テーブルを項目名昇順で並び変え（項目名はユニークとする）
-            Dim dv As DataView = Me.m_tbl基本計算値.AsDataView()
+            Dim dv As New DataView(Me.m_tbl基本計算値) ' AsDataView is not supported on Mono
             ' DataView.Find searches the sort column, so this sort must stay set before any
             ' GetDblVal call. If 項目名 is duplicated, Find returns only one of the matching rows.
             dv.Sort = "項目名"

@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 Imports System.Data.Common
 
 ''' <summary>
-''' Process-wide singleton that holds the ACE OLEDB provider factory and connection strings. The
+''' Process-wide singleton that holds the provider factory and connection strings. The
 ''' constructor is private, so GetInstance is the only way to reach it.
 ''' </summary>
 Public Class clsAccessInfo
@@ -83,7 +83,8 @@ Public Class clsAccessInfo
     Private Sub New()
         Try
             ''//Data Access定数
-            P_ProviderName = "System.Data.OleDb"
+            ' app.config appSettings DbProviderInvariantName names the provider (Mono.Data.Sqlite under Mono); Access's OleDb without it
+            P_ProviderName = If(System.Configuration.ConfigurationManager.AppSettings("DbProviderInvariantName"), "System.Data.OleDb")
             P_DbProviderFactory = DbProviderFactories.GetFactory(P_ProviderName)
 
             ' DBPath is joined to the file names without a separator, so it must end with one.

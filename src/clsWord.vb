@@ -23,9 +23,10 @@ Public Class clsWord
         m_SB.Conc("計算条件データをファイルに保存しますか。", True)
         m_SB.Conc("", False)
         m_SB.Conc("はい。保存します。", False)
-        m_SB.Conc("いいえ。保存しません。", False)
-        ' Answering No returns before any document is created, and the cursor is never changed.
+        m_SB.Conc("いいえ。保存せずに印刷します。", False)
+        ' Answering No prints the document through Word印刷 instead of saving it.
         If ETC.MyMessageBox(G_frmMain, m_SB.ToString, "データの保存", MessageBoxButtons.YesNo, MessageBoxIcon.Information, True) = Windows.Forms.DialogResult.No Then
+            Word印刷()
             Exit Sub
         End If
         G_frmMain.Cursor = Cursors.WaitCursor

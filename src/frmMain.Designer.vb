@@ -592,7 +592,7 @@ Partial Class frmMain
         Me.PrintForm1.DocumentName = "document"
         Me.PrintForm1.Form = Me
         Me.PrintForm1.PrintAction = System.Drawing.Printing.PrintAction.PrintToPrinter
-        Me.PrintForm1.PrinterSettings = CType(resources.GetObject("PrintForm1.PrinterSettings"), System.Drawing.Printing.PrinterSettings)
+        Me.PrintForm1.PrinterSettings = New System.Drawing.Printing.PrinterSettings
         Me.PrintForm1.PrintFileName = Nothing
         '
         'FpSpdWork

@@ -78,9 +78,9 @@ Public Class frm印刷
     Private Sub 読込パラメータ設定()
         '' ソースプリンタ設定
         Dim strPrinter As String = プリンタ取得()
-        ' When no printer is found, the rest is skipped and the source, size, margin and option
-        ' controls keep their designer values.
-        If 処理条件検査(strPrinter = "", G_frmMain, "プリンタの設定ができません。", "プリンタの設定", MessageBoxButtons.OK, MessageBoxIcon.Hand) = False Then Exit Sub
+        ' When no printer is found, only the printer, source and size are skipped; 保存 then keeps
+        ' the stored source and size.
+        If 処理条件検査(strPrinter = "", G_frmMain, "プリンタの設定ができません。", "プリンタの設定", MessageBoxButtons.OK, MessageBoxIcon.Hand) Then
         cmbプリンタ.Text = strPrinter
         m_prnset = New Printing.PrinterSettings
         m_prnset.PrinterName = strPrinter
@@ -88,6 +88,7 @@ Public Class frm印刷
         ' プリンタの利用可能なソースサイズ
         ソースサイズコンボ設定()
         ソースサイズ設定()
+        End If
 
         ' 印刷の向き holds True for portrait, the same meaning 保存 uses.
         rb縦方向.Checked = CBool(P_印刷Hash!印刷の向き)                     ' 印刷の向き 縦(T)/横(F)
@@ -260,7 +261,6 @@ Public Class frm印刷
             Catch ex As Exception
                 Trace.WriteLine(ErrMsg(Me.Name, "Spread印刷", ex.Message))
                 SystemAbortEx(Me, ErrMsg(Me.Name, "Spread印刷", ex.Message))
-                Exit Sub
             End Try
 
             ' ''-- シートを復元
@@ -342,7 +342,7 @@ Public Class frm印刷
             With pi
                 ''-- セット部
                 ''* 'カラム名は () に "" 文字列は ' Boolean は そのまま
-                sql.AppendFormatSP("Values('{0}','{1}',{2},{3},{4},", Replace(P_ページ設定名, "'", "''"), Replace(.Printer, "'", "''"), .PaperSource.RawKind, .PaperSize.RawKind, IIf(.Orientation = FarPoint.Win.Spread.PrintOrientation.Portrait, True, False))
+                sql.AppendFormatSP("Values('{0}','{1}',{2},{3},{4},", Replace(P_ページ設定名, "'", "''"), Replace(.Printer, "'", "''"), If(.PaperSource Is Nothing, P_印刷Hash!給紙方法, .PaperSource.RawKind), If(.PaperSize Is Nothing, P_印刷Hash!用紙サイズ, .PaperSize.RawKind), IIf(.Orientation = FarPoint.Win.Spread.PrintOrientation.Portrait, True, False))
                 sql.AppendFormatSP("{0},{1},{2},{3},", .Margin.Left, .Margin.Right, .Margin.Top, .Margin.Bottom)
                 sql.AppendFormatSP("{0},{1},{2},{3})", .Preview, .BestFitCols, .BestFitRows, .UseSmartPrint)
             End With
@@ -353,7 +353,7 @@ Public Class frm印刷
             ''-- セット部
             With pi
                 ''* 'カラム名は () に "" 文字列は ' Boolean は そのまま
-                sql.AppendFormatSP("Set プリンタ名='{0}', 給紙方法={1}, 用紙サイズ={2}, 印刷の向き={3},", Replace(.Printer, "'", "''"), .PaperSource.RawKind, .PaperSize.RawKind, IIf(.Orientation = FarPoint.Win.Spread.PrintOrientation.Portrait, True, False))
+                sql.AppendFormatSP("Set プリンタ名='{0}', 給紙方法={1}, 用紙サイズ={2}, 印刷の向き={3},", Replace(.Printer, "'", "''"), If(.PaperSource Is Nothing, P_印刷Hash!給紙方法, .PaperSource.RawKind), If(.PaperSize Is Nothing, P_印刷Hash!用紙サイズ, .PaperSize.RawKind), IIf(.Orientation = FarPoint.Win.Spread.PrintOrientation.Portrait, True, False))
                 sql.AppendFormatSP("余白左={0},余白右={1},余白上={2},余白下={3},", .Margin.Left, .Margin.Right, .Margin.Top, .Margin.Bottom)
                 sql.AppendFormatSP("ﾌﾟﾚﾋﾞｭｰ={0},列自動調整={1},行自動調整={2},ｽﾏｰﾄﾌﾟﾘﾝﾄ={3}", .Preview, .BestFitCols, .BestFitRows, .UseSmartPrint)
             End With

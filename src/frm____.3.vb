@@ -41,7 +41,7 @@ Public Class frm税率管理
             .AddHead("テーブル名", "テーブル名", 100, 5, False)
             .AddHead("行番号", "行番号", 100, 1, False)
 
-            Me.colIdx = .画面設定(Nothing, New String() {"テーブル名", "行番号"})
+            Me.colIdx = .画面設定(Nothing, New String() {"テーブル名", "行番号"}, False)
             .Frozen設定()
             .入力検査設定(Me.EP税率表)
             With .P_SheetView
@@ -86,7 +86,7 @@ Public Class frm税率管理
 
             With m_DB処理
                 .P_Message = True
-                .Set接続情報(m_syscon, StctDaInfo, "税率表データの保存", "税率表データデータを更新しました。")
+                .Set接続情報(m_syscon, StctDaInfo, "税率表データの保存", "税率表データデータを更新しました。", Nothing)
             End With
 
             m_SetChanged.P_Changed = False

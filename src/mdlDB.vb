@@ -74,7 +74,7 @@ Module mdlDB
     ''' Removes rows outright rather than marking them Deleted, so a later adapter Update sends no
     ''' deletes for them. Nothing or an empty table is left alone.
     ''' </summary>
-    Public Sub DTblCearEx(ByRef prmDatatable As DataTable)
+    <Runtime.CompilerServices.Extension()> Public Sub DTblCearEx(ByRef prmDatatable As DataTable)
         ' データテーブルのクリア
         If prmDatatable IsNot Nothing Then
             If prmDatatable.Rows.Count > 0 Then

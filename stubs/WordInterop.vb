@@ -1,0 +1,342 @@
+' Stand-in for Microsoft.Office.Interop.Word (automation of the Word host program).
+' Replaces the Word interop assembly with a plain in-memory text document: no Word is started.
+' Text model: the document is a string whose paragraphs end with a paragraph mark (vbCr; CrLf and
+' Lf are stored as one mark). A new document holds one empty paragraph. Ranges are live: inserting
+' text moves the ranges after the insertion point, and the inserting range grows to cover the text.
+' A paragraph from Paragraphs.Add is a new last paragraph whose Range is the (empty) text before its
+' mark, so InsertAfter on it fills that paragraph. "Sentences" are taken to be lines (text up to and
+' including a paragraph mark). SaveAs writes the text as UTF-8 plain text (table cells tab-separated);
+' PrintOut prints it with the fonts last set on the ranges.
+Imports System.Drawing.Printing
+Imports System.IO
+Imports System.Text
+
+Namespace Microsoft.Office.Interop.Word
+
+    Public Enum WdSeparatorType
+        wdSeparatorEnDash
+    End Enum
+    Public Enum WdTableFormat
+        wdTableFormatClassic1
+    End Enum
+    Public Enum WdRowAlignment
+        wdAlignRowLeft
+        wdAlignRowCenter
+    End Enum
+    Public Enum WdParagraphAlignment
+        wdAlignParagraphLeft
+        wdAlignParagraphRight
+    End Enum
+
+    Public Class Document
+        Friend ReadOnly Content As New StringBuilder(vbCr)
+        Friend ReadOnly Ranges As New List(Of Range)
+        Friend FontStamp As Integer
+
+        Public ReadOnly Property PageSetup As New PageSetup
+        Public ReadOnly Property Paragraphs As Paragraphs
+
+        Public Sub New()
+            Paragraphs = New Paragraphs(Me)
+        End Sub
+
+        Public Function Range(Optional start As Integer = 0, Optional [end] As Integer = -1) As Range
+            Return New Range(Me, start, If([end] < 0, Content.Length, [end]), True)
+        End Function
+
+        Public ReadOnly Property Sentences(index As Integer) As Range
+            Get
+                Return SentenceIn(0, Content.Length, index)
+            End Get
+        End Property
+
+        ''' <summary>The index-th (1-based) line within [a, b); an empty range at b when there is none.</summary>
+        Friend Function SentenceIn(a As Integer, b As Integer, index As Integer) As Range
+            Dim s As Integer = a
+            For i As Integer = 1 To index
+                If s >= b Then Exit For
+                Dim e As Integer = s
+                While e < b AndAlso Content(e) <> vbCr : e += 1 : End While
+                e = Math.Min(e + 1, b)
+                If i = index Then Return New Range(Me, s, e, False)
+                s = e
+            Next
+            Return New Range(Me, b, b, False)
+        End Function
+
+        ''' <summary>Inserts text at the end (or start) of r, moves the other ranges and grows r over the text.</summary>
+        Friend Sub Insert(r As Range, text As String, atEnd As Boolean)
+            If String.IsNullOrEmpty(text) Then Exit Sub
+            text = text.Replace(vbCrLf, vbCr).Replace(vbLf, vbCr)
+            Dim p As Integer = Math.Min(If(atEnd, r.End, r.Start), Content.Length - 1)  ' never after the final mark
+            Dim n As Integer = text.Length, oldStart As Integer = r.Start
+            Content.Insert(p, text)
+            For Each o As Range In Ranges.Concat({r}).Distinct()
+                Dim wasAfter As Boolean = o.Start >= p
+                If wasAfter Then o.SetSpan(o.Start + n, o.End)
+                If o.End > p OrElse (o.End = p AndAlso wasAfter) Then o.SetSpan(o.Start, o.End + n)
+            Next
+            r.SetSpan(Math.Min(oldStart, p), Math.Max(r.End, p + n))
+        End Sub
+
+        Public Sub SaveAs(FileName As Object)
+            File.WriteAllText(CStr(FileName), Content.ToString().Replace(vbCr, vbCrLf), Encoding.UTF8)
+        End Sub
+
+        ''' <summary>Prints the text on the default printer; shows a print preview when no printer is installed.</summary>
+        Public Sub PrintOut()
+            Dim paras() As String = Content.ToString(0, Content.Length - 1).Split(CChar(vbCr))
+            Dim nextPara As Integer, nextPos As Integer
+            Using pd As New PrintDocument
+                pd.DocumentName = "Word"
+                With pd.DefaultPageSettings.Margins
+                    .Left = CInt(PageSetup.LeftMargin * 100 / 72) : .Right = CInt(PageSetup.RightMargin * 100 / 72)
+                    .Top = CInt(PageSetup.TopMargin * 100 / 72) : .Bottom = CInt(PageSetup.BottomMargin * 100 / 72)
+                End With
+                AddHandler pd.BeginPrint, Sub()
+                                              nextPara = 0
+                                              nextPos = 0
+                                          End Sub
+                AddHandler pd.PrintPage,
+                    Sub(sender As Object, e As PrintPageEventArgs)
+                        Dim b As Rectangle = e.MarginBounds
+                        Dim y As Single = b.Top
+                        Using sf As New StringFormat
+                            sf.SetTabStops(0, Enumerable.Repeat(60.0F, 40).ToArray())
+                            While nextPara < paras.Length
+                                Using f As System.Drawing.Font = FontAt(nextPos)
+                                    Dim t As String = paras(nextPara)
+                                    Dim h As Single = If(t = "", f.GetHeight(e.Graphics), e.Graphics.MeasureString(t, f, b.Width, sf).Height)
+                                    If y + h > b.Bottom AndAlso y > b.Top Then e.HasMorePages = True : Exit Sub
+                                    e.Graphics.DrawString(t, f, Brushes.Black, New RectangleF(b.Left, y, b.Width, h), sf)
+                                    y += h
+                                End Using
+                                nextPos += paras(nextPara).Length + 1
+                                nextPara += 1
+                            End While
+                        End Using
+                    End Sub
+                If PrinterSettings.InstalledPrinters.Count = 0 Then
+                    Using dlg As New PrintPreviewDialog With {.Document = pd}
+                        dlg.ShowDialog()
+                    End Using
+                Else
+                    pd.Print()
+                End If
+            End Using
+        End Sub
+
+        ''' <summary>The font last set on a range covering pos (Word's default when none).</summary>
+        Private Function FontAt(pos As Integer) As System.Drawing.Font
+            Dim best As Font = Nothing
+            For Each r As Range In Ranges
+                Dim f As Font = r.FontIfSet
+                If f IsNot Nothing AndAlso r.Start <= pos AndAlso pos < r.End AndAlso (best Is Nothing OrElse f.Stamp > best.Stamp) Then best = f
+            Next
+            If best Is Nothing Then Return New System.Drawing.Font("ＭＳ 明朝", 10.5F)
+            Return New System.Drawing.Font(If(best.Name, "ＭＳ 明朝"), If(best.Size > 0, best.Size, 10.5F),
+                                           If(best.Bold <> 0, FontStyle.Bold, FontStyle.Regular))
+        End Function
+    End Class
+
+    Public Class PageSetup
+        Public Property LeftMargin As Single = 72
+        Public Property RightMargin As Single = 72
+        Public Property TopMargin As Single = 72
+        Public Property BottomMargin As Single = 72
+    End Class
+
+    Public Class Paragraphs
+        Private ReadOnly m_Doc As Document
+        Friend Sub New(doc As Document)
+            m_Doc = doc
+        End Sub
+        ''' <summary>Appends an empty paragraph at the end of the document.</summary>
+        Public Function Add(Optional prmRange As Object = Nothing) As Paragraph
+            Dim p As Integer = m_Doc.Content.Length
+            m_Doc.Content.Append(vbCr)
+            Return New Paragraph(New Range(m_Doc, p, p, True))
+        End Function
+    End Class
+
+    Public Class Paragraph
+        Friend Sub New(r As Range)
+            Range = r
+        End Sub
+        Public ReadOnly Property Range As Range
+    End Class
+
+    Public Class Range
+        Private ReadOnly m_Doc As Document
+        Private m_Start, m_End As Integer
+        Private m_Font As Font
+
+        Friend Sub New(doc As Document, start As Integer, [end] As Integer, track As Boolean)
+            m_Doc = doc
+            SetSpan(start, [end])
+            If track Then doc.Ranges.Add(Me)
+        End Sub
+
+        Friend Sub SetSpan(start As Integer, [end] As Integer)
+            m_Start = Math.Max(0, Math.Min(start, m_Doc.Content.Length))
+            m_End = Math.Max(m_Start, Math.Min([end], m_Doc.Content.Length))
+        End Sub
+
+        Public Property Start As Integer
+            Get
+                Return m_Start
+            End Get
+            Set(value As Integer)
+                SetSpan(value, Math.Max(value, m_End))
+            End Set
+        End Property
+
+        Public Property [End] As Integer
+            Get
+                Return m_End
+            End Get
+            Set(value As Integer)
+                SetSpan(Math.Min(m_Start, value), value)
+            End Set
+        End Property
+
+        Public Sub InsertAfter(Text As String)
+            m_Doc.Insert(Me, Text, True)
+        End Sub
+
+        Public Sub InsertBefore(Text As String)
+            m_Doc.Insert(Me, Text, False)
+        End Sub
+
+        Public ReadOnly Property Font As Font
+            Get
+                If m_Font Is Nothing Then m_Font = New Font(m_Doc)
+                Return m_Font
+            End Get
+        End Property
+
+        Friend ReadOnly Property FontIfSet As Font
+            Get
+                Return If(m_Font IsNot Nothing AndAlso m_Font.Stamp > 0, m_Font, Nothing)
+            End Get
+        End Property
+
+        Public ReadOnly Property ParagraphFormat As New ParagraphFormat
+
+        Public ReadOnly Property Sentences(index As Integer) As Range
+            Get
+                Return m_Doc.SentenceIn(m_Start, m_End, index)
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Makes a table of the lines of the range. With NumColumns given, each line is cut at its last
+        ''' NumColumns - 1 spaces or tabs (so only the first cell may contain spaces) and those become tabs;
+        ''' without it, the line is cut at its tabs. Separator and the formatting arguments are not used.
+        ''' </summary>
+        Public Function ConvertToTable(Optional Separator As Object = Nothing, Optional NumRows As Object = Nothing,
+                                       Optional NumColumns As Object = Nothing, Optional InitialColumnWidth As Object = Nothing,
+                                       Optional Format As Object = Nothing, Optional ApplyBorders As Object = Nothing,
+                                       Optional ApplyShading As Object = Nothing, Optional ApplyFont As Object = Nothing,
+                                       Optional ApplyColor As Object = Nothing, Optional ApplyHeadingRows As Object = Nothing,
+                                       Optional ApplyLastRow As Object = Nothing, Optional ApplyFirstColumn As Object = Nothing,
+                                       Optional ApplyLastColumn As Object = Nothing, Optional AutoFit As Object = Nothing) As Table
+            Dim c As StringBuilder = m_Doc.Content
+            Dim tbl As New Table
+            Dim s As Integer = m_Start
+            While s < m_End
+                Dim e As Integer = s
+                While e < m_End AndAlso c(e) <> vbCr : e += 1 : End While
+                If NumColumns IsNot Nothing Then
+                    Dim cuts As Integer = CInt(NumColumns) - 1
+                    For i As Integer = e - 1 To s Step -1
+                        If cuts <= 0 Then Exit For
+                        If c(i) = " "c OrElse c(i) = vbTab Then c(i) = CChar(vbTab) : cuts -= 1
+                    Next
+                End If
+                Dim row As New List(Of Range)
+                Dim cs As Integer = s
+                For i As Integer = s To e
+                    If i = e OrElse c(i) = vbTab Then row.Add(New Range(m_Doc, cs, i, False)) : cs = i + 1
+                Next
+                tbl.Cells.Add(row)
+                s = e + 1
+            End While
+            Return tbl
+        End Function
+    End Class
+
+    Public Class Font
+        Private ReadOnly m_Doc As Document
+        Private m_Name As String, m_Size As Single, m_Bold As Integer
+        Friend Stamp As Integer     ' order of the last change, for printing
+
+        Friend Sub New(doc As Document)
+            m_Doc = doc
+        End Sub
+        Private Sub Touch()
+            m_Doc.FontStamp += 1 : Stamp = m_Doc.FontStamp
+        End Sub
+
+        Public Property Name As String
+            Get
+                Return m_Name
+            End Get
+            Set(value As String)
+                m_Name = value : Touch()
+            End Set
+        End Property
+        Public Property Size As Single
+            Get
+                Return m_Size
+            End Get
+            Set(value As Single)
+                m_Size = value : Touch()
+            End Set
+        End Property
+        ''' <summary>0 = regular, non-zero (True = -1) = bold.</summary>
+        Public Property Bold As Integer
+            Get
+                Return m_Bold
+            End Get
+            Set(value As Integer)
+                m_Bold = value : Touch()
+            End Set
+        End Property
+    End Class
+
+    Public Class ParagraphFormat
+        Public Property Alignment As WdParagraphAlignment
+    End Class
+
+    Public Class Table
+        Friend ReadOnly Cells As New List(Of List(Of Range))
+        Public ReadOnly Property Rows As New Rows
+
+        ''' <summary>Cell (1-based row, column); a detached empty cell outside the table.</summary>
+        Public Function Cell(Row As Integer, Column As Integer) As Cell
+            If Row >= 1 AndAlso Row <= Cells.Count AndAlso Column >= 1 AndAlso Column <= Cells(Row - 1).Count Then
+                Return New Cell(Cells(Row - 1)(Column - 1))
+            End If
+            Return New Cell(Nothing)
+        End Function
+    End Class
+
+    Public Class Rows
+        Public Property Alignment As WdRowAlignment
+    End Class
+
+    Public Class Cell
+        Private m_Range As Range
+        Friend Sub New(r As Range)
+            m_Range = r
+        End Sub
+        Public ReadOnly Property Range As Range
+            Get
+                If m_Range Is Nothing Then m_Range = New Range(New Document, 0, 0, False)
+                Return m_Range
+            End Get
+        End Property
+    End Class
+
+End Namespace
