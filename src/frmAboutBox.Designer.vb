@@ -73,6 +73,7 @@ Partial Class frmAboutBox
         '
         Me.TextBoxDescription.Name = "TextBoxDescription"
         Me.TextBoxDescription.Location = New System.Drawing.Point(146, 118)
+        Me.TextBoxDescription.Size = New System.Drawing.Size(300, 22)
         Me.TextBoxDescription.Multiline = True
         Me.TextBoxDescription.ReadOnly = True
         Me.TextBoxDescription.ScrollBars = System.Windows.Forms.ScrollBars.Both

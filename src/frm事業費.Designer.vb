@@ -311,7 +311,6 @@ Partial Class frm事業費
         'EP事業費
         '
         Me.EP事業費.ContainerControl = Me
-        Me.EP事業費.Name = "EP事業費"
         '
         'btn終了
         '

@@ -181,7 +181,6 @@ Partial Class frm事業資金
         'EP事業資金
         '
         Me.EP事業資金.ContainerControl = Me
-        Me.EP事業資金.Name = "EP事業資金"
         '
         'btn終了
         '

@@ -692,7 +692,6 @@ Partial Class frm計画概要
         'EP計画概要
         '
         Me.EP計画概要.ContainerControl = Me
-        Me.EP計画概要.Name = "EP計画概要"
         '
         'btn終了
         '

@@ -54,6 +54,7 @@ Namespace Microsoft.Reporting.WinForms
             Dim src As Object = If(LocalReport.DataSources.Count > 0, LocalReport.DataSources(0).Value, Nothing)
             m_Grid.DataSource = Nothing
             m_Grid.DataSource = src
+            m_Grid.AutoResizeColumns()
         End Sub
     End Class
 

@@ -6,7 +6,7 @@
 ' A paragraph from Paragraphs.Add is a new last paragraph whose Range is the (empty) text before its
 ' mark, so InsertAfter on it fills that paragraph. "Sentences" are taken to be lines (text up to and
 ' including a paragraph mark). SaveAs writes the text as UTF-8 plain text (table cells tab-separated);
-' PrintOut prints it with the fonts last set on the ranges.
+' PrintOut prints it with the fonts set on the text (a preview window when there is no printer).
 Imports System.Drawing.Printing
 Imports System.IO
 Imports System.Text
@@ -31,7 +31,8 @@ Namespace Microsoft.Office.Interop.Word
     Public Class Document
         Friend ReadOnly Content As New StringBuilder(vbCr)
         Friend ReadOnly Ranges As New List(Of Range)
-        Friend FontStamp As Integer
+        ''' <summary>Font settings in the order made: the span they were made on, property name, value.</summary>
+        Friend ReadOnly FontRuns As New List(Of (Span As Range, Prop As String, Value As Object))
 
         Public ReadOnly Property PageSetup As New PageSetup
         Public ReadOnly Property Paragraphs As Paragraphs
@@ -72,9 +73,8 @@ Namespace Microsoft.Office.Interop.Word
             Dim n As Integer = text.Length, oldStart As Integer = r.Start
             Content.Insert(p, text)
             For Each o As Range In Ranges.Concat({r}).Distinct()
-                Dim wasAfter As Boolean = o.Start >= p
-                If wasAfter Then o.SetSpan(o.Start + n, o.End)
-                If o.End > p OrElse (o.End = p AndAlso wasAfter) Then o.SetSpan(o.Start, o.End + n)
+                Dim st As Integer = o.Start, en As Integer = o.End
+                o.SetSpan(If(st >= p, st + n, st), If(en > p OrElse (en = p AndAlso st >= p), en + n, en))
             Next
             r.SetSpan(Math.Min(oldStart, p), Math.Max(r.End, p + n))
         End Sub
@@ -83,59 +83,80 @@ Namespace Microsoft.Office.Interop.Word
             File.WriteAllText(CStr(FileName), Content.ToString().Replace(vbCr, vbCrLf), Encoding.UTF8)
         End Sub
 
-        ''' <summary>Prints the text on the default printer; shows a print preview when no printer is installed.</summary>
+        ''' <summary>
+        ''' Prints the text on the default printer. Where no printer is installed it shows the pages in a
+        ''' preview window instead. (PrintPreviewDialog needs a printer too: under Mono it only reports
+        ''' "No printers are installed". So the pages are drawn on A4-sized bitmaps.)
+        ''' </summary>
         Public Sub PrintOut()
             Dim paras() As String = Content.ToString(0, Content.Length - 1).Split(CChar(vbCr))
             Dim nextPara As Integer, nextPos As Integer
-            Using pd As New PrintDocument
-                pd.DocumentName = "Word"
-                With pd.DefaultPageSettings.Margins
-                    .Left = CInt(PageSetup.LeftMargin * 100 / 72) : .Right = CInt(PageSetup.RightMargin * 100 / 72)
-                    .Top = CInt(PageSetup.TopMargin * 100 / 72) : .Bottom = CInt(PageSetup.BottomMargin * 100 / 72)
-                End With
-                AddHandler pd.BeginPrint, Sub()
-                                              nextPara = 0
-                                              nextPos = 0
-                                          End Sub
-                AddHandler pd.PrintPage,
-                    Sub(sender As Object, e As PrintPageEventArgs)
-                        Dim b As Rectangle = e.MarginBounds
-                        Dim y As Single = b.Top
-                        Using sf As New StringFormat
-                            sf.SetTabStops(0, Enumerable.Repeat(60.0F, 40).ToArray())
-                            While nextPara < paras.Length
-                                Using f As System.Drawing.Font = FontAt(nextPos)
-                                    Dim t As String = paras(nextPara)
-                                    Dim h As Single = If(t = "", f.GetHeight(e.Graphics), e.Graphics.MeasureString(t, f, b.Width, sf).Height)
-                                    If y + h > b.Bottom AndAlso y > b.Top Then e.HasMorePages = True : Exit Sub
-                                    e.Graphics.DrawString(t, f, Brushes.Black, New RectangleF(b.Left, y, b.Width, h), sf)
-                                    y += h
-                                End Using
-                                nextPos += paras(nextPara).Length + 1
-                                nextPara += 1
-                            End While
-                        End Using
-                    End Sub
-                If PrinterSettings.InstalledPrinters.Count = 0 Then
-                    Using dlg As New PrintPreviewDialog With {.Document = pd}
-                        dlg.ShowDialog()
-                    End Using
-                Else
+            Dim ml As Integer = CInt(PageSetup.LeftMargin * 100 / 72), mr As Integer = CInt(PageSetup.RightMargin * 100 / 72)
+            Dim mt As Integer = CInt(PageSetup.TopMargin * 100 / 72), mb As Integer = CInt(PageSetup.BottomMargin * 100 / 72)
+            ' Draws the next page into bounds b (1/100 inch units); True while paragraphs remain.
+            Dim drawPage = Function(g As Graphics, b As Rectangle) As Boolean
+                               Dim y As Single = b.Top
+                               Using sf As New StringFormat
+                                   sf.SetTabStops(0, Enumerable.Repeat(60.0F, 40).ToArray())
+                                   While nextPara < paras.Length
+                                       Using f As System.Drawing.Font = FontAt(nextPos)
+                                           Dim t As String = paras(nextPara)
+                                           Dim h As Single = If(t = "", f.GetHeight(g), g.MeasureString(t, f, b.Width, sf).Height)
+                                           If y + h > b.Bottom AndAlso y > b.Top Then Return True
+                                           g.DrawString(t, f, Brushes.Black, New RectangleF(b.Left, y, b.Width, h), sf)
+                                           y += h
+                                       End Using
+                                       nextPos += paras(nextPara).Length + 1
+                                       nextPara += 1
+                                   End While
+                               End Using
+                               Return False
+                           End Function
+            If PrinterSettings.InstalledPrinters.Count > 0 Then
+                Using pd As New PrintDocument
+                    pd.DocumentName = "Word"
+                    pd.DefaultPageSettings.Margins = New Margins(ml, mr, mt, mb)
+                    AddHandler pd.PrintPage, Sub(sender As Object, e As PrintPageEventArgs) e.HasMorePages = drawPage(e.Graphics, e.MarginBounds)
                     pd.Print()
-                End If
+                End Using
+                Exit Sub
+            End If
+            Dim pages As New List(Of Bitmap)
+            Dim more As Boolean = True
+            While more
+                Dim bmp As New Bitmap(827, 1169)       ' A4 at 100 dpi: one pixel = 1/100 inch, as in printing
+                bmp.SetResolution(100, 100)
+                Using g As Graphics = Graphics.FromImage(bmp)
+                    g.Clear(Color.White)
+                    more = drawPage(g, New Rectangle(ml, mt, bmp.Width - ml - mr, bmp.Height - mt - mb))
+                End Using
+                pages.Add(bmp)
+            End While
+            Using frm As New Form With {.Text = "印刷プレビュー (プリンタがありません)", .Size = New Size(900, 800), .StartPosition = FormStartPosition.CenterScreen}
+                Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown,
+                                                      .WrapContents = False, .BackColor = Color.Gray}
+                For Each bmp As Bitmap In pages
+                    flow.Controls.Add(New PictureBox With {.Image = bmp, .SizeMode = PictureBoxSizeMode.AutoSize, .Margin = New Padding(10)})
+                Next
+                frm.Controls.Add(flow)
+                frm.ShowDialog()
             End Using
+            pages.ForEach(Sub(bmp) bmp.Dispose())
         End Sub
 
-        ''' <summary>The font last set on a range covering pos (Word's default when none).</summary>
+        ''' <summary>The font at pos: for each property the last value set on a span covering pos.</summary>
         Private Function FontAt(pos As Integer) As System.Drawing.Font
-            Dim best As Font = Nothing
-            For Each r As Range In Ranges
-                Dim f As Font = r.FontIfSet
-                If f IsNot Nothing AndAlso r.Start <= pos AndAlso pos < r.End AndAlso (best Is Nothing OrElse f.Stamp > best.Stamp) Then best = f
+            Dim name As String = "ＭＳ 明朝", size As Single = 10.5F, bold As Boolean
+            For Each run In FontRuns
+                If run.Span.Start <= pos AndAlso pos < run.Span.End Then
+                    Select Case run.Prop
+                        Case "Name" : name = CStr(run.Value)
+                        Case "Size" : size = CSng(run.Value)
+                        Case "Bold" : bold = CInt(run.Value) <> 0
+                    End Select
+                End If
             Next
-            If best Is Nothing Then Return New System.Drawing.Font("ＭＳ 明朝", 10.5F)
-            Return New System.Drawing.Font(If(best.Name, "ＭＳ 明朝"), If(best.Size > 0, best.Size, 10.5F),
-                                           If(best.Bold <> 0, FontStyle.Bold, FontStyle.Regular))
+            Return New System.Drawing.Font(name, size, If(bold, FontStyle.Bold, FontStyle.Regular))
         End Function
     End Class
 
@@ -210,16 +231,15 @@ Namespace Microsoft.Office.Interop.Word
 
         Public ReadOnly Property Font As Font
             Get
-                If m_Font Is Nothing Then m_Font = New Font(m_Doc)
+                If m_Font Is Nothing Then m_Font = New Font(Me)
                 Return m_Font
             End Get
         End Property
 
-        Friend ReadOnly Property FontIfSet As Font
-            Get
-                Return If(m_Font IsNot Nothing AndAlso m_Font.Stamp > 0, m_Font, Nothing)
-            End Get
-        End Property
+        ''' <summary>Records a font setting on the current span, as formatting the text it holds.</summary>
+        Friend Sub FontChanged(prop As String, value As Object)
+            If m_End > m_Start Then m_Doc.FontRuns.Add((New Range(m_Doc, m_Start, m_End, True), prop, value))
+        End Sub
 
         Public ReadOnly Property ParagraphFormat As New ParagraphFormat
 
@@ -267,15 +287,11 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Font
-        Private ReadOnly m_Doc As Document
+        Private ReadOnly m_Owner As Range
         Private m_Name As String, m_Size As Single, m_Bold As Integer
-        Friend Stamp As Integer     ' order of the last change, for printing
 
-        Friend Sub New(doc As Document)
-            m_Doc = doc
-        End Sub
-        Private Sub Touch()
-            m_Doc.FontStamp += 1 : Stamp = m_Doc.FontStamp
+        Friend Sub New(owner As Range)
+            m_Owner = owner
         End Sub
 
         Public Property Name As String
@@ -283,7 +299,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return m_Name
             End Get
             Set(value As String)
-                m_Name = value : Touch()
+                m_Name = value : m_Owner.FontChanged("Name", value)
             End Set
         End Property
         Public Property Size As Single
@@ -291,7 +307,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return m_Size
             End Get
             Set(value As Single)
-                m_Size = value : Touch()
+                m_Size = value : m_Owner.FontChanged("Size", value)
             End Set
         End Property
         ''' <summary>0 = regular, non-zero (True = -1) = bold.</summary>
@@ -300,7 +316,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return m_Bold
             End Get
             Set(value As Integer)
-                m_Bold = value : Touch()
+                m_Bold = value : m_Owner.FontChanged("Bold", value)
             End Set
         End Property
     End Class
