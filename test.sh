@@ -10,7 +10,7 @@ if [ -n "$need" ]; then
   apt-get update -q
   DEBIAN_FRONTEND=noninteractive apt-get install -y -q $need
 fi
-dotnet build tests/tests.vbproj -nologo -v q
+dotnet build tests/tests.vbproj -nologo -v q -clp:ErrorsOnly
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
 export MONO_IOMAP=all
 xvfb-run -a mono "$runner/xunit.console.exe" tests/bin/Debug/net48/zenvatro.Tests.dll -noshadow | tee /tmp/zenvatro-tests.log

@@ -163,7 +163,7 @@ Public Class cls長期収支計算
                 Dim strText As String = m_ShtMain.Cells(書式.行番号, col).Text
                 If strText <> "" AndAlso Double.TryParse(strText, dblWork) = False Then
                     m_SB.Reset(100)
-                    m_SB.ConcFormat("{0}行目の半自動データを修正してください。", 書式.行番号 + 1)
+                    m_SB.ConcFormat("{0}行目「{1}」の半自動データを修正してください。", 書式.行番号 + 1, 書式.項目名.Trim("　"c, " "c))
                     m_SB.Conc("ここには数字の入力のみ受け付けます。", False)
                     StatusMessage(m_SB.ToString.Replace(ControlChars.CrLf, " "), MessageBoxIcon.Stop)
                     Return False
@@ -458,12 +458,15 @@ Public Class cls長期収支計算
                 Continue For
             End If
 
+            '率は年度の列のみ (工期中は空欄)
+            Dim int開始列 As Integer = 工期中列
             If bln率 Then
-                m_ShtMain.Cells(書式.行番号, 工期中列, 書式.行番号, int最終列).CellType = Spread共通.cellTypeCalc
+                int開始列 = 工期中列 + 1
+                m_ShtMain.Cells(書式.行番号, int開始列, 書式.行番号, int最終列).CellType = Spread共通.cellTypeCalc
             Else
-                m_ShtMain.Cells(書式.行番号, 工期中列, 書式.行番号, int最終列).CellType = Spread共通.cellTypeCom
+                m_ShtMain.Cells(書式.行番号, int開始列, 書式.行番号, int最終列).CellType = Spread共通.cellTypeCom
             End If
-            For col As Integer = 工期中列 To int最終列
+            For col As Integer = int開始列 To int最終列
                 m_ShtMain.SetValue(書式.行番号, col, GLB.計算値(書式.行番号, col))
             Next
         Next
