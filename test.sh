@@ -13,6 +13,7 @@ fi
 dotnet build tests/tests.vbproj -nologo -v q -clp:ErrorsOnly
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
 export MONO_IOMAP=all
-xvfb-run -a mono "$runner/xunit.console.exe" tests/bin/Debug/net48/zenvatro.Tests.dll -noshadow | tee /tmp/zenvatro-tests.log
-sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/echo "tests: $((\1-\2-\3-\4)) passed, $((\2+\3)) failed, \4 skipped"/p' /tmp/zenvatro-tests.log | sh
-grep -q 'Errors: 0, Failed: 0' /tmp/zenvatro-tests.log
+log=$(mktemp)
+xvfb-run -a mono "$runner/xunit.console.exe" tests/bin/Debug/net48/zenvatro.Tests.dll -noshadow "$@" | tee $log
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/echo "tests: $((\1-\2-\3-\4)) passed, $((\2+\3)) failed, \4 skipped"/p' $log | sh
+grep -q 'Errors: 0, Failed: 0' $log
