@@ -311,7 +311,7 @@ Public Class frm不定期収支
                             rowWork = G_検査済データ.検査DS.tbl不定期収支.NewRow()
                             rowWork("名称") = .Cells(row, Sht列名2IDX("項目名")).Text
                             rowWork("不定期収支区分") = GetCd(PF.不定期収支区分, .GetValue(row, Sht列名2IDX("収支区分")))
-                            rowWork("処理区分") = .GetValue(row, Sht列名2IDX("処理区分"))
+                            rowWork("処理区分") = GetCd(PF.営業費処理区分, 処理)
                             rowWork("消費税処理区分") = GetCd(PF.消費税処理区分, .GetValue(row, Sht列名2IDX("消費税")))
                             rowWork("物件番号") = G_物件データ.P_物件番号
                             rowWork("行番号") = row

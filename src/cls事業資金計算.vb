@@ -98,6 +98,9 @@ Public Class cls事業資金計算
                     bln = False
                     strWork = .GetText(intIdx, dic("処理区分"))
                     Select Case strWork
+                        Case "無処理"
+                            Continue For
+
                         Case "自動"
                             If prmShtData.入力検査(intIdx, Dic検査対象列) = False Then
                                 m_SBMsg.ConcFormat("{0}{1} 行目のデータに誤りがあります。", r2m, intIdx + 1)

@@ -521,6 +521,7 @@ Public Class frmMain
         Else
 
             Call ClearEx(FpSpdMain.Sheets(0), False)
+            項目MaxIdx = 0
         End If
         StatusMessage("計算結果をクリアしました。", MessageBoxIcon.Information)
     End Sub

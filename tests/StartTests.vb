@@ -1,3 +1,7 @@
+Imports zenvatro
+Imports zenvatro.Global変数
+Imports FarPoint.Win.Spread
+
 Public Class StartTests
     <Fact>
     Public Sub 起動するとメイン画面とシステムデータが揃う()
@@ -6,7 +10,197 @@ Public Class StartTests
                    Assert.True(m.Visible)
                    Assert.Contains("収支君", m.Text)
                    Assert.NotNull(zenvatro.Global変数.G_システムデータ)
+                   Assert.True(m.MenuStrip1.Visible AndAlso m.ToolStrip1.Visible AndAlso m.FpSpdMain.Visible)
+                   Assert.Equal(4, G_システムデータ.BIC建物用途区分.P_BI.Count)
+                   Assert.NotNull(G_frmセミ計算)
                End Sub)
         Assert.Empty(UI.Unexpected)
+    End Sub
+
+    ' ---- private helpers of this file ----
+
+    ''' <summary>The open form of type T, or Nothing (call on the UI thread).</summary>
+    Private Shared Function 画面(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
+    ''' <summary>Types text into cell (r, c) of the shown sheet of fp as a user does (call on the UI thread).</summary>
+    Private Shared Sub 入力(fp As FpSpread, r As Integer, c As Integer, text As String)
+        Dim g As DataGridView = fp.Controls.OfType(Of DataGridView)().First()
+        g.CurrentCell = g(c, r)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
+    End Sub
+
+    ''' <summary>Runs SQL with parameters on the system (sys True) or the property database.</summary>
+    Private Shared Sub SQL実行(sys As Boolean, sql As String, ParamArray values() As Object)
+        Dim info = clsAccessInfo.GetInstance
+        Using con = info.GetDbConnection
+            con.ConnectionString = If(sys, info.P_SysConnectionString, info.P_DpfConnectionString)
+            con.Open()
+            Using cmd = con.CreateCommand
+                cmd.CommandText = sql
+                For Each v In values
+                    Dim p = cmd.CreateParameter
+                    p.Value = v
+                    cmd.Parameters.Add(p)
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ' ---- jobs ----
+
+    <Fact>
+    Public Sub パラメーターの値を保存すると開き直しても残る()
+        UI.Reset()
+        Dim m = UI.Main
+        Dim seen As New List(Of String)
+        Try
+            UI.Run(Sub() m.tsmiパラメーター.PerformClick())
+            UI.AnswerMessage("OK", seen)
+            UI.Run(Sub()
+                       Dim f = 画面(Of frmパラメータ)()
+                       f.FpSpd基本計算値.ActiveSheetIndex = 1
+                   End Sub)
+            UI.Run(Sub()
+                       Dim f = 画面(Of frmパラメータ)()
+                       Assert.Equal("事務机・いす（金属製）", f.FpSpd基本計算値_Sheet2.GetText(17, 0))
+                       入力(f.FpSpd基本計算値, 17, 1, "16")
+                       f.btn保存.PerformClick()
+                   End Sub)
+            Assert.True(UI.WaitFor(Function() UI.Pending = 0))
+            UI.Run(Sub() 画面(Of frmパラメータ)().btn終了.PerformClick())
+            UI.Run(Sub() m.tsmiパラメーター.PerformClick())
+            UI.Run(Sub()
+                       Dim f = 画面(Of frmパラメータ)()
+                       Assert.Equal(16.0, CDbl(f.FpSpd基本計算値_Sheet2.GetValue(17, 1)))
+                       Assert.Equal(10.0, CDbl(f.FpSpd基本計算値_Sheet1.GetValue(0, 1)))
+                       f.btn終了.PerformClick()
+                   End Sub)
+            Assert.Single(seen)
+            Assert.Empty(UI.Unexpected)
+        Finally
+            SQL実行(True, "update tbl基本計算値 set 値 = 15 where ページ = 1 and 行番号 = 18")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 税率表の段を保存すると開き直しても残る()
+        UI.Reset()
+        Dim m = UI.Main
+        Try
+            UI.Run(Sub() m.tsmi税率表.PerformClick())
+            UI.Run(Sub()
+                       Dim f = 画面(Of frm税率管理)()
+                       f.lst税率表.SelectedItem = "法人税"
+                       f.btn読込.PerformClick()
+                   End Sub)
+            UI.Run(Sub()
+                       Dim f = 画面(Of frm税率管理)()
+                       Assert.Equal(23.2, CDbl(f.FpSpd税率表_Sheet1.GetValue(1, 1)))
+                       入力(f.FpSpd税率表, 1, 1, "23.4")
+                       f.btn保存.PerformClick()
+                       f.btn終了.PerformClick()
+                   End Sub)
+            UI.Run(Sub() m.tsmi税率表.PerformClick())
+            UI.Run(Sub()
+                       Dim f = 画面(Of frm税率管理)()
+                       f.lst税率表.SelectedItem = "法人税"
+                       f.btn読込.PerformClick()
+                   End Sub)
+            UI.Run(Sub()
+                       Dim f = 画面(Of frm税率管理)()
+                       Assert.Equal(8000000.0, CDbl(f.FpSpd税率表_Sheet1.GetValue(1, 0)))
+                       Assert.Equal(23.4, CDbl(f.FpSpd税率表_Sheet1.GetValue(1, 1)))
+                       f.btn終了.PerformClick()
+                   End Sub)
+            Assert.Empty(UI.Unexpected)
+        Finally
+            SQL実行(True, "update tbl税率表 set 税率 = 23.2 where テーブル名 = '法人税' and 行番号 = 2")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 物件管理は保存された物件を一覧にする()
+        UI.Reset()
+        Dim m = UI.Main
+        Dim 物件名 As New List(Of String)
+        Dim 計画 As String = Nothing
+        Try
+            SQL実行(False, "insert into tbl物件基本情報 (物件番号, 物件名, 計画番号, 物件区分CD, 計画名称) values (?, ?, ?, ?, ?)", 901, "一覧テスト", 2, 1, "二案")
+            UI.Answer(Function(f)
+                          Dim d = TryCast(f, frm物件管理)
+                          If d Is Nothing Then Return False
+                          物件名.AddRange(d.lst物件名.Items.Cast(Of Object).Select(Function(o) o.ToString))
+                          計画 = d.FpSd物件.Sheets(0).GetText(0, 2)
+                          d.btn終了.PerformClick()
+                          Return True
+                      End Function)
+            UI.Run(Sub() m.tsmi物件管理.PerformClick())
+            Assert.Equal({"一覧テスト"}, 物件名)
+            Assert.Equal("二案", 計画)
+            Assert.Empty(UI.Unexpected)
+        Finally
+            SQL実行(False, "delete from tbl物件基本情報 where 物件番号 = 901")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 計算シートの式を計算しxlsに保存して開き直せる()
+        UI.Reset()
+        Dim m = UI.Main
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenvatro_計算シート.xls")
+        IO.File.Delete(path)
+        UI.Run(Sub() m.tsmi計算シート.PerformClick())
+        UI.Run(Sub()
+                   Dim f = G_frmセミ計算
+                   Assert.True(f.Visible)
+                   入力(f.FpSpd計算, 0, 1, "1")
+                   入力(f.FpSpd計算, 1, 1, "2")
+                   入力(f.FpSpd計算, 2, 1, "3.5")
+                   入力(f.FpSpd計算, 0, 2, "=SUM(B1:B3)*2")
+                   Assert.Equal(13.0, CDbl(f.FpSpd計算_Sheet1.GetValue(0, 2)))
+               End Sub)
+        UI.AnswerFile(path)
+        UI.Run(Sub() G_frmセミ計算.btn保存.PerformClick())
+        Assert.True(IO.File.Exists(path))
+        UI.Run(Sub()
+                   G_frmセミ計算.btnクリア.PerformClick()
+                   Assert.Equal("", G_frmセミ計算.FpSpd計算_Sheet1.GetText(0, 2))
+               End Sub)
+        UI.AnswerFile(path)
+        UI.Run(Sub() G_frmセミ計算.btn開く.PerformClick())
+        UI.Run(Sub()
+                   Dim s = G_frmセミ計算.FpSpd計算_Sheet1
+                   Assert.Equal(13.0, CDbl(s.GetValue(0, 2)))
+                   入力(G_frmセミ計算.FpSpd計算, 1, 1, "4")
+                   Assert.Equal(17.0, CDbl(s.GetValue(0, 2)))
+                   G_frmセミ計算.btn終了.PerformClick()
+               End Sub)
+        Assert.Empty(UI.Unexpected)
+    End Sub
+
+    <Fact>
+    Public Sub 終了は未保存の変更があると確かめ取り消せば閉じない()
+        UI.Reset()
+        Dim m = UI.Main
+        Dim seen As New List(Of String)
+        Try
+            UI.Run(Sub() m.txtEx計算年.Text = "31")
+            UI.Run(Sub() Assert.True(G_データ変更Lst.P_Changed))
+            UI.AnswerMessage("Cancel", seen)
+            UI.Run(Sub() m.tsmi終了.PerformClick())
+            UI.Run(Sub() Assert.True(m.Visible AndAlso Not m.IsDisposed))
+            Assert.Single(seen)
+            Assert.Empty(UI.Unexpected)
+        Finally
+            UI.Run(Sub()
+                       m.txtEx計算年.Text = ""
+                       G_データ変更Lst.P_Changed = False
+                   End Sub)
+        End Try
     End Sub
 End Class
