@@ -199,7 +199,7 @@ Public Class frm物件管理
         If prm物件区分CD = 0 Then
             lst物件区分.SelectedIndex = 0
         Else
-            lst物件区分.SelectedItem.ValueMember = prm物件区分CD
+            lst物件区分.SelectedItem = lst物件区分.Items.Cast(Of BoxItem).First(Function(b) b.ValueMember = prm物件区分CD)
         End If
 
         If 0 < 区分データ表示(lst物件区分.SelectedItem.ValueMember) Then

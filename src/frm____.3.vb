@@ -171,6 +171,7 @@ Public Class frm税率管理
         chkInfo(2, 1) = True
 
         '入力データチェック
+        m_SB.Reset(100)
         With FpSpd税率表.Sheets(0)
             ' Rows are scanned up to the last one with data in the 税率 column. Rows whose columns 0
             ' to 2 are all empty are skipped.

@@ -142,7 +142,7 @@ Public Class frmパラメータ
 			' The existing table is refilled rather than replaced, because the adapter info set in
 			' Load refers to this instance.
 			DTblCearEx(m_tbl基本計算値)
-			TableCopyToEx(tmpTbl, m_tbl基本計算値, Nothing)
+			m_tbl基本計算値.Merge(tmpTbl)
 
 		Catch ex As Exception
 			Throw
@@ -193,6 +193,7 @@ Public Class frmパラメータ
 		m_SB.Reset(100)
 
 		For カウント As Integer = 0 To 1
+			If カウント = 1 Then sht基本計算値入力検査 = Sht耐用年数.入力検査設定
 
 			With FpSpd基本計算値.Sheets(カウント)
 

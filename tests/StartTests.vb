@@ -19,10 +19,22 @@ Public Class StartTests
 
     ' ---- private helpers of this file ----
 
-    ''' <summary>The open form of type T, or Nothing (call on the UI thread).</summary>
+    ''' <summary>The shown form of type T, or Nothing (call on the UI thread).</summary>
     Private Shared Function 画面(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+        Return Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Visible)
     End Function
+
+    ''' <summary>
+    ''' Answers the next file dialog with path, typed into its file name box (UI.AnswerFile fills the
+    ''' first combo box, which in a save dialog is the file type list).
+    ''' </summary>
+    Private Shared Sub ファイル指定(path As String)
+        UI.Answer(Function(f)
+                      If f.GetType().Name <> "DialogForm" Then Return False
+                      f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                      Return UI.Click(f, "Save") OrElse UI.Click(f, "Open")
+                  End Function)
+    End Sub
 
     ''' <summary>Types text into cell (r, c) of the shown sheet of fp as a user does (call on the UI thread).</summary>
     Private Shared Sub 入力(fp As FpSpread, r As Integer, c As Integer, text As String)
@@ -58,24 +70,23 @@ Public Class StartTests
         UI.Reset()
         Dim m = UI.Main
         Dim seen As New List(Of String)
+        Dim 一回目 As frmパラメータ = Nothing
         Try
-            UI.Run(Sub() m.tsmiパラメーター.PerformClick())
+            UI.Run(Sub()
+                       m.tsmiパラメーター.PerformClick()
+                       一回目 = 画面(Of frmパラメータ)()
+                       一回目.FpSpd基本計算値.ActiveSheetIndex = 1
+                   End Sub)
             UI.AnswerMessage("OK", seen)
             UI.Run(Sub()
-                       Dim f = 画面(Of frmパラメータ)()
-                       f.FpSpd基本計算値.ActiveSheetIndex = 1
+                       Assert.Equal("事務机・いす（金属製）", 一回目.FpSpd基本計算値_Sheet2.GetText(17, 0))
+                       入力(一回目.FpSpd基本計算値, 17, 1, "16")
+                       一回目.btn保存.PerformClick()
                    End Sub)
             UI.Run(Sub()
+                       m.tsmiパラメーター.PerformClick()
                        Dim f = 画面(Of frmパラメータ)()
-                       Assert.Equal("事務机・いす（金属製）", f.FpSpd基本計算値_Sheet2.GetText(17, 0))
-                       入力(f.FpSpd基本計算値, 17, 1, "16")
-                       f.btn保存.PerformClick()
-                   End Sub)
-            Assert.True(UI.WaitFor(Function() UI.Pending = 0))
-            UI.Run(Sub() 画面(Of frmパラメータ)().btn終了.PerformClick())
-            UI.Run(Sub() m.tsmiパラメーター.PerformClick())
-            UI.Run(Sub()
-                       Dim f = 画面(Of frmパラメータ)()
+                       Assert.NotSame(一回目, f)
                        Assert.Equal(16.0, CDbl(f.FpSpd基本計算値_Sheet2.GetValue(17, 1)))
                        Assert.Equal(10.0, CDbl(f.FpSpd基本計算値_Sheet1.GetValue(0, 1)))
                        f.btn終了.PerformClick()
@@ -105,8 +116,9 @@ Public Class StartTests
                        f.btn保存.PerformClick()
                        f.btn終了.PerformClick()
                    End Sub)
-            UI.Run(Sub() m.tsmi税率表.PerformClick())
             UI.Run(Sub()
+                       Assert.Null(画面(Of frm税率管理)())
+                       m.tsmi税率表.PerformClick()
                        Dim f = 画面(Of frm税率管理)()
                        f.lst税率表.SelectedItem = "法人税"
                        f.btn読込.PerformClick()
@@ -124,27 +136,147 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub 物件管理は保存された物件を一覧にする()
+    Public Sub パラメーターは変更なしなら保存せず再読込で編集を捨てその後の保存で全行を書く()
         UI.Reset()
         Dim m = UI.Main
-        Dim 物件名 As New List(Of String)
-        Dim 計画 As String = Nothing
+        Dim seen As New List(Of String)
+        Try
+            UI.Run(Sub()
+                       m.tsmiパラメーター.PerformClick()
+                       Dim f = 画面(Of frmパラメータ)()
+                       f.btn保存.PerformClick()
+                       Assert.Contains("変更がありません", m.StStatusLbl.Text)
+                       f.FpSpd基本計算値.ActiveSheetIndex = 1
+                   End Sub)
+            UI.AnswerMessage("OK", seen)
+            UI.Run(Sub()
+                       Dim f = 画面(Of frmパラメータ)()
+                       入力(f.FpSpd基本計算値, 0, 1, "60")
+                       f.btn読込.PerformClick()
+                       Assert.Equal(47.0, CDbl(f.FpSpd基本計算値_Sheet2.GetValue(0, 1)))
+                       入力(f.FpSpd基本計算値, 1, 1, "51")
+                       f.btn保存.PerformClick()
+                   End Sub)
+            UI.Run(Sub()
+                       m.tsmiパラメーター.PerformClick()
+                       Dim f = 画面(Of frmパラメータ)()
+                       Assert.Equal(51.0, CDbl(f.FpSpd基本計算値_Sheet2.GetValue(1, 1)))
+                       Assert.Equal("短期借入利息", f.FpSpd基本計算値_Sheet1.GetText(7, 0))
+                       Assert.Equal("事務机・いす（金属製）", f.FpSpd基本計算値_Sheet2.GetText(17, 0))
+                       f.btn終了.PerformClick()
+                   End Sub)
+            Assert.Single(seen)
+        Finally
+            SQL実行(True, "update tbl基本計算値 set 値 = 50 where ページ = 1 and 行番号 = 2")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 税率表の入力誤りは行を知らせ保存しない()
+        UI.Reset()
+        Dim m = UI.Main
+        Try
+            UI.Run(Sub()
+                       m.tsmi税率表.PerformClick()
+                       Dim f = 画面(Of frm税率管理)()
+                       f.lst税率表.SelectedItem = "法人事業税"
+                       f.btn読込.PerformClick()
+                   End Sub)
+            UI.Run(Sub()
+                       Dim f = 画面(Of frm税率管理)()
+                       入力(f.FpSpd税率表, 2, 1, "7.5")
+                       f.btn保存.PerformClick()
+                       入力(f.FpSpd税率表, 0, 1, "")
+                       f.btn保存.PerformClick()
+                       Assert.StartsWith(" 税率管理 1 行目のデータに誤りがあります。", m.StStatusLbl.Text)
+                       f.btn終了.PerformClick()
+                   End Sub)
+            UI.Run(Sub()
+                       m.tsmi税率表.PerformClick()
+                       Dim f = 画面(Of frm税率管理)()
+                       f.lst税率表.SelectedItem = "法人事業税"
+                       f.btn読込.PerformClick()
+                   End Sub)
+            UI.Run(Sub()
+                       Dim f = 画面(Of frm税率管理)()
+                       Assert.Equal(3.5, CDbl(f.FpSpd税率表_Sheet1.GetValue(0, 1)))
+                       Assert.Equal(7.5, CDbl(f.FpSpd税率表_Sheet1.GetValue(2, 1)))
+                       f.btn終了.PerformClick()
+                   End Sub)
+            Assert.Empty(UI.Unexpected)
+        Finally
+            SQL実行(True, "update tbl税率表 set 税率 = 7.0 where テーブル名 = '法人事業税' and 行番号 = 3")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 物件管理は保存された物件を区分ごとに一覧にする()
+        UI.Reset()
+        Dim m = UI.Main
+        Dim 一覧 As New List(Of String)
         Try
             SQL実行(False, "insert into tbl物件基本情報 (物件番号, 物件名, 計画番号, 物件区分CD, 計画名称) values (?, ?, ?, ?, ?)", 901, "一覧テスト", 2, 1, "二案")
+            SQL実行(False, "insert into tbl物件基本情報 (物件番号, 物件名, 計画番号, 物件区分CD, 計画名称) values (?, ?, ?, ?, ?)", 902, "事務所テスト", 1, 3, "一案")
             UI.Answer(Function(f)
                           Dim d = TryCast(f, frm物件管理)
                           If d Is Nothing Then Return False
-                          物件名.AddRange(d.lst物件名.Items.Cast(Of Object).Select(Function(o) o.ToString))
-                          計画 = d.FpSd物件.Sheets(0).GetText(0, 2)
+                          一覧.Add(String.Join(",", d.lst物件名.Items.Cast(Of Object)) & "/" & d.FpSd物件.Sheets(0).GetText(0, 2))
+                          d.lst物件区分.SelectedIndex = 2
+                          一覧.Add(String.Join(",", d.lst物件名.Items.Cast(Of Object)) & "/" & d.FpSd物件.Sheets(0).GetText(0, 2) & "/" & d.txt物件名.Text)
                           d.btn終了.PerformClick()
                           Return True
                       End Function)
             UI.Run(Sub() m.tsmi物件管理.PerformClick())
-            Assert.Equal({"一覧テスト"}, 物件名)
-            Assert.Equal("二案", 計画)
+            Assert.Equal({"一覧テスト/二案", "事務所テスト/一案/事務所テスト"}, 一覧)
             Assert.Empty(UI.Unexpected)
         Finally
-            SQL実行(False, "delete from tbl物件基本情報 where 物件番号 = 901")
+            SQL実行(False, "delete from tbl物件基本情報 where 物件番号 in (901, 902)")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 物件管理の区分変更は物件を移し区分一覧を書き換えない()
+        UI.Reset()
+        Dim m = UI.Main
+        Dim 番号 As Integer = 0
+        Try
+            ' a saved plan, made as a user does: 新規作成 from a sample, then 名前をつけて保存
+            UI.Answer(Function(f)
+                          Dim d = TryCast(f, frm新規物件)
+                          If d Is Nothing Then Return False
+                          d.lst物件区分.SelectedIndex = 0
+                          d.lstサンプル.SelectedItem = "サンプル賃貸マンション"
+                          d.btnOK.PerformClick()
+                          Return True
+                      End Function)
+            UI.Run(Sub() m.tsmi新規作成.PerformClick())
+            UI.Answer(Function(f)
+                          Dim d = TryCast(f, frm物件管理)
+                          If d Is Nothing Then Return False
+                          d.txt物件名.Text = "区分変更テスト"
+                          d.txtEx番号.Text = "1"
+                          d.btn新規保存.PerformClick()
+                          Return True
+                      End Function)
+            UI.Run(Sub() m.tsmi名前をつけて保存.PerformClick())
+            番号 = G_物件データ.P_物件番号
+            Assert.Equal("区分変更テスト", G_物件データ.P_物件名)
+
+            UI.Answer(Function(f)
+                          Dim d = TryCast(f, frm物件管理)
+                          If d Is Nothing Then Return False
+                          d.cmb物件区分変更.SelectedIndex = 2
+                          d.btn物件区分の変更.PerformClick()
+                          Return True
+                      End Function)
+            UI.Run(Sub() m.tsmi物件管理.PerformClick())
+            Assert.Contains("事務所ビル", m.txt事業名.Text)
+            Assert.Equal("1,2,3,4", String.Join(",", G_システムデータ.BIC建物用途区分.P_BI.Select(Function(b) b.ValueMember)))
+            Assert.Empty(UI.Unexpected)
+        Finally
+            For Each t In {"tbl物件基本情報", "tbl計画概要", "tbl事業費", "tbl自己資金", "tbl敷金保証金", "tbl建設協力金", "tbl長期借入金", "tbl営業収入", "tbl営業支出", "tbl不定期収支", "tbl不定期収支_詳細", "tbl税金", "tbl減価償却"}
+                SQL実行(False, "delete from " & t & " where 物件番号 = ?", 番号)
+            Next
         End Try
     End Sub
 
@@ -164,14 +296,14 @@ Public Class StartTests
                    入力(f.FpSpd計算, 0, 2, "=SUM(B1:B3)*2")
                    Assert.Equal(13.0, CDbl(f.FpSpd計算_Sheet1.GetValue(0, 2)))
                End Sub)
-        UI.AnswerFile(path)
+        ファイル指定(path)
         UI.Run(Sub() G_frmセミ計算.btn保存.PerformClick())
         Assert.True(IO.File.Exists(path))
         UI.Run(Sub()
                    G_frmセミ計算.btnクリア.PerformClick()
                    Assert.Equal("", G_frmセミ計算.FpSpd計算_Sheet1.GetText(0, 2))
                End Sub)
-        UI.AnswerFile(path)
+        ファイル指定(path)
         UI.Run(Sub() G_frmセミ計算.btn開く.PerformClick())
         UI.Run(Sub()
                    Dim s = G_frmセミ計算.FpSpd計算_Sheet1
