@@ -28,16 +28,6 @@ Public Class OutputTests
         Return m
     End Function
 
-    ' UI.AnswerFile types into the first ComboBox of Mono's file dialog, which is the file type list;
-    ' this types into the file name box (the combo that is not a drop-down list).
-    Private Shared Sub ファイル名回答(path As String)
-        UI.Answer(Function(f)
-                      If f.GetType().Name <> "DialogForm" Then Return False
-                      f.Controls.OfType(Of ComboBox)().First(Function(b) b.DropDownStyle <> ComboBoxStyle.DropDownList).Text = path
-                      Return UI.Click(f, "Save")
-                  End Function)
-    End Sub
-
     Private Shared Function 新しいファイル(name As String) As String
         Dim fn = Path.Combine(Path.GetTempPath(), name)
         If File.Exists(fn) Then File.Delete(fn)
@@ -64,7 +54,7 @@ Public Class OutputTests
     Public Sub 計算結果Excel出力は結果表の項目名と数値と罫線を書き出す()
         Dim m = 計算済み()
         Dim fn = 新しいファイル("計算結果.xls")
-        ファイル名回答(fn)
+        UI.AnswerFile(fn)
         UI.Run(Sub() m.tsmiExcel出力.PerformClick())
 
         Dim ws = Excel読込(fn)
@@ -88,7 +78,7 @@ Public Class OutputTests
         Dim m = 計算済み()
         Dim 前 = Directory.GetFiles(GLB.DataPath)
         UI.Run(Sub() m.StStatusLbl.Text = "")
-        ファイル名回答の取消()
+        UI.AnswerFile(Nothing)
         UI.Run(Sub() m.tsmiExcel出力.PerformClick())
         Assert.Equal(0, UI.Pending)
         Assert.Equal(前, Directory.GetFiles(GLB.DataPath))
@@ -96,15 +86,11 @@ Public Class OutputTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    Private Shared Sub ファイル名回答の取消()
-        UI.Answer(Function(f) f.GetType().Name = "DialogForm" AndAlso UI.Click(f, "Cancel"))
-    End Sub
-
     <Fact>
     Public Sub 計算条件Excel出力は各入力画面の条件を書き出す()
         Dim m = 計算済み()
         Dim fn = 新しいファイル("計算条件.xls")
-        ファイル名回答(fn)
+        UI.AnswerFile(fn)
         UI.Run(Sub() m.tsmi計算条件Excel出力.PerformClick())
 
         Dim 文字 = 全文字(Excel読込(fn))
@@ -249,7 +235,7 @@ Public Class OutputTests
         Dim m = 計算済み()
         Dim fn = 新しいファイル("計画条件.doc")
         UI.AnswerMessage("Yes")
-        ファイル名回答(fn)
+        UI.AnswerFile(fn)
         UI.Run(Sub() m.tsmiWord出力.PerformClick())
 
         Dim 本文 = File.ReadAllText(fn)

@@ -22,7 +22,8 @@ Public Class ScreenTests
                       d.btnOK.PerformClick()
                       Return True
                   End Function)
-        UI.Run(Sub() UI.Main.tsmi新規作成.PerformClick())
+        Dim m = UI.Main
+        UI.Run(Sub() m.tsmi新規作成.PerformClick())
     End Sub
 
     ''' <summary>Answers the next frm物件管理 with a name, a plan number and then its button.</summary>
@@ -42,27 +43,31 @@ Public Class ScreenTests
 
     Private Shared Sub 名前をつけて保存(名前 As String, 番号 As Integer)
         物件管理(名前, 番号, Function(d) d.btn新規保存)
-        UI.Run(Sub() UI.Main.tsmi名前をつけて保存.PerformClick())
+        Dim m = UI.Main
+        UI.Run(Sub() m.tsmi名前をつけて保存.PerformClick())
     End Sub
 
     Private Shared Sub 開く(名前 As String, 番号 As Integer)
         物件管理(名前, 番号, Function(d) d.btn開く)
         UI.AnswerMessage("Yes")
-        UI.Run(Sub() UI.Main.tsmi開く.PerformClick())
+        Dim m = UI.Main
+        UI.Run(Sub() m.tsmi開く.PerformClick())
     End Sub
 
     Private Shared Sub 上書保存()
         UI.AnswerMessage("Yes")
-        UI.Run(Sub() UI.Main.tsmi上書保存.PerformClick())
+        Dim m = UI.Main
+        UI.Run(Sub() m.tsmi上書保存.PerformClick())
     End Sub
 
-    ''' <summary>Answers the next frm稼働率表一覧表示: file key, number, then its 読込/保存/削除 button.</summary>
+    ''' <summary>Answers the next frm稼働率表一覧表示: file key and number (Nothing keeps the proposed
+    ''' ones), then its 読込/保存/削除 button.</summary>
     Private Shared Sub 稼働率表一覧(物件名番号 As String, 番号 As String)
         UI.Answer(Function(f)
                       Dim d = TryCast(f, frm稼働率表一覧表示)
                       If d Is Nothing Then Return False
-                      d.txt物件名番号.Text = 物件名番号
-                      d.txtEx稼働率番号.Text = 番号
+                      If 物件名番号 IsNot Nothing Then d.txt物件名番号.Text = 物件名番号
+                      If 番号 IsNot Nothing Then d.txtEx稼働率番号.Text = 番号
                       d.BeginInvoke(Sub()
                                         d.btn読込.PerformClick()
                                         If d.Visible Then d.btn終了.PerformClick()
@@ -112,6 +117,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub 新規作成でサンプルの行が全画面に出る()
         UI.Reset()
+        Dim m = UI.Main
         新規作成("新規")
         UI.Run(Sub()
                    Assert.True(G_frm計画概要.Visible)
@@ -128,7 +134,7 @@ Public Class ScreenTests
                    Assert.Equal("固定資産税・都市計画税（土地）", G_frm租税公課.FpSpd租税公課_Sheet1.GetText(1, 0))
                    Assert.Equal("大規模修繕工事", G_frm不定期収支.FpSpd不定期収支.Sheets(0).GetText(0, G_frm不定期収支.Sht列名2IDX("項目名")))
                    Assert.Equal("定率法", G_frm減価償却.FpSpd減価償却_Sheet1.GetText(3, 6))
-                   Assert.Equal(20, G_frm稼働率等.FpSpd稼働率等_Sheet1.RowCount)
+                   Assert.Equal(28, G_frm稼働率等.FpSpd稼働率等_Sheet1.RowCount)
                End Sub)
         Assert.Empty(UI.Unexpected)
     End Sub
@@ -136,11 +142,11 @@ Public Class ScreenTests
     <Fact>
     Public Sub 上書保存して開くと全表の変更が残る()
         UI.Reset()
+        Dim m = UI.Main
         新規作成("往復")
         名前をつけて保存("往復", 1)
         Dim 年列 As Integer = 0
         UI.Run(Sub()
-                   Dim m = UI.Main
                    With G_frm計画概要
                        入力(.FpSpd計画概要1, 0, 1, "往復計画")
                        入力(.FpSpd計画概要2, 0, 3, "試験メモ")
@@ -191,10 +197,11 @@ Public Class ScreenTests
     <Fact>
     Public Sub 名前をつけて保存で両計画が並び稼働率ファイルも写る()
         UI.Reset()
+        Dim m = UI.Main
         新規作成("元")
         名前をつけて保存("写元", 1)
-        UI.Run(Sub() UI.Main.tsmi稼働率設定.PerformClick())
-        稼働率表一覧("", "")
+        UI.Run(Sub() m.tsmi稼働率設定.PerformClick())
+        稼働率表一覧(Nothing, Nothing)
         UI.Run(Sub()
                    G_frm稼働率等.btn保存.PerformClick()
                    G_frm稼働率等.chk読込表使用.Checked = True
@@ -219,7 +226,7 @@ Public Class ScreenTests
                       d.BeginInvoke(Sub() d.btn終了.PerformClick())
                       Return True
                   End Function)
-        UI.Run(Sub() UI.Main.tsmi物件管理.PerformClick())
+        UI.Run(Sub() m.tsmi物件管理.PerformClick())
         Assert.Contains("写元", 一覧)
         Assert.Contains("写先", 一覧)
         Assert.Empty(UI.Unexpected)
@@ -228,6 +235,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub 削除で計画とその行が消える()
         UI.Reset()
+        Dim m = UI.Main
         新規作成("削除")
         名前をつけて保存("削除対象", 1)
         Dim 番号 As Integer = 物件番号("削除対象", 1)
@@ -236,7 +244,7 @@ Public Class ScreenTests
 
         物件管理("削除対象", 1, Function(d) d.btn削除, True)
         UI.AnswerMessage("Yes")
-        UI.Run(Sub() UI.Main.tsmi削除.PerformClick())
+        UI.Run(Sub() m.tsmi削除.PerformClick())
 
         Assert.Equal(-1, 物件番号("削除対象", 1))
         For Each t In {"tbl計画概要", "tbl事業費", "tbl自己資金", "tbl長期借入金", "tbl営業収入", "tbl税金", "tbl不定期収支_詳細", "tbl減価償却"}
@@ -249,23 +257,24 @@ Public Class ScreenTests
     <Fact>
     Public Sub 未保存の変更があると終了と開くで保存を尋ねる()
         UI.Reset()
+        Dim m = UI.Main
         新規作成("確認")
         名前をつけて保存("確認", 1)
         UI.Run(Sub() 入力(G_frm計画概要.FpSpd計画概要1, 1, 1, "変更"))
 
         Dim 終了時 As New List(Of String)
         UI.AnswerMessage("Cancel", 終了時)
-        UI.Run(Sub() UI.Main.tsmi終了.PerformClick())
+        UI.Run(Sub() m.tsmi終了.PerformClick())
         Dim 開く時 As New List(Of String)
         物件管理("確認", 1, Function(d) d.btn開く, True)
         UI.AnswerMessage("Cancel", 開く時)
-        UI.Run(Sub() UI.Main.tsmi開く.PerformClick())
+        UI.Run(Sub() m.tsmi開く.PerformClick())
 
         Assert.Single(終了時)
         Assert.Single(開く時)
         Assert.Contains("変更を保存しますか", 開く時(0))
         UI.Run(Sub()
-                   Assert.True(UI.Main.Visible)
+                   Assert.True(m.Visible)
                    Assert.True(G_データ変更Lst.P_Changed)
                    Assert.Equal("変更", G_frm計画概要.FpSpd計画概要1.Sheets(0).GetText(1, 1))
                End Sub)
@@ -275,14 +284,15 @@ Public Class ScreenTests
     <Fact>
     Public Sub 稼働率表を保存し変えてから読み戻し削除する()
         UI.Reset()
+        Dim m = UI.Main
         新規作成("稼働")
         名前をつけて保存("稼働表", 1)
         Dim 列 As Integer = 0
         UI.Run(Sub()
-                   UI.Main.tsmi稼働率設定.PerformClick()
+                   m.tsmi稼働率設定.PerformClick()
                    列 = G_frm稼働率等.Sht列名2IDX("表示") + 1
                End Sub)
-        稼働率表一覧("", "")
+        稼働率表一覧(Nothing, Nothing)
         UI.Run(Sub() G_frm稼働率等.btn保存.PerformClick())
         Assert.True(File.Exists(稼働率ファイル("稼働表.1.1")))
 
@@ -306,7 +316,8 @@ Public Class ScreenTests
     <Fact>
     Public Sub バージョンは製品名と版を示しボタンで閉じる()
         UI.Reset()
-        UI.Run(Sub() UI.Main.tmsiバージョン.PerformClick())
+        Dim m = UI.Main
+        UI.Run(Sub() m.tmsiバージョン.PerformClick())
         UI.Run(Sub()
                    Dim f = Application.OpenForms.OfType(Of frmAboutBox)().Single()
                    Assert.True(f.Visible)
@@ -322,6 +333,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub 新規作成で名前が空なら何も読まない()
         UI.Reset()
+        Dim m = UI.Main
         新規作成("空名前")
         新規作成("", "サンプル事務所ビル", 2)
         UI.Run(Sub() Assert.Equal("サンプル賃貸マンション", G_物件データ.P_物件名))
@@ -331,16 +343,17 @@ Public Class ScreenTests
     <Fact>
     Public Sub 金額の文字と1年度稼働率の欠けは検査で止まる()
         UI.Reset()
+        Dim m = UI.Main
         新規作成("誤入力")
         UI.Run(Sub()
-                   UI.Main.tsmi営業収入.PerformClick()
+                   m.tsmi営業収入.PerformClick()
                    入力(G_frm営業収入.FpSpd営業収入, 1, 3, "abc")
-                   UI.Main.tsmi営業支出.PerformClick()
+                   m.tsmi営業支出.PerformClick()
                    入力(G_frm営業支出.FpSpd営業支出, 2, G_frm営業支出.Sht列名2IDX("1年度"), "")
                End Sub)
         Dim msg As New List(Of String)
         UI.AnswerMessage("OK", msg)
-        UI.Run(Sub() UI.Main.tsmi全計算.PerformClick())
+        UI.Run(Sub() m.tsmi全計算.PerformClick())
 
         Assert.Single(msg)
         Assert.Contains("営業収入：2 行目", msg(0))

@@ -137,7 +137,7 @@ Public Module UI
         Answer(Function(f)
                    If f.GetType().Name <> "DialogForm" Then Return False
                    If path Is Nothing Then Return Click(f, "Cancel")
-                   Dim box As ComboBox = f.Controls.OfType(Of ComboBox)().First()
+                   Dim box As ComboBox = f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                    box.Text = path
                    Return Click(f, "Save") OrElse Click(f, "Open")
                End Function)
