@@ -86,7 +86,8 @@ Module ETC
 
         ' Forms are hidden, not closed, so they stay in OpenForms and can be shown again.
         For Each frm As Form In System.Windows.Forms.Application.OpenForms
-            If frm Is G_frmMain Then
+            ' Modal dialogs stay shown: hiding one under Mono leaves every other window disabled.
+            If frm Is G_frmMain OrElse frm.Modal Then
                 Continue For
             End If
             frm.Hide()

@@ -106,18 +106,17 @@ Public Class frm不定期収支
             If G_物件データ.tbl不定期収支 Is Nothing = False Then
                 If G_物件データ.tbl不定期収支.Rows.Count = 0 Then
                 Else
-                    D2S不定期収支.Db2Sheet(FpSpd不定期収支.Sheets(0), G_物件データ.tbl不定期収支, False)
                     For row = 0 To G_物件データ.tbl不定期収支.Rows.Count - 1
 
-                        D2S不定期収支.DB2SheetRow(FpSpd不定期収支.Sheets(0), G_物件データ.tbl不定期収支.Rows(row), row, False)
+                        select_行番号 = G_物件データ.tbl不定期収支.Rows(row)("行番号")
+                        D2S不定期収支.DB2SheetRow(FpSpd不定期収支.Sheets(0), G_物件データ.tbl不定期収支.Rows(row), select_行番号, False)
 
                         '詳細
-                        select_行番号 = G_物件データ.tbl不定期収支.Rows(row)("行番号")
                         dv = New DataView(G_物件データ.tbl不定期収支_詳細, String.Format("物件番号={0} And 行番号={1}", G_物件データ.P_物件番号, select_行番号), "年", DataViewRowState.CurrentRows)
 
                         For Each rowview In dv
-                            ' Amounts go to sheet row 行番号, not to the table row index. This works
-                            ' because データ保存 stores the sheet row as 行番号.
+                            ' Amounts go to sheet row 行番号, as the header does. データ保存 stores the
+                            ' sheet row as 行番号.
                             FpSpd不定期収支.Sheets(0).Cells(select_行番号, col + DB2Int(rowview("年"))).Value = DB2Int(rowview("金額"))
                         Next
 

@@ -364,6 +364,7 @@ Public Class cls物件データ
 
         G_frm租税公課.表示クリア()
         G_frm減価償却.表示クリア()
+        G_frm不定期収支.表示クリア()
 
         G_frm稼働率等.表示クリア()
     End Sub
@@ -683,6 +684,7 @@ Public Class cls物件データ
         End If
 
         ' データ保存
+        Dim s旧物件名番号 As String = String.Format("{0}.{1}", P_物件名, P_計画番号)
         i_物件番号 = データ保存(old物件番号, prm新物件名, prm新計画番号)
 
         ' Despite its name, i_物件番号 holds the Row変更 result of データ保存 as an Integer. It is compared
@@ -690,7 +692,7 @@ Public Class cls物件データ
         If i_物件番号 = 1 Then
             '稼働率ファイルの削除
             稼働率ファイルの削除(String.Format("{0}.{1}", prm新物件名, prm新計画番号))
-            稼働率ファイルコピー(String.Format("{0}.{1}", P_物件名, P_計画番号), String.Format("{0}.{1}", prm新物件名, prm新計画番号))
+            稼働率ファイルコピー(s旧物件名番号, String.Format("{0}.{1}", prm新物件名, prm新計画番号))
 
             ' On success, データ保存 has already set P_物件名 and P_計画番号 to the new values, so this
             ' reloads the plan that was just saved.
@@ -766,14 +768,14 @@ Public Class cls物件データ
             If con.State = ConnectionState.Closed Then con.Open()
             trs = con.BeginTransaction()
 
-            ' Only a positive number from user data deletes a stored base row. Template numbers
-            ' are negative, and -1 means there is no old row.
-            If P_読込Dataset = DB区分.UserData AndAlso 0 < prm旧物件番号 Then
+            ' Only a positive number deletes a stored base row. Template numbers are negative, and
+            ' -1 means there is no old row.
+            If 0 < prm旧物件番号 Then
                 ' 消しておく
                 mdlDB.CmdExecNonQuery(con, trs, String.Format("delete from tbl物件基本情報 where 物件番号={0}", prm旧物件番号))
             End If
 
-            ' From here on, every Exit Try after a failed form save returns エラー.
+            ' From here on, every Exit Try after a failed form save returns エラー and rolls back.
             ret = Row変更.エラー
 
             ' The old base row is deleted inside this transaction before the new number is chosen.
@@ -819,7 +821,7 @@ Public Class cls物件データ
             ret = Row変更.エラー
         Finally
             If trs IsNot Nothing Then
-                trs.Commit()
+                If ret = Row変更.エラー Then trs.Rollback() Else trs.Commit()
                 trs = Nothing
             End If
 

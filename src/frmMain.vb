@@ -233,7 +233,7 @@ Public Class frmMain
     Private Sub tsmi上書保存_Click(sender As Object, e As EventArgs) Handles tsmi上書保存.Click, tsb上書き保存.Click
         If 読み込み確認() = False Then
             Exit Sub
-        ElseIf ETC.処理条件検査(G_物件データ.P_物件番号 = -1, AddressOf ETC.新規物件データ, Me, "データの上書き保存") = False Then
+        ElseIf ETC.処理条件検査(G_物件データ.P_物件番号 < 0, AddressOf ETC.新規物件データ, Me, "データの上書き保存") = False Then
             Exit Sub
 
         End If

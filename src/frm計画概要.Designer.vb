@@ -117,7 +117,7 @@ Partial Class frm計画概要
         Me.grp建築概要.Controls.Add(Me.FpSpd計画概要1)
         Me.grp建築概要.Name = "grp建築概要"
         Me.grp建築概要.Location = New System.Drawing.Point(12, 8)
-        Me.grp建築概要.Size = New System.Drawing.Size(560, 300)
+        Me.grp建築概要.Size = New System.Drawing.Size(460, 240)
         Me.grp建築概要.Text = "建築概要"
         '
         'FpSpd計画概要1
@@ -128,7 +128,7 @@ Partial Class frm計画概要
         Me.FpSpd計画概要1.Name = "FpSpd計画概要1"
         Me.FpSpd計画概要1.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.FpSpd計画概要1_Sheet1})
         Me.FpSpd計画概要1.Location = New System.Drawing.Point(10, 22)
-        Me.FpSpd計画概要1.Size = New System.Drawing.Size(540, 268)
+        Me.FpSpd計画概要1.Size = New System.Drawing.Size(440, 208)
         Me.FpSpd計画概要1.TabIndex = 0
         '
         'FpSpd計画概要1_Sheet1
@@ -150,8 +150,8 @@ Partial Class frm計画概要
         Me.grp建築条件.Controls.Add(Me.lst地区)
         Me.grp建築条件.Controls.Add(Me.FpSpd計画概要2)
         Me.grp建築条件.Name = "grp建築条件"
-        Me.grp建築条件.Location = New System.Drawing.Point(12, 312)
-        Me.grp建築条件.Size = New System.Drawing.Size(560, 380)
+        Me.grp建築条件.Location = New System.Drawing.Point(12, 252)
+        Me.grp建築条件.Size = New System.Drawing.Size(460, 348)
         Me.grp建築条件.Text = "建築条件"
         '
         'lbl建築構造
@@ -166,7 +166,7 @@ Partial Class frm計画概要
         Me.cmb建築構造.Name = "cmb建築構造"
         Me.cmb建築構造.FormattingEnabled = True
         Me.cmb建築構造.Location = New System.Drawing.Point(100, 22)
-        Me.cmb建築構造.Size = New System.Drawing.Size(440, 23)
+        Me.cmb建築構造.Size = New System.Drawing.Size(340, 23)
         Me.cmb建築構造.TabIndex = 0
         '
         'lbl用途地域
@@ -181,7 +181,7 @@ Partial Class frm計画概要
         Me.cmb地域指定.Name = "cmb地域指定"
         Me.cmb地域指定.FormattingEnabled = True
         Me.cmb地域指定.Location = New System.Drawing.Point(100, 52)
-        Me.cmb地域指定.Size = New System.Drawing.Size(440, 23)
+        Me.cmb地域指定.Size = New System.Drawing.Size(340, 23)
         Me.cmb地域指定.TabIndex = 1
         '
         'lbl防火区分
@@ -196,7 +196,7 @@ Partial Class frm計画概要
         Me.cmb防火区分.Name = "cmb防火区分"
         Me.cmb防火区分.FormattingEnabled = True
         Me.cmb防火区分.Location = New System.Drawing.Point(100, 82)
-        Me.cmb防火区分.Size = New System.Drawing.Size(440, 23)
+        Me.cmb防火区分.Size = New System.Drawing.Size(340, 23)
         Me.cmb防火区分.TabIndex = 2
         '
         'lbl地区
@@ -210,10 +210,9 @@ Partial Class frm計画概要
         '
         Me.lst地区.Name = "lst地区"
         Me.lst地区.FormattingEnabled = True
-        Me.lst地区.ItemHeight = 15
         Me.lst地区.Location = New System.Drawing.Point(100, 112)
         Me.lst地区.SelectionMode = System.Windows.Forms.SelectionMode.MultiSimple
-        Me.lst地区.Size = New System.Drawing.Size(440, 94)
+        Me.lst地区.Size = New System.Drawing.Size(340, 70)
         Me.lst地区.TabIndex = 3
         '
         'FpSpd計画概要2
@@ -223,8 +222,8 @@ Partial Class frm計画概要
         Me.FpSpd計画概要2.HorizontalScrollBarPolicy = FarPoint.Win.Spread.ScrollBarPolicy.AsNeeded
         Me.FpSpd計画概要2.Name = "FpSpd計画概要2"
         Me.FpSpd計画概要2.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.FpSpd計画概要2_Sheet1})
-        Me.FpSpd計画概要2.Location = New System.Drawing.Point(10, 212)
-        Me.FpSpd計画概要2.Size = New System.Drawing.Size(540, 158)
+        Me.FpSpd計画概要2.Location = New System.Drawing.Point(10, 188)
+        Me.FpSpd計画概要2.Size = New System.Drawing.Size(440, 150)
         Me.FpSpd計画概要2.TabIndex = 0
         '
         'FpSpd計画概要2_Sheet1
@@ -248,8 +247,8 @@ Partial Class frm計画概要
         Me.grp計算条件.Controls.Add(Me.chk法人税率設定値使用)
         Me.grp計算条件.Controls.Add(Me.chk敷金営業収入稼働率連動)
         Me.grp計算条件.Name = "grp計算条件"
-        Me.grp計算条件.Location = New System.Drawing.Point(584, 8)
-        Me.grp計算条件.Size = New System.Drawing.Size(330, 364)
+        Me.grp計算条件.Location = New System.Drawing.Point(484, 8)
+        Me.grp計算条件.Size = New System.Drawing.Size(320, 364)
         Me.grp計算条件.Text = "計算条件"
         '
         'lbl計算年
@@ -286,7 +285,7 @@ Partial Class frm計画概要
         Me.grp施主区分.Controls.Add(Me.opt個人)
         Me.grp施主区分.Name = "grp施主区分"
         Me.grp施主区分.Location = New System.Drawing.Point(12, 56)
-        Me.grp施主区分.Size = New System.Drawing.Size(306, 50)
+        Me.grp施主区分.Size = New System.Drawing.Size(296, 50)
         Me.grp施主区分.Text = "施主区分"
         '
         'opt法人
@@ -314,7 +313,7 @@ Partial Class frm計画概要
         Me.grp消費税.Controls.Add(Me.rb簡易課税)
         Me.grp消費税.Name = "grp消費税"
         Me.grp消費税.Location = New System.Drawing.Point(12, 110)
-        Me.grp消費税.Size = New System.Drawing.Size(306, 80)
+        Me.grp消費税.Size = New System.Drawing.Size(296, 80)
         Me.grp消費税.Text = "消費税"
         '
         'chk消費税計算
@@ -409,8 +408,8 @@ Partial Class frm計画概要
         Me.grp個別表示.Controls.Add(Me.chk営業収入個別表示)
         Me.grp個別表示.Controls.Add(Me.chk営業支出個別表示)
         Me.grp個別表示.Name = "grp個別表示"
-        Me.grp個別表示.Location = New System.Drawing.Point(584, 380)
-        Me.grp個別表示.Size = New System.Drawing.Size(330, 136)
+        Me.grp個別表示.Location = New System.Drawing.Point(484, 380)
+        Me.grp個別表示.Size = New System.Drawing.Size(320, 136)
         Me.grp個別表示.Text = "個別に表示する"
         '
         'chk営業外収入個別表示
@@ -498,8 +497,8 @@ Partial Class frm計画概要
         Me.grp表示名称.Controls.Add(Me.lbl敷金保証金)
         Me.grp表示名称.Controls.Add(Me.txt敷金保証金)
         Me.grp表示名称.Name = "grp表示名称"
-        Me.grp表示名称.Location = New System.Drawing.Point(926, 8)
-        Me.grp表示名称.Size = New System.Drawing.Size(342, 260)
+        Me.grp表示名称.Location = New System.Drawing.Point(816, 8)
+        Me.grp表示名称.Size = New System.Drawing.Size(264, 252)
         Me.grp表示名称.Text = "表示名称"
         '
         'lbl不定期_営業収入
@@ -512,8 +511,8 @@ Partial Class frm計画概要
         'txt不定期_営業収入
         '
         Me.txt不定期_営業収入.Name = "txt不定期_営業収入"
-        Me.txt不定期_営業収入.Location = New System.Drawing.Point(150, 24)
-        Me.txt不定期_営業収入.Size = New System.Drawing.Size(180, 22)
+        Me.txt不定期_営業収入.Location = New System.Drawing.Point(140, 24)
+        Me.txt不定期_営業収入.Size = New System.Drawing.Size(114, 22)
         Me.txt不定期_営業収入.TabIndex = 0
         '
         'lbl不定期_営業支出
@@ -526,8 +525,8 @@ Partial Class frm計画概要
         'txt不定期_営業支出
         '
         Me.txt不定期_営業支出.Name = "txt不定期_営業支出"
-        Me.txt不定期_営業支出.Location = New System.Drawing.Point(150, 52)
-        Me.txt不定期_営業支出.Size = New System.Drawing.Size(180, 22)
+        Me.txt不定期_営業支出.Location = New System.Drawing.Point(140, 52)
+        Me.txt不定期_営業支出.Size = New System.Drawing.Size(114, 22)
         Me.txt不定期_営業支出.TabIndex = 1
         '
         'lbl不定期_営業外収入
@@ -540,8 +539,8 @@ Partial Class frm計画概要
         'txt不定期_営業外収入
         '
         Me.txt不定期_営業外収入.Name = "txt不定期_営業外収入"
-        Me.txt不定期_営業外収入.Location = New System.Drawing.Point(150, 80)
-        Me.txt不定期_営業外収入.Size = New System.Drawing.Size(180, 22)
+        Me.txt不定期_営業外収入.Location = New System.Drawing.Point(140, 80)
+        Me.txt不定期_営業外収入.Size = New System.Drawing.Size(114, 22)
         Me.txt不定期_営業外収入.TabIndex = 2
         '
         'lbl不定期_営業外支出
@@ -554,8 +553,8 @@ Partial Class frm計画概要
         'txt不定期_営業外支出
         '
         Me.txt不定期_営業外支出.Name = "txt不定期_営業外支出"
-        Me.txt不定期_営業外支出.Location = New System.Drawing.Point(150, 108)
-        Me.txt不定期_営業外支出.Size = New System.Drawing.Size(180, 22)
+        Me.txt不定期_営業外支出.Location = New System.Drawing.Point(140, 108)
+        Me.txt不定期_営業外支出.Size = New System.Drawing.Size(114, 22)
         Me.txt不定期_営業外支出.TabIndex = 3
         '
         'lblその他課税所得
@@ -568,8 +567,8 @@ Partial Class frm計画概要
         'txtその他課税所得
         '
         Me.txtその他課税所得.Name = "txtその他課税所得"
-        Me.txtその他課税所得.Location = New System.Drawing.Point(150, 136)
-        Me.txtその他課税所得.Size = New System.Drawing.Size(180, 22)
+        Me.txtその他課税所得.Location = New System.Drawing.Point(140, 136)
+        Me.txtその他課税所得.Size = New System.Drawing.Size(114, 22)
         Me.txtその他課税所得.TabIndex = 4
         '
         'lbl手元資金
@@ -582,8 +581,8 @@ Partial Class frm計画概要
         'txt手元資金
         '
         Me.txt手元資金.Name = "txt手元資金"
-        Me.txt手元資金.Location = New System.Drawing.Point(150, 164)
-        Me.txt手元資金.Size = New System.Drawing.Size(180, 22)
+        Me.txt手元資金.Location = New System.Drawing.Point(140, 164)
+        Me.txt手元資金.Size = New System.Drawing.Size(114, 22)
         Me.txt手元資金.TabIndex = 5
         '
         'lbl長期借入金
@@ -596,8 +595,8 @@ Partial Class frm計画概要
         'txt長期借入金
         '
         Me.txt長期借入金.Name = "txt長期借入金"
-        Me.txt長期借入金.Location = New System.Drawing.Point(150, 192)
-        Me.txt長期借入金.Size = New System.Drawing.Size(180, 22)
+        Me.txt長期借入金.Location = New System.Drawing.Point(140, 192)
+        Me.txt長期借入金.Size = New System.Drawing.Size(114, 22)
         Me.txt長期借入金.TabIndex = 6
         '
         'lbl敷金保証金
@@ -610,15 +609,15 @@ Partial Class frm計画概要
         'txt敷金保証金
         '
         Me.txt敷金保証金.Name = "txt敷金保証金"
-        Me.txt敷金保証金.Location = New System.Drawing.Point(150, 220)
-        Me.txt敷金保証金.Size = New System.Drawing.Size(180, 22)
+        Me.txt敷金保証金.Location = New System.Drawing.Point(140, 220)
+        Me.txt敷金保証金.Size = New System.Drawing.Size(114, 22)
         Me.txt敷金保証金.TabIndex = 7
         '
         'lbl係数
         '
         Me.lbl係数.Name = "lbl係数"
         Me.lbl係数.AutoSize = True
-        Me.lbl係数.Location = New System.Drawing.Point(926, 276)
+        Me.lbl係数.Location = New System.Drawing.Point(816, 264)
         Me.lbl係数.Text = "税率等（％）"
         '
         'FpSpd係数
@@ -628,8 +627,8 @@ Partial Class frm計画概要
         Me.FpSpd係数.HorizontalScrollBarPolicy = FarPoint.Win.Spread.ScrollBarPolicy.AsNeeded
         Me.FpSpd係数.Name = "FpSpd係数"
         Me.FpSpd係数.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.FpSpd係数_Sheet1})
-        Me.FpSpd係数.Location = New System.Drawing.Point(926, 296)
-        Me.FpSpd係数.Size = New System.Drawing.Size(342, 176)
+        Me.FpSpd係数.Location = New System.Drawing.Point(816, 284)
+        Me.FpSpd係数.Size = New System.Drawing.Size(264, 170)
         Me.FpSpd係数.TabIndex = 0
         '
         'FpSpd係数_Sheet1
@@ -643,7 +642,7 @@ Partial Class frm計画概要
         '
         Me.lblパラメータ.Name = "lblパラメータ"
         Me.lblパラメータ.AutoSize = True
-        Me.lblパラメータ.Location = New System.Drawing.Point(926, 480)
+        Me.lblパラメータ.Location = New System.Drawing.Point(816, 460)
         Me.lblパラメータ.Text = "参考値（システム設定）"
         '
         'FpSpdパラメータ
@@ -653,8 +652,8 @@ Partial Class frm計画概要
         Me.FpSpdパラメータ.HorizontalScrollBarPolicy = FarPoint.Win.Spread.ScrollBarPolicy.AsNeeded
         Me.FpSpdパラメータ.Name = "FpSpdパラメータ"
         Me.FpSpdパラメータ.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.FpSpdパラメータ_Sheet1})
-        Me.FpSpdパラメータ.Location = New System.Drawing.Point(926, 500)
-        Me.FpSpdパラメータ.Size = New System.Drawing.Size(342, 196)
+        Me.FpSpdパラメータ.Location = New System.Drawing.Point(816, 480)
+        Me.FpSpdパラメータ.Size = New System.Drawing.Size(264, 180)
         Me.FpSpdパラメータ.TabIndex = 0
         '
         'FpSpdパラメータ_Sheet1
@@ -668,7 +667,7 @@ Partial Class frm計画概要
         '
         Me.lbl表題.Name = "lbl表題"
         Me.lbl表題.AutoSize = True
-        Me.lbl表題.Location = New System.Drawing.Point(12, 698)
+        Me.lbl表題.Location = New System.Drawing.Point(12, 606)
         Me.lbl表題.Text = "帳票・グラフの表題"
         '
         'FpSpd表題
@@ -678,7 +677,7 @@ Partial Class frm計画概要
         Me.FpSpd表題.HorizontalScrollBarPolicy = FarPoint.Win.Spread.ScrollBarPolicy.AsNeeded
         Me.FpSpd表題.Name = "FpSpd表題"
         Me.FpSpd表題.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.FpSpd表題_Sheet1})
-        Me.FpSpd表題.Location = New System.Drawing.Point(12, 718)
+        Me.FpSpd表題.Location = New System.Drawing.Point(12, 626)
         Me.FpSpd表題.Size = New System.Drawing.Size(760, 68)
         Me.FpSpd表題.TabIndex = 0
         '
@@ -696,7 +695,7 @@ Partial Class frm計画概要
         'btn終了
         '
         Me.btn終了.Name = "btn終了"
-        Me.btn終了.Location = New System.Drawing.Point(1190, 752)
+        Me.btn終了.Location = New System.Drawing.Point(1002, 666)
         Me.btn終了.Size = New System.Drawing.Size(78, 30)
         Me.btn終了.Text = "閉じる"
         Me.btn終了.TabIndex = 20
@@ -706,7 +705,7 @@ Partial Class frm計画概要
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1280, 796)
+        Me.ClientSize = New System.Drawing.Size(1092, 702)
         Me.Controls.Add(Me.btn終了)
         Me.Controls.Add(Me.FpSpd表題)
         Me.Controls.Add(Me.lbl表題)

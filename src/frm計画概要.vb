@@ -164,7 +164,7 @@ Public Class frm計画概要
             .Columns(0).CellType = cellTypeStr
             .Columns(0).Locked = True
             .Columns(1).Label = "値"
-            .Columns(1).Width = 300
+            .Columns(1).Width = 280
             For r As Integer = 0 To m_概要1.GetLength(0) - 1
                 .Cells(r, 0).Text = m_概要1(r, 0)
                 .Cells(r, 1).CellType = 型2CellType(m_概要1(r, 2))
@@ -198,7 +198,7 @@ Public Class frm計画概要
             .RowCount = m_係数.GetLength(0)
             .ColumnCount = 2
             .Columns(0).Label = "項目"
-            .Columns(0).Width = 180
+            .Columns(0).Width = 170
             .Columns(0).CellType = cellTypeStr
             .Columns(0).Locked = True
             .Columns(1).Label = "値"
@@ -216,7 +216,7 @@ Public Class frm計画概要
             .RowCount = 8
             .ColumnCount = 2
             .Columns(0).Label = "項目"
-            .Columns(0).Width = 180
+            .Columns(0).Width = 170
             .Columns(0).CellType = cellTypeStr
             .Columns(1).Label = "値"
             .Columns(1).Width = 100

@@ -60,20 +60,23 @@ Public Class ScreenTests
         UI.Run(Sub() m.tsmi上書保存.PerformClick())
     End Sub
 
-    ''' <summary>Answers the next frm稼働率表一覧表示: file key and number (Nothing keeps the proposed
-    ''' ones), then its 読込/保存/削除 button.</summary>
+    ''' <summary>Acts on the next showing of frm稼働率表一覧表示: file key and number (Nothing keeps the
+    ''' proposed ones), then its 読込/保存/削除 button and 終了 if it is still open. The dialog is one
+    ''' instance shown again and again, which UI.Answer answers only once, so it is met when it shows.</summary>
     Private Shared Sub 稼働率表一覧(物件名番号 As String, 番号 As String)
-        UI.Answer(Function(f)
-                      Dim d = TryCast(f, frm稼働率表一覧表示)
-                      If d Is Nothing Then Return False
-                      If 物件名番号 IsNot Nothing Then d.txt物件名番号.Text = 物件名番号
-                      If 番号 IsNot Nothing Then d.txtEx稼働率番号.Text = 番号
-                      d.BeginInvoke(Sub()
-                                        d.btn読込.PerformClick()
-                                        If d.Visible Then d.btn終了.PerformClick()
-                                    End Sub)
-                      Return True
-                  End Function)
+        Dim d As frm稼働率表一覧表示 = G_frm稼働率表一覧表示
+        Dim h As EventHandler = Nothing
+        h = Sub(sender, e)
+                If Not d.Visible Then Return
+                RemoveHandler d.VisibleChanged, h
+                d.BeginInvoke(Sub()
+                                  If 物件名番号 IsNot Nothing Then d.txt物件名番号.Text = 物件名番号
+                                  If 番号 IsNot Nothing Then d.txtEx稼働率番号.Text = 番号
+                                  d.btn読込.PerformClick()
+                                  If d.Visible Then d.btn終了.PerformClick()
+                              End Sub)
+            End Sub
+        AddHandler d.VisibleChanged, h
     End Sub
 
     ''' <summary>Types text into one cell through the grid of the spread, as a user does; the tab page
@@ -87,6 +90,11 @@ Public Class ScreenTests
         Application.DoEvents()
         Dim g = spd.Controls.OfType(Of DataGridView)().First()
         g(c, r).Value = text
+    End Sub
+
+    ''' <summary>A mouse click on a check box: it toggles and raises Click, as for a user.</summary>
+    Private Shared Sub クリック(c As CheckBox)
+        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     ''' <summary>One value from the property database.</summary>
@@ -117,7 +125,6 @@ Public Class ScreenTests
     <Fact>
     Public Sub 新規作成でサンプルの行が全画面に出る()
         UI.Reset()
-        Dim m = UI.Main
         新規作成("新規")
         UI.Run(Sub()
                    Assert.True(G_frm計画概要.Visible)
@@ -204,7 +211,7 @@ Public Class ScreenTests
         稼働率表一覧(Nothing, Nothing)
         UI.Run(Sub()
                    G_frm稼働率等.btn保存.PerformClick()
-                   G_frm稼働率等.chk読込表使用.Checked = True
+                   クリック(G_frm稼働率等.chk読込表使用)
                End Sub)
         上書保存()
         名前をつけて保存("写先", 2)
@@ -275,6 +282,7 @@ Public Class ScreenTests
         Assert.Contains("変更を保存しますか", 開く時(0))
         UI.Run(Sub()
                    Assert.True(m.Visible)
+                   Assert.True(m.Enabled)
                    Assert.True(G_データ変更Lst.P_Changed)
                    Assert.Equal("変更", G_frm計画概要.FpSpd計画概要1.Sheets(0).GetText(1, 1))
                End Sub)
@@ -333,7 +341,6 @@ Public Class ScreenTests
     <Fact>
     Public Sub 新規作成で名前が空なら何も読まない()
         UI.Reset()
-        Dim m = UI.Main
         新規作成("空名前")
         新規作成("", "サンプル事務所ビル", 2)
         UI.Run(Sub() Assert.Equal("サンプル賃貸マンション", G_物件データ.P_物件名))
@@ -358,6 +365,98 @@ Public Class ScreenTests
         Assert.Single(msg)
         Assert.Contains("営業収入：2 行目", msg(0))
         Assert.Contains("3行 1年目稼働率が必要です", msg(0))
+        Assert.Empty(UI.Unexpected)
+    End Sub
+
+    <Fact>
+    Public Sub 使う稼働率表の範囲外の値は検査で止まる()
+        UI.Reset()
+        Dim m = UI.Main
+        新規作成("稼働検査")
+        UI.Run(Sub() m.tsmi稼働率設定.PerformClick())
+        UI.Run(Sub()
+                   クリック(G_frm稼働率等.chk読込表使用)
+                   入力(G_frm稼働率等.FpSpd稼働率等, 1, G_frm稼働率等.Sht列名2IDX("表示") + 2, "120")
+               End Sub)
+        Dim msg As New List(Of String)
+        UI.AnswerMessage("OK", msg)
+        UI.Run(Sub() m.tsmi全計算.PerformClick())
+
+        Assert.Contains("稼働率表　営業収入 住宅家賃 稼働率（％）の 2 年目", msg.Single())
+        Assert.Empty(UI.Unexpected)
+    End Sub
+
+    '--- rules the jobs rest on ----------------------------------------------------------------
+
+    <Fact>
+    Public Sub 不定期収支は空行の後の行も年の金額と同じ行に読み戻す()
+        UI.Reset()
+        Dim m = UI.Main
+        新規作成("空行")
+        名前をつけて保存("空行", 1)
+        Dim 年3 As Integer = 0
+        UI.Run(Sub() m.tsmi不定期収支.PerformClick())
+        UI.Run(Sub()
+                   With G_frm不定期収支
+                       年3 = .Sht列名2IDX("消費税") + 1 + 3
+                       入力(.FpSpd不定期収支, 5, .Sht列名2IDX("項目名"), "追加工事")
+                       入力(.FpSpd不定期収支, 5, .Sht列名2IDX("収支区分"), "不定期_営業支出")
+                       入力(.FpSpd不定期収支, 5, .Sht列名2IDX("処理区分"), "自動")
+                       入力(.FpSpd不定期収支, 5, .Sht列名2IDX("消費税"), "無")
+                       入力(.FpSpd不定期収支, 5, 年3, "700")
+                   End With
+               End Sub)
+        上書保存()
+        開く("空行", 1)
+        UI.Run(Sub()
+                   With G_frm不定期収支.FpSpd不定期収支.Sheets(0)
+                       Assert.Equal("", .GetText(4, G_frm不定期収支.Sht列名2IDX("項目名")))
+                       Assert.Equal("追加工事", .GetText(5, G_frm不定期収支.Sht列名2IDX("項目名")))
+                       Assert.Equal(700.0, CDbl(.GetValue(5, 年3)))
+                   End With
+               End Sub)
+        Assert.Empty(UI.Unexpected)
+    End Sub
+
+    <Fact>
+    Public Sub サンプルは上書保存できず名前をつけて保存を促す()
+        UI.Reset()
+        Dim m = UI.Main
+        新規作成("見本", "サンプル事務所ビル", 2)
+        UI.Run(Sub()
+                   入力(G_frm計画概要.FpSpd計画概要1, 1, 1, "変更")
+                   m.tsb上書き保存.PerformClick()
+               End Sub)
+        UI.Run(Sub() Assert.Contains("名前を付けて保存してください", m.StStatusLbl.Text))
+        Assert.Equal(-1, 物件番号("サンプル事務所ビル", 0))
+        Assert.Empty(UI.Unexpected)
+    End Sub
+
+    <Fact>
+    Public Sub サンプルを同名の計画に名前をつけて保存すると置き換える()
+        UI.Reset()
+        Dim m = UI.Main
+        新規作成("同名")
+        名前をつけて保存("同名", 1)
+        新規作成("同名")
+        Dim seen As New List(Of String)
+        物件管理("同名", 1, Function(d) d.btn新規保存)
+        UI.AnswerMessage("Yes", seen)
+        UI.Run(Sub() m.tsmi名前をつけて保存.PerformClick())
+        Assert.Contains("同名の物件データがあります", seen.Single())
+        Assert.Equal(1L, CLng(DB値("select count(*) from tbl物件基本情報 where 物件名=? and 計画番号=?", "同名", 1)))
+        Assert.Empty(UI.Unexpected)
+    End Sub
+
+    <Fact>
+    Public Sub 空のデータを選ぶと不定期収支も空になる()
+        UI.Reset()
+        新規作成("空")
+        新規作成("空", "*空のデータ*")
+        UI.Run(Sub()
+                   Assert.Equal("", G_frm営業収入.FpSpd営業収入_Sheet1.GetText(0, 0))
+                   Assert.Equal("", G_frm不定期収支.FpSpd不定期収支.Sheets(0).GetText(0, G_frm不定期収支.Sht列名2IDX("項目名")))
+               End Sub)
         Assert.Empty(UI.Unexpected)
     End Sub
 

@@ -24,18 +24,6 @@ Public Class StartTests
         Return Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Visible)
     End Function
 
-    ''' <summary>
-    ''' Answers the next file dialog with path, typed into its file name box (UI.AnswerFile fills the
-    ''' first combo box, which in a save dialog is the file type list).
-    ''' </summary>
-    Private Shared Sub ファイル指定(path As String)
-        UI.Answer(Function(f)
-                      If f.GetType().Name <> "DialogForm" Then Return False
-                      f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                      Return UI.Click(f, "Save") OrElse UI.Click(f, "Open")
-                  End Function)
-    End Sub
-
     ''' <summary>Types text into cell (r, c) of the shown sheet of fp as a user does (call on the UI thread).</summary>
     Private Shared Sub 入力(fp As FpSpread, r As Integer, c As Integer, text As String)
         Dim g As DataGridView = fp.Controls.OfType(Of DataGridView)().First()
@@ -220,14 +208,18 @@ Public Class StartTests
             UI.Answer(Function(f)
                           Dim d = TryCast(f, frm物件管理)
                           If d Is Nothing Then Return False
-                          一覧.Add(String.Join(",", d.lst物件名.Items.Cast(Of Object)) & "/" & d.FpSd物件.Sheets(0).GetText(0, 2))
-                          d.lst物件区分.SelectedIndex = 2
-                          一覧.Add(String.Join(",", d.lst物件名.Items.Cast(Of Object)) & "/" & d.FpSd物件.Sheets(0).GetText(0, 2) & "/" & d.txt物件名.Text)
+                          ' a user picks the 区分, then the name (賃貸アパート first, so that both later picks change the 区分)
+                          d.lst物件区分.SelectedIndex = 1
+                          For Each 選択 In {New With {.区分 = 2, .名 = "事務所テスト"}, New With {.区分 = 0, .名 = "一覧テスト"}}
+                              d.lst物件区分.SelectedIndex = 選択.区分
+                              d.lst物件名.SelectedItem = 選択.名
+                              一覧.Add(d.lst物件名.Text & "/" & d.FpSd物件.Sheets(0).GetText(0, 2) & "/" & d.txtEx番号.Text)
+                          Next
                           d.btn終了.PerformClick()
                           Return True
                       End Function)
             UI.Run(Sub() m.tsmi物件管理.PerformClick())
-            Assert.Equal({"一覧テスト/二案", "事務所テスト/一案/事務所テスト"}, 一覧)
+            Assert.Equal({"事務所テスト/一案/1", "一覧テスト/二案/2"}, 一覧)
             Assert.Empty(UI.Unexpected)
         Finally
             SQL実行(False, "delete from tbl物件基本情報 where 物件番号 in (901, 902)")
@@ -246,6 +238,7 @@ Public Class StartTests
                           If d Is Nothing Then Return False
                           d.lst物件区分.SelectedIndex = 0
                           d.lstサンプル.SelectedItem = "サンプル賃貸マンション"
+                          d.txt物件名.Text = "区分変更テスト"
                           d.btnOK.PerformClick()
                           Return True
                       End Function)
@@ -296,14 +289,14 @@ Public Class StartTests
                    入力(f.FpSpd計算, 0, 2, "=SUM(B1:B3)*2")
                    Assert.Equal(13.0, CDbl(f.FpSpd計算_Sheet1.GetValue(0, 2)))
                End Sub)
-        ファイル指定(path)
+        UI.AnswerFile(path)
         UI.Run(Sub() G_frmセミ計算.btn保存.PerformClick())
         Assert.True(IO.File.Exists(path))
         UI.Run(Sub()
                    G_frmセミ計算.btnクリア.PerformClick()
                    Assert.Equal("", G_frmセミ計算.FpSpd計算_Sheet1.GetText(0, 2))
                End Sub)
-        ファイル指定(path)
+        UI.AnswerFile(path)
         UI.Run(Sub() G_frmセミ計算.btn開く.PerformClick())
         UI.Run(Sub()
                    Dim s = G_frmセミ計算.FpSpd計算_Sheet1
