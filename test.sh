@@ -14,6 +14,6 @@ dotnet build tests/tests.vbproj -nologo -v q -clp:ErrorsOnly
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
 export MONO_IOMAP=all
 log=$(mktemp)
-xvfb-run -a mono "$runner/xunit.console.exe" tests/bin/Debug/net48/zenvatro.Tests.dll -noshadow "$@" | tee $log
+xvfb-run -a -s "-screen 0 1920x1200x24" mono "$runner/xunit.console.exe" tests/bin/Debug/net48/zenvatro.Tests.dll -noshadow "$@" | tee $log
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/echo "tests: $((\1-\2-\3-\4)) passed, $((\2+\3)) failed, \4 skipped"/p' $log | sh
 grep -q 'Errors: 0, Failed: 0' $log

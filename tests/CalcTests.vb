@@ -29,12 +29,6 @@ Public Class CalcTests
         UI.Run(Sub() UI.Main.tsmi新規作成.PerformClick())
     End Sub
 
-    ''' <summary>Types text into cell (r, c) of the shown sheet of spd as a user does (UI thread).</summary>
-    Private Shared Sub 入力(spd As FpSpread, r As Integer, c As Integer, text As String)
-        Dim g = spd.Controls.OfType(Of DataGridView)().First()
-        g(c, r).Value = text
-    End Sub
-
     ''' <summary>Opens an input screen (open runs on the UI thread), then types one row into its grid:
     ''' pairs of column caption and text.</summary>
     Private Shared Sub 画面入力(open As Action, spd As FpSpread, sht As clsShtData, r As Integer, ParamArray 列と値() As String)

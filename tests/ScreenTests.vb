@@ -79,19 +79,6 @@ Public Class ScreenTests
         AddHandler d.VisibleChanged, h
     End Sub
 
-    ''' <summary>Types text into one cell through the grid of the spread, as a user does; the tab page
-    ''' that holds the spread is selected first.</summary>
-    Private Shared Sub 入力(spd As FarPoint.Win.Spread.FpSpread, r As Integer, c As Integer, text As String)
-        Dim p As Control = spd.Parent
-        While p IsNot Nothing
-            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
-            p = p.Parent
-        End While
-        Application.DoEvents()
-        Dim g = spd.Controls.OfType(Of DataGridView)().First()
-        g(c, r).Value = text
-    End Sub
-
     ''' <summary>A mouse click on a check box: it toggles and raises Click, as for a user.</summary>
     Private Shared Sub クリック(c As CheckBox)
         GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})

@@ -24,15 +24,6 @@ Public Class StartTests
         Return Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Visible)
     End Function
 
-    ''' <summary>Types text into cell (r, c) of the shown sheet of fp as a user does (call on the UI thread).</summary>
-    Private Shared Sub 入力(fp As FpSpread, r As Integer, c As Integer, text As String)
-        Dim g As DataGridView = fp.Controls.OfType(Of DataGridView)().First()
-        g.CurrentCell = g(c, r)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-        g.EndEdit()
-    End Sub
-
     ''' <summary>Runs SQL with parameters on the system (sys True) or the property database.</summary>
     Private Shared Sub SQL実行(sys As Boolean, sql As String, ParamArray values() As Object)
         Dim info = clsAccessInfo.GetInstance

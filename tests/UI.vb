@@ -153,4 +153,19 @@ Public Module UI
             Thread.Sleep(100)
         Loop
     End Function
+    ''' <summary>Types text into cell (r, c) of the grid of spd as a user does (UI thread); the tab page
+    ''' that holds the spread is selected first.</summary>
+    Public Sub 入力(spd As FarPoint.Win.Spread.FpSpread, r As Integer, c As Integer, text As String)
+        Dim p As Control = spd.Parent
+        While p IsNot Nothing
+            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
+            p = p.Parent
+        End While
+        Application.DoEvents()
+        Dim g As DataGridView = spd.Controls.OfType(Of DataGridView)().First()
+        g.CurrentCell = g(c, r)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
+    End Sub
 End Module
