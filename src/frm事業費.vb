@@ -184,17 +184,8 @@ Public Class frm事業費
         End If
 
         For i As Integer = 0 To 5
-            With Sht事業費(i)
-                Spread共通.ClearEx(.P_SheetView, True)
-                If G_物件データ.tbl事業費 IsNot Nothing Then
-                    Dim filter As String = String.Format("物件番号={0} And テーブル番号={1}", G_物件データ.P_物件番号, テーブル番号取得(i))
-                    For Each dr As DataRow In G_物件データ.tbl事業費.Select(filter, "行番号", DataViewRowState.CurrentRows)
-                        Dim row As Integer = DB2Int(dr("行番号"))
-                        If row < 0 OrElse .P_SheetView.RowCount <= row Then Continue For
-                        D2S事業費.DB2SheetRow(.P_SheetView, dr, row, False)
-                    Next
-                End If
-            End With
+            Dim filter As String = String.Format("物件番号={0} And テーブル番号={1}", G_物件データ.P_物件番号, テーブル番号取得(i))
+            行番号順表示(Sht事業費(i), D2S事業費, G_物件データ.tbl事業費, filter)
             m_CMS事業費(i).P_Init = True
         Next
 
@@ -218,31 +209,10 @@ Public Class frm事業費
     ''' An exception is rethrown so the caller rolls the save back.
     ''' </summary>
     Public Function データ保存(ByVal prm物件番号 As Integer) As Boolean
-        Dim ColsAddKey As Integer() = New Integer() {列名2IDX事業費("物件番号"), 列名2IDX事業費("テーブル番号"), 列名2IDX事業費("行番号")}
-        Dim drNew As DataRow
-
         Try
-            With G_物件データ.tbl事業費
-                For Each dr As DataRow In .Select("物件番号=" & prm物件番号, "", DataViewRowState.Added)
-                    .Rows.Remove(dr)
-                Next
-            End With
-
+            追加行削除(G_物件データ.tbl事業費, prm物件番号)
             For i As Integer = 0 To 5
-                Dim tblNo As Integer = テーブル番号取得(i)
-                With Sht事業費(i).P_SheetView
-                    For row As Integer = 0 To .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
-                        If 行データは皆無かEx(Sht事業費(i).P_SheetView, row, 0, .ColumnCount - 1, ColsAddKey) = True Then
-                            Continue For
-                        End If
-                        drNew = G_物件データ.tbl事業費.NewRow
-                        D2S事業費.ShtRow2DbRow(Sht事業費(i).P_SheetView, row, drNew, New String() {"物件番号", "テーブル番号", "行番号"})
-                        drNew("物件番号") = prm物件番号
-                        drNew("テーブル番号") = tblNo
-                        drNew("行番号") = row
-                        G_物件データ.tbl事業費.Rows.Add(drNew)
-                    Next
-                End With
+                行番号順追加(Sht事業費(i), D2S事業費, G_物件データ.tbl事業費, {"物件番号", "テーブル番号"}, {prm物件番号, テーブル番号取得(i)})
             Next
 
             Return True

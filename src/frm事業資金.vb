@@ -156,27 +156,12 @@ Public Class frm事業資金
             Exit Sub
         End If
 
-        シート表示(Sht自己資金, D2S自己資金, G_物件データ.tbl自己資金)
-        シート表示(Sht敷金保証金, D2S敷金保証金, G_物件データ.tbl敷金保証金)
-        シート表示(Sht長期借入金, D2S長期借入金, G_物件データ.tbl長期借入金)
-        シート表示(Sht建設協力金, D2S建設協力金, G_物件データ.tbl建設協力金)
+        行番号順表示(Sht自己資金, D2S自己資金, G_物件データ.tbl自己資金, "物件番号=" & G_物件データ.P_物件番号)
+        行番号順表示(Sht敷金保証金, D2S敷金保証金, G_物件データ.tbl敷金保証金, "物件番号=" & G_物件データ.P_物件番号)
+        行番号順表示(Sht長期借入金, D2S長期借入金, G_物件データ.tbl長期借入金, "物件番号=" & G_物件データ.P_物件番号)
+        行番号順表示(Sht建設協力金, D2S建設協力金, G_物件データ.tbl建設協力金, "物件番号=" & G_物件データ.P_物件番号)
 
         CMS初期化(True)
-    End Sub
-
-    ''' <summary>
-    ''' Shows the plan's rows of one table, each at its 行番号.
-    ''' </summary>
-    Private Sub シート表示(ByVal prmSht As clsShtDataDB, ByVal prmD2S As BindDb2Spd, ByVal prmTbl As DataTable)
-        With prmSht.P_SheetView
-            Spread共通.ClearEx(prmSht.P_SheetView, True)
-            If prmTbl Is Nothing Then Exit Sub
-            For Each dr As DataRow In prmTbl.Select("物件番号=" & G_物件データ.P_物件番号, "行番号", DataViewRowState.CurrentRows)
-                Dim row As Integer = DB2Int(dr("行番号"))
-                If row < 0 OrElse .RowCount <= row Then Continue For
-                prmD2S.DB2SheetRow(prmSht.P_SheetView, dr, row, False)
-            Next
-        End With
     End Sub
 
     ''' <summary>
@@ -185,42 +170,16 @@ Public Class frm事業資金
     ''' </summary>
     Public Function データ保存(ByVal prm物件番号 As Integer) As Boolean
         Try
-            シート保存(Sht自己資金, D2S自己資金, G_物件データ.tbl自己資金, prm物件番号)
-            シート保存(Sht敷金保証金, D2S敷金保証金, G_物件データ.tbl敷金保証金, prm物件番号)
-            シート保存(Sht長期借入金, D2S長期借入金, G_物件データ.tbl長期借入金, prm物件番号)
-            シート保存(Sht建設協力金, D2S建設協力金, G_物件データ.tbl建設協力金, prm物件番号)
+            行番号順保存(Sht自己資金, D2S自己資金, G_物件データ.tbl自己資金, prm物件番号)
+            行番号順保存(Sht敷金保証金, D2S敷金保証金, G_物件データ.tbl敷金保証金, prm物件番号)
+            行番号順保存(Sht長期借入金, D2S長期借入金, G_物件データ.tbl長期借入金, prm物件番号)
+            行番号順保存(Sht建設協力金, D2S建設協力金, G_物件データ.tbl建設協力金, prm物件番号)
             Return True
         Catch ex As Exception
             Trace.WriteLine("事業資金 : データ保存 " & ex.Message)
             Throw
         End Try
     End Function
-
-    ''' <summary>
-    ''' One new row per non-empty sheet row, with 行番号 = sheet row. Rows left over under the same
-    ''' number from an earlier failed save are removed first.
-    ''' </summary>
-    Private Sub シート保存(ByVal prmSht As clsShtDataDB, ByVal prmD2S As BindDb2Spd, ByVal prmTbl As DataTable, ByVal prm物件番号 As Integer)
-        Dim ColsAddKey As Integer() = New Integer() {prmSht.P_列名2IDX("物件番号"), prmSht.P_列名2IDX("行番号")}
-        Dim drNew As DataRow
-
-        For Each dr As DataRow In prmTbl.Select("物件番号=" & prm物件番号, "", DataViewRowState.Added)
-            prmTbl.Rows.Remove(dr)
-        Next
-
-        With prmSht.P_SheetView
-            For row As Integer = 0 To .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
-                If 行データは皆無かEx(prmSht.P_SheetView, row, 0, .ColumnCount - 1, ColsAddKey) = True Then
-                    Continue For
-                End If
-                drNew = prmTbl.NewRow
-                prmD2S.ShtRow2DbRow(prmSht.P_SheetView, row, drNew, New String() {"物件番号", "行番号"})
-                drNew("物件番号") = prm物件番号
-                drNew("行番号") = row
-                prmTbl.Rows.Add(drNew)
-            Next
-        End With
-    End Sub
 
     Private Sub frm事業資金_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TopMost = True

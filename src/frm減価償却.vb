@@ -70,16 +70,7 @@ Public Class frm減価償却
             Exit Sub
         End If
 
-        With Sht減価償却
-            Spread共通.ClearEx(.P_SheetView, True)
-            If G_物件データ.tbl減価償却 IsNot Nothing Then
-                For Each dr As DataRow In G_物件データ.tbl減価償却.Select("物件番号=" & G_物件データ.P_物件番号, "行番号", DataViewRowState.CurrentRows)
-                    Dim row As Integer = DB2Int(dr("行番号"))
-                    If row < 0 OrElse .P_SheetView.RowCount <= row Then Continue For
-                    D2S減価償却.DB2SheetRow(.P_SheetView, dr, row, False)
-                Next
-            End If
-        End With
+        行番号順表示(Sht減価償却, D2S減価償却, G_物件データ.tbl減価償却, "物件番号=" & G_物件データ.P_物件番号)
 
         m_CMS減価償却.P_Init = True
     End Sub
@@ -90,30 +81,8 @@ Public Class frm減価償却
     ''' rethrown so the caller rolls the save back.
     ''' </summary>
     Public Function データ保存(ByVal prm物件番号 As Integer) As Boolean
-        Dim ColsAddKey As Integer() = New Integer() {Sht列名2IDX("物件番号"), Sht列名2IDX("行番号")}
-        Dim drNew As DataRow
-
         Try
-            With G_物件データ.tbl減価償却
-                For Each dr As DataRow In .Select("物件番号=" & prm物件番号, "", DataViewRowState.Added)
-                    .Rows.Remove(dr)
-                Next
-            End With
-
-            With Sht減価償却.P_SheetView
-                For row As Integer = 0 To .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
-                    If 行データは皆無かEx(Sht減価償却.P_SheetView, row, 0, .ColumnCount - 1, ColsAddKey) = True Then
-                        Continue For
-                    End If
-
-                    drNew = G_物件データ.tbl減価償却.NewRow
-                    D2S減価償却.ShtRow2DbRow(Sht減価償却.P_SheetView, row, drNew, New String() {"物件番号", "行番号"})
-                    drNew("物件番号") = prm物件番号
-                    drNew("行番号") = row
-                    G_物件データ.tbl減価償却.Rows.Add(drNew)
-                Next
-            End With
-
+            行番号順保存(Sht減価償却, D2S減価償却, G_物件データ.tbl減価償却, prm物件番号)
             Return True
         Catch ex As Exception
             Trace.WriteLine("減価償却 : データ保存 " & ex.Message)

@@ -78,16 +78,7 @@ Public Class frm租税公課
             Exit Sub
         End If
 
-        With Sht租税公課
-            Spread共通.ClearEx(.P_SheetView, True)
-            If G_物件データ.tbl租税公課 IsNot Nothing Then
-                For Each dr As DataRow In G_物件データ.tbl租税公課.Select("物件番号=" & G_物件データ.P_物件番号, "行番号", DataViewRowState.CurrentRows)
-                    Dim row As Integer = DB2Int(dr("行番号"))
-                    If row < 0 OrElse .P_SheetView.RowCount <= row Then Continue For
-                    D2S租税公課.DB2SheetRow(.P_SheetView, dr, row, False)
-                Next
-            End If
-        End With
+        行番号順表示(Sht租税公課, D2S租税公課, G_物件データ.tbl租税公課, "物件番号=" & G_物件データ.P_物件番号)
 
         m_CMS租税公課.P_Init = True
     End Sub
@@ -98,30 +89,8 @@ Public Class frm租税公課
     ''' rethrown so the caller rolls the save back.
     ''' </summary>
     Public Function データ保存(ByVal prm物件番号 As Integer) As Boolean
-        Dim ColsAddKey As Integer() = New Integer() {Sht列名2IDX("物件番号"), Sht列名2IDX("行番号")}
-        Dim drNew As DataRow
-
         Try
-            With G_物件データ.tbl租税公課
-                For Each dr As DataRow In .Select("物件番号=" & prm物件番号, "", DataViewRowState.Added)
-                    .Rows.Remove(dr)
-                Next
-            End With
-
-            With Sht租税公課.P_SheetView
-                For row As Integer = 0 To .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
-                    If 行データは皆無かEx(Sht租税公課.P_SheetView, row, 0, .ColumnCount - 1, ColsAddKey) = True Then
-                        Continue For
-                    End If
-
-                    drNew = G_物件データ.tbl租税公課.NewRow
-                    D2S租税公課.ShtRow2DbRow(Sht租税公課.P_SheetView, row, drNew, New String() {"物件番号", "行番号"})
-                    drNew("物件番号") = prm物件番号
-                    drNew("行番号") = row
-                    G_物件データ.tbl租税公課.Rows.Add(drNew)
-                Next
-            End With
-
+            行番号順保存(Sht租税公課, D2S租税公課, G_物件データ.tbl租税公課, prm物件番号)
             Return True
         Catch ex As Exception
             Trace.WriteLine("租税公課 : データ保存 " & ex.Message)

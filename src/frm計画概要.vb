@@ -379,16 +379,7 @@ Public Class frm計画概要
             Next
         End With
 
-        With Sht計画概要2
-            Spread共通.ClearEx(.P_SheetView, True)
-            If G_物件データ.tbl計画概要 IsNot Nothing Then
-                For Each drRow As DataRow In G_物件データ.tbl計画概要.Select("物件番号=" & G_物件データ.P_物件番号, "行番号", DataViewRowState.CurrentRows)
-                    Dim row As Integer = DB2Int(drRow("行番号"))
-                    If row < 0 OrElse .P_SheetView.RowCount <= row Then Continue For
-                    D2S計画概要.DB2SheetRow(.P_SheetView, drRow, row, False)
-                Next
-            End If
-        End With
+        行番号順表示(Sht計画概要2, D2S計画概要, G_物件データ.tbl計画概要, "物件番号=" & G_物件データ.P_物件番号)
 
         G_物件データ.P_不定期収支計算年 = DB2Int(dr("不定期収支設定年"))
 

@@ -24,6 +24,14 @@ Public Class StartTests
         Return Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Visible)
     End Function
 
+    ''' <summary>Opens 税率表 from the menu and reads the table 表 (call on the UI thread).</summary>
+    Private Shared Sub 税率表読込(m As frmMain, 表 As String)
+        m.tsmi税率表.PerformClick()
+        Dim f = 画面(Of frm税率管理)()
+        f.lst税率表.SelectedItem = 表
+        f.btn読込.PerformClick()
+    End Sub
+
     ''' <summary>Runs SQL with parameters on the system (sys True) or the property database.</summary>
     Private Shared Sub SQL実行(sys As Boolean, sql As String, ParamArray values() As Object)
         Dim info = clsAccessInfo.GetInstance
@@ -82,12 +90,7 @@ Public Class StartTests
         UI.Reset()
         Dim m = UI.Main
         Try
-            UI.Run(Sub() m.tsmi税率表.PerformClick())
-            UI.Run(Sub()
-                       Dim f = 画面(Of frm税率管理)()
-                       f.lst税率表.SelectedItem = "法人税"
-                       f.btn読込.PerformClick()
-                   End Sub)
+            UI.Run(Sub() 税率表読込(m, "法人税"))
             UI.Run(Sub()
                        Dim f = 画面(Of frm税率管理)()
                        Assert.Equal(23.2, CDbl(f.FpSpd税率表_Sheet1.GetValue(1, 1)))
@@ -97,10 +100,7 @@ Public Class StartTests
                    End Sub)
             UI.Run(Sub()
                        Assert.Null(画面(Of frm税率管理)())
-                       m.tsmi税率表.PerformClick()
-                       Dim f = 画面(Of frm税率管理)()
-                       f.lst税率表.SelectedItem = "法人税"
-                       f.btn読込.PerformClick()
+                       税率表読込(m, "法人税")
                    End Sub)
             UI.Run(Sub()
                        Dim f = 画面(Of frm税率管理)()
@@ -155,12 +155,7 @@ Public Class StartTests
         UI.Reset()
         Dim m = UI.Main
         Try
-            UI.Run(Sub()
-                       m.tsmi税率表.PerformClick()
-                       Dim f = 画面(Of frm税率管理)()
-                       f.lst税率表.SelectedItem = "法人事業税"
-                       f.btn読込.PerformClick()
-                   End Sub)
+            UI.Run(Sub() 税率表読込(m, "法人事業税"))
             UI.Run(Sub()
                        Dim f = 画面(Of frm税率管理)()
                        入力(f.FpSpd税率表, 2, 1, "7.5")
@@ -170,12 +165,7 @@ Public Class StartTests
                        Assert.StartsWith(" 税率管理 1 行目のデータに誤りがあります。", m.StStatusLbl.Text)
                        f.btn終了.PerformClick()
                    End Sub)
-            UI.Run(Sub()
-                       m.tsmi税率表.PerformClick()
-                       Dim f = 画面(Of frm税率管理)()
-                       f.lst税率表.SelectedItem = "法人事業税"
-                       f.btn読込.PerformClick()
-                   End Sub)
+            UI.Run(Sub() 税率表読込(m, "法人事業税"))
             UI.Run(Sub()
                        Dim f = 画面(Of frm税率管理)()
                        Assert.Equal(3.5, CDbl(f.FpSpd税率表_Sheet1.GetValue(0, 1)))
