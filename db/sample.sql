@@ -23,9 +23,9 @@ CREATE TABLE tblページ設定 (
 CREATE TABLE tblグラフデータ (
   ID INT NOT NULL PRIMARY KEY,
   年度 VARCHAR(50),
-  投資合計 INT,
-  債務残合計 INT,
-  当期キャッシュ累計 INT,
+  投資合計 DOUBLE,
+  債務残合計 DOUBLE,
+  当期キャッシュ累計 DOUBLE,
   予備1 INT,
   予備2 INT
 );

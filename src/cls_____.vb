@@ -290,13 +290,13 @@ Public Class cls物件データ
             表示クリア()
 
             ' This sentinel name resets the change flags without touching the database. Nothing is
-            ' loaded, so the property type is set by hand, and the plan is marked as a new one with
-            ' no name and number -1, so, like a template, it can only be saved under a new name.
+            ' loaded, so the property type is set by hand, and the plan is marked as a new one under
+            ' the sentinel name with number -1, so, like a template, 上書保存 asks for a new name.
             If prm物件名 = "*空のデータ*" Then
                 G_物件データ.P_物件用途区分 = "賃貸マンション"
                 P_物件番号 = -1
-                P_物件名 = ""
-                P_計画番号 = 0
+                P_物件名 = prm物件名
+                P_計画番号 = prm計画番号
                 P_物件読込完了 = True
                 G_データ変更Lst.P_Changed = False
                 G_データ変更Lst.P_GO = True
