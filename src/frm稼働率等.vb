@@ -367,8 +367,6 @@ Public Class frm稼働率等
             v.bln稼働率表データを使う = (0 <= v.稼働率表RowIdx)
         Catch ex As Exception
             Trace.WriteLine("稼働率等 : 稼働率行取得 " & ex.Message)
-            v.bln上昇率表データを使う = False
-            v.bln稼働率表データを使う = False
         End Try
         Return v
     End Function

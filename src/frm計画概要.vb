@@ -414,6 +414,13 @@ Public Class frm計画概要
                 Return s = "True"
             End Try
         End If
+        Return セル値文字(s, prmType)
+    End Function
+
+    ''' <summary>
+    ''' Reads a text as a value for a column of the given type: DBNull for an empty or unreadable text.
+    ''' </summary>
+    Private Function セル値文字(ByVal s As String, ByVal prmType As Type) As Object
         If s Is Nothing OrElse s = "" Then Return DBNull.Value
         If prmType Is GetType(String) Then Return s
         Dim d As Double
@@ -440,11 +447,8 @@ Public Class frm計画概要
         Dim dr旧 As DataRow = G_物件データ.P_dr物件基本情報
 
         Try
-            For Each t As DataTable In New DataTable() {tbl, G_物件データ.tbl計画概要}
-                For Each dr As DataRow In t.Select("物件番号=" & 物件番号, "", DataViewRowState.Added)
-                    t.Rows.Remove(dr)
-                Next
-            Next
+            追加行削除(tbl, 物件番号)
+            追加行削除(G_物件データ.tbl計画概要, 物件番号)
 
             drNew = tbl.NewRow
             Try
@@ -543,14 +547,6 @@ Public Class frm計画概要
             Trace.WriteLine("計画概要 : データ保存 " & ex.Message)
             Throw
         End Try
-    End Function
-
-    Private Function セル値文字(ByVal prmText As String, ByVal prmType As Type) As Object
-        If prmText Is Nothing OrElse prmText.Trim = "" Then Return DBNull.Value
-        If prmType Is GetType(String) Then Return prmText
-        Dim d As Double
-        If Not Double.TryParse(prmText, d) Then Return DBNull.Value
-        Return Convert.ChangeType(Math.Round(d), prmType)
     End Function
 
     ''' <summary>

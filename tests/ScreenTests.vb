@@ -435,16 +435,4 @@ Public Class ScreenTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    <Fact>
-    Public Sub 空のデータを選ぶと不定期収支も空になる()
-        UI.Reset()
-        新規作成("空")
-        新規作成("空", "*空のデータ*")
-        UI.Run(Sub()
-                   Assert.Equal("", G_frm営業収入.FpSpd営業収入_Sheet1.GetText(0, 0))
-                   Assert.Equal("", G_frm不定期収支.FpSpd不定期収支.Sheets(0).GetText(0, G_frm不定期収支.Sht列名2IDX("項目名")))
-               End Sub)
-        Assert.Empty(UI.Unexpected)
-    End Sub
-
 End Class

@@ -51,6 +51,8 @@ Public Class UserFoundTests
         ' With a saved plan open, the empty plan must not take its place on 上書保存.
         新規作成("*空のデータ*")
         UI.Run(Sub()
+                   Assert.Equal("", G_frm営業収入.FpSpd営業収入_Sheet1.GetText(0, 0))
+                   Assert.Equal("", G_frm不定期収支.FpSpd不定期収支.Sheets(0).GetText(0, G_frm不定期収支.Sht列名2IDX("項目名")))
                    入力(G_frm計画概要.FpSpd計画概要1, 0, 1, "空の計画")
                    m.tsb上書き保存.PerformClick()
                End Sub)
