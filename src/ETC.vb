@@ -139,7 +139,16 @@ Module ETC
 
         ' This needs at least one item. An empty array leaves nothing to select at index 0.
         prmCmb.SelectedIndex = 0
+        SetComboItemHeightEx(prmCmb)
 
+    End Sub
+
+    ''' <summary>
+    ''' Makes the drop-down lines as tall as a Japanese line in the combo's font. Under Mono the default
+    ''' height is measured on Latin text, and a line that does not fit is not drawn.
+    ''' </summary>
+    Public Sub SetComboItemHeightEx(ByVal prmCmb As System.Windows.Forms.ComboBox)
+        prmCmb.ItemHeight = Math.Max(prmCmb.ItemHeight, TextRenderer.MeasureText("あ", prmCmb.Font).Height)
     End Sub
 
     Public Sub SetComboItemsEx(ByRef prmCmb As System.Windows.Forms.ComboBox _
@@ -186,6 +195,7 @@ Module ETC
 
         prmCmb.DisplayMember = "DisplayMember"
         prmCmb.ValueMember = "ValueMember"
+        SetComboItemHeightEx(prmCmb)
 
         ' An index past the end selects the last item (5 items, index 9 gives 4). A negative index
         ' keeps the default selection.

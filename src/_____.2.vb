@@ -136,6 +136,8 @@ Public Class frm不定期収支
         Dim ColsAddKey As Integer() = New Integer() {Sht列名2IDX("物件番号"), Sht列名2IDX("行番号")}
 
         Try
+            追加行削除(G_物件データ.tbl不定期収支, prm物件番号)
+            追加行削除(G_物件データ.tbl不定期収支_詳細, prm物件番号)
             'Spd不定期収支の行番号を使用しているため
 
 
@@ -177,8 +179,8 @@ Public Class frm不定期収支
         Catch ex As Exception
             Trace.WriteLine("データ保存 " & ex.Message)
             データ保存 = False
-            ' The exception is rethrown after logging, and rows added before the failure stay in
-            ' the tables.
+            ' The exception is rethrown after logging. Rows added before the failure are removed by
+            ' the next save.
             Throw
         End Try
     End Function

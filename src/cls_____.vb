@@ -290,10 +290,14 @@ Public Class cls物件データ
             表示クリア()
 
             ' This sentinel name resets the change flags without touching the database. Nothing is
-            ' loaded, so the property type is set by hand, and the plan is marked as a new one under
-            ' the sentinel name with number -1, so, like a template, 上書保存 asks for a new name.
+            ' loaded, so the property type is set by hand, nothing of the previous plan is kept, and
+            ' the plan is marked as a new one under the sentinel name with number -1, so, like a
+            ' template, 上書保存 asks for a new name.
             If prm物件名 = "*空のデータ*" Then
                 G_物件データ.P_物件用途区分 = "賃貸マンション"
+                P_物件用途区分CD = 0
+                P_dr物件基本情報 = Nothing
+                P_表示計画名称 = ""
                 P_物件番号 = -1
                 P_物件名 = prm物件名
                 P_計画番号 = prm計画番号
@@ -640,9 +644,9 @@ Public Class cls物件データ
 
         ret = Row変更.変更無
 
-        ' The same name and plan number as the loaded plan means an overwrite, with its own
-        ' confirmation.
-        If P_物件名 = prm新物件名 AndAlso P_計画番号 = prm新計画番号 Then
+        ' The same name and plan number as the loaded, stored plan means an overwrite, with its own
+        ' confirmation. A new plan (negative number) already carries its new name.
+        If 0 < P_物件番号 AndAlso P_物件名 = prm新物件名 AndAlso P_計画番号 = prm新計画番号 Then
             Return 上書保存()
         End If
 

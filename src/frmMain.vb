@@ -23,6 +23,8 @@ Public Class frmMain
         G_Main変更 = New clsSetChanged
         G_Main変更.P_GO = False
         frmSplash.Show()
+        Application.DoEvents()
+        frmSplash.Refresh()
         Try
             G_システムデータ = clsシステムデータ.GetInstance
             G_物件データ = cls物件データ.GetInstance
@@ -221,6 +223,9 @@ Public Class frmMain
                 ElseIf 読み込み確認() = False Then
                     Exit Sub
                 Else
+                    ' The new plan carries the name typed in the dialog.
+                    G_物件データ.P_物件名 = frm.txt物件名.Text
+                    txt事業名.Text = String.Format("物件名 = {1} - 計画番号 {2}  ( {0} )", G_物件データ.P_物件用途区分, G_物件データ.P_物件名, G_物件データ.P_計画番号)
                     ShowChild(G_frm計画概要, FormWindowState.Normal, "FixedDialog")
                 End If
             End If

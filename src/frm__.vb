@@ -40,6 +40,9 @@ Public Class frm印刷
         For Each prnName As String In Printing.PrinterSettings.InstalledPrinters
             cmbプリンタ.Items.Add(prnName)
         Next
+        For Each cmb As ComboBox In {cmbプリンタ, cmb用紙サイズ, cmbソース}
+            SetComboItemHeightEx(cmb)
+        Next
     End Sub
 
     '-------------------------------------------------------

@@ -165,9 +165,16 @@ Public Class ScreenTests
                    年列 = G_frm不定期収支.Sht列名2IDX("消費税") + 1 + 12
                    入力(G_frm不定期収支.FpSpd不定期収支, 0, 年列, "46000")
                    m.tsmi減価償却.PerformClick()
+                   入力(G_frm減価償却.FpSpd減価償却, 0, 3, "abc")
+               End Sub)
+        ' A failed save rolls back; once the mistake is corrected the next save stores it all.
+        上書保存()
+        UI.Run(Sub()
+                   Assert.Contains("データの保存に失敗しました", m.StStatusLbl.Text)
                    入力(G_frm減価償却.FpSpd減価償却, 0, 3, "550000")
                End Sub)
         上書保存()
+        UI.Run(Sub() Assert.Contains("正常にデータを保存しました", m.StStatusLbl.Text))
         開く("往復", 1)
         UI.Run(Sub()
                    Assert.Equal("往復", G_物件データ.P_物件名)
@@ -326,11 +333,14 @@ Public Class ScreenTests
     '--- harmless mistakes ---------------------------------------------------------------------
 
     <Fact>
-    Public Sub 新規作成で名前が空なら何も読まない()
+    Public Sub 新規作成は入力した名前の計画になり名前が空なら何も読まない()
         UI.Reset()
-        新規作成("空名前")
+        新規作成("新しい名前")
         新規作成("", "サンプル事務所ビル", 2)
-        UI.Run(Sub() Assert.Equal("サンプル賃貸マンション", G_物件データ.P_物件名))
+        UI.Run(Sub()
+                   Assert.Equal("新しい名前", G_物件データ.P_物件名)
+                   Assert.Equal("物件名 = 新しい名前 - 計画番号 0  ( 賃貸マンション )", UI.Main.txt事業名.Text)
+               End Sub)
         Assert.Empty(UI.Unexpected)
     End Sub
 

@@ -7,11 +7,11 @@ Imports zenvatro.Global変数
 ''' </summary>
 Public Class UserFoundTests
 
-    Private Shared Sub 新規作成(サンプル As String)
+    Private Shared Sub 新規作成(サンプル As String, Optional 区分 As Integer = 0)
         UI.Answer(Function(f)
                       Dim d = TryCast(f, frm新規物件)
                       If d Is Nothing Then Return False
-                      d.lst物件区分.SelectedIndex = 0
+                      d.lst物件区分.SelectedIndex = 区分
                       d.lstサンプル.SelectedItem = サンプル
                       d.txt物件名.Text = "新しい計画"
                       d.btnOK.PerformClick()
@@ -20,10 +20,10 @@ Public Class UserFoundTests
         UI.Run(Sub() UI.Main.tsmi新規作成.PerformClick())
     End Sub
 
-    Private Shared Function 計画名称(名前 As String) As Object
+    Private Shared Function 基本情報(名前 As String, 列 As String) As Object
         Using con = mdlDB.MakeConnection()
             Using cmd = con.CreateCommand()
-                cmd.CommandText = "select 計画名称 from tbl物件基本情報 where 物件名=? and 計画番号=1"
+                cmd.CommandText = "select " & 列 & " from tbl物件基本情報 where 物件名=? and 計画番号=1"
                 Dim p = cmd.CreateParameter()
                 p.Value = 名前
                 cmd.Parameters.Add(p)
@@ -36,17 +36,23 @@ Public Class UserFoundTests
     Public Sub 空のデータは新しい計画で前の計画に上書保存されない()
         UI.Reset()
         Dim m = UI.Main
-        新規作成("サンプル賃貸マンション")
-        UI.Answer(Function(f)
-                      Dim d = TryCast(f, frm物件管理)
-                      If d Is Nothing Then Return False
-                      d.txt物件名.Text = "前の計画"
-                      d.txtEx番号.Text = "1"
-                      d.BeginInvoke(Sub() d.btn新規保存.PerformClick())
-                      Return True
-                  End Function)
-        UI.Run(Sub() m.tsmi名前をつけて保存.PerformClick())
-        Assert.Equal("個人・RC造30戸 30年計画", 計画名称("前の計画"))
+        新規作成("サンプル事務所ビル", 2)
+        Dim 表示計画名称 As String = Nothing
+        Dim 名前をつけて保存 = Sub(名前 As String)
+                            UI.Answer(Function(f)
+                                          Dim d = TryCast(f, frm物件管理)
+                                          If d Is Nothing Then Return False
+                                          表示計画名称 = d.txt作業中計画名称.Text
+                                          d.txt物件名.Text = 名前
+                                          d.txtEx番号.Text = "1"
+                                          d.BeginInvoke(Sub() d.btn新規保存.PerformClick())
+                                          Return True
+                                      End Function)
+                            UI.Run(Sub() m.tsmi名前をつけて保存.PerformClick())
+                        End Sub
+        名前をつけて保存("前の計画")
+        Dim 前の計画名称 = 基本情報("前の計画", "計画名称")
+        Assert.Equal(3L, CLng(基本情報("前の計画", "物件区分CD")))
 
         ' With a saved plan open, the empty plan must not take its place on 上書保存.
         新規作成("*空のデータ*")
@@ -57,7 +63,12 @@ Public Class UserFoundTests
                    m.tsb上書き保存.PerformClick()
                End Sub)
         UI.Run(Sub() Assert.Contains("名前を付けて保存してください", m.StStatusLbl.Text))
-        Assert.Equal("個人・RC造30戸 30年計画", 計画名称("前の計画"))
+        Assert.Equal(前の計画名称, 基本情報("前の計画", "計画名称"))
+
+        ' Saved under its own name, it is a 賃貸マンション plan with nothing of the previous one.
+        名前をつけて保存("空から")
+        Assert.Equal(1L, CLng(基本情報("空から", "物件区分CD")))
+        Assert.Equal("", 表示計画名称)
 
         ' Right after start no plan is loaded; the empty plan still opens its input screen.
         UI.Run(Sub()
