@@ -144,11 +144,13 @@ Module ETC
     End Sub
 
     ''' <summary>
-    ''' Makes the drop-down lines as tall as a Japanese line in the combo's font. Under Mono the default
+    ''' Makes the drop-down lines as tall as a Japanese line in each combo's font. Under Mono the default
     ''' height is measured on Latin text, and a line that does not fit is not drawn.
     ''' </summary>
-    Public Sub SetComboItemHeightEx(ByVal prmCmb As System.Windows.Forms.ComboBox)
-        prmCmb.ItemHeight = Math.Max(prmCmb.ItemHeight, TextRenderer.MeasureText("あ", prmCmb.Font).Height)
+    Public Sub SetComboItemHeightEx(ByVal ParamArray prmCmbs() As System.Windows.Forms.ComboBox)
+        For Each cmb As System.Windows.Forms.ComboBox In prmCmbs
+            cmb.ItemHeight = Math.Max(cmb.ItemHeight, TextRenderer.MeasureText("あ", cmb.Font).Height)
+        Next
     End Sub
 
     Public Sub SetComboItemsEx(ByRef prmCmb As System.Windows.Forms.ComboBox _

@@ -40,9 +40,7 @@ Public Class frm印刷
         For Each prnName As String In Printing.PrinterSettings.InstalledPrinters
             cmbプリンタ.Items.Add(prnName)
         Next
-        For Each cmb As ComboBox In {cmbプリンタ, cmb用紙サイズ, cmbソース}
-            SetComboItemHeightEx(cmb)
-        Next
+        SetComboItemHeightEx(cmbプリンタ, cmb用紙サイズ, cmbソース)
     End Sub
 
     '-------------------------------------------------------
