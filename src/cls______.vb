@@ -242,12 +242,12 @@ Public Class cls営業収支計算
 
 
                         ' Stored without validation, with only the name and codes. The
-                        ' consumption-tax code is always 無.
+                        ' consumption-tax code, in the grids that have it, is always 無.
                         Case "半自動", "空白行"
                             drWork = r_DataTable.NewRow
                             drWork("名称") = .Cells(intIdx, dic("項目名")).Text
                             drWork("処理区分") = GetCd(PF.営業費処理区分, strWork)
-                            drWork("消費税処理区分") = GetCd(PF.消費税処理区分, "無")
+                            If Dic検査対象列.ContainsKey("消費税") Then drWork("消費税処理区分") = GetCd(PF.消費税処理区分, "無")
                             drWork("物件番号") = G_物件データ.P_物件番号
                             drWork("行番号") = intIdx
                             r_DataTable.Rows.Add(drWork)

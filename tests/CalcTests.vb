@@ -166,13 +166,16 @@ Public Class CalcTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    ''' <summary>An expense row and an irregular expense row made 半自動; the user types 500 and 40 into year 1.</summary>
+    ''' <summary>An expense row, a 租税公課 row and an irregular expense row made 半自動 (and a 租税公課 row 空白行);
+    ''' the user types 500, 7 and 40 into year 1.</summary>
     <Fact>
     Public Sub 再計算は半自動行に打ち込んだ値を合計に含める()
         UI.Reset()
         Dim m = UI.Main
         新規作成(サンプル1)
         営業支出入力(2, "処理区分", "半自動")
+        画面入力(Sub() m.tsmi租税公課.PerformClick(), G_frm租税公課.FpSpd租税公課, G_frm租税公課.Sht租税公課, 1, "処理区分", "半自動")
+        画面入力(Sub() m.tsmi租税公課.PerformClick(), G_frm租税公課.FpSpd租税公課, G_frm租税公課.Sht租税公課, 2, "処理区分", "空白行")
         UI.Run(Sub() m.tsmi不定期収支.PerformClick())
         UI.Run(Sub() 入力(G_frm不定期収支.FpSpd不定期収支, 1, G_frm不定期収支.Sht列名2IDX("処理区分"), "半自動"))
         全計算()
@@ -181,11 +184,13 @@ Public Class CalcTests
         UI.Run(Sub()
                    行 = G_項目名2行番号("営業支出-2")
                    Assert.Equal("半自動", G_Spd行書式(行).処理区分)
+                   Assert.Equal("半自動", G_Spd行書式(G_項目名2行番号("租税公課-1")).処理区分)
                    入力(m.FpSpdMain, 行, 2, "500")
+                   入力(m.FpSpdMain, G_項目名2行番号("租税公課-1"), 2, "7")
                    入力(m.FpSpdMain, G_項目名2行番号("不定期_営業支出-1"), 2, "40")
                    m.tsmi再計算.PerformClick()
                End Sub)
-        Assert.Equal(合計 + 540, 値("営業支出合計", 1), 6)
+        Assert.Equal(合計 + 547, 値("営業支出合計", 1), 6)
         UI.Run(Sub() Assert.Equal("500", m.FpSpdMain.Sheets(0).GetText(行, 2)))
         Assert.Empty(UI.Unexpected)
     End Sub
