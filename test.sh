@@ -3,7 +3,7 @@
 set -e
 cd "$(dirname "$0")"
 need=""
-for p in mono-complete xvfb xauth sqlite3 fonts-noto-cjk; do
+for p in mono-complete xvfb xauth sqlite3 fonts-ipafont-gothic; do
   dpkg -s $p >/dev/null 2>&1 || need="$need $p"
 done
 if [ -n "$need" ]; then

@@ -139,18 +139,7 @@ Module ETC
 
         ' This needs at least one item. An empty array leaves nothing to select at index 0.
         prmCmb.SelectedIndex = 0
-        SetComboItemHeightEx(prmCmb)
 
-    End Sub
-
-    ''' <summary>
-    ''' Makes the drop-down lines as tall as a Japanese line in each combo's font. Under Mono the default
-    ''' height is measured on Latin text, and a line that does not fit is not drawn.
-    ''' </summary>
-    Public Sub SetComboItemHeightEx(ByVal ParamArray prmCmbs() As System.Windows.Forms.ComboBox)
-        For Each cmb As System.Windows.Forms.ComboBox In prmCmbs
-            cmb.ItemHeight = Math.Max(cmb.ItemHeight, TextRenderer.MeasureText("あ", cmb.Font).Height)
-        Next
     End Sub
 
     Public Sub SetComboItemsEx(ByRef prmCmb As System.Windows.Forms.ComboBox _
@@ -197,7 +186,6 @@ Module ETC
 
         prmCmb.DisplayMember = "DisplayMember"
         prmCmb.ValueMember = "ValueMember"
-        SetComboItemHeightEx(prmCmb)
 
         ' An index past the end selects the last item (5 items, index 9 gives 4). A negative index
         ' keeps the default selection.

@@ -40,7 +40,6 @@ Public Class frm印刷
         For Each prnName As String In Printing.PrinterSettings.InstalledPrinters
             cmbプリンタ.Items.Add(prnName)
         Next
-        SetComboItemHeightEx(cmbプリンタ, cmb用紙サイズ, cmbソース)
     End Sub
 
     '-------------------------------------------------------

@@ -155,6 +155,7 @@
         'lst物件名
         '
         Me.lst物件名.FormattingEnabled = True
+        Me.lst物件名.ItemHeight = 15
         Me.lst物件名.Location = New System.Drawing.Point(17, 188)
         Me.lst物件名.Name = "lst物件名"
         Me.lst物件名.Size = New System.Drawing.Size(183, 439)
@@ -387,6 +388,7 @@
         'lst物件区分
         '
         Me.lst物件区分.FormattingEnabled = True
+        Me.lst物件区分.ItemHeight = 15
         Me.lst物件区分.Location = New System.Drawing.Point(17, 37)
         Me.lst物件区分.Name = "lst物件区分"
         Me.lst物件区分.Size = New System.Drawing.Size(183, 124)

@@ -96,6 +96,7 @@ Partial Class frm稼働率表一覧表示
         'lst稼働率表
         '
         Me.lst稼働率表.FormattingEnabled = True
+        Me.lst稼働率表.ItemHeight = 15
         Me.lst稼働率表.Location = New System.Drawing.Point(3, 42)
         Me.lst稼働率表.Name = "lst稼働率表"
         Me.lst稼働率表.Size = New System.Drawing.Size(198, 274)

@@ -117,7 +117,6 @@ Public Class frm計画概要
         cmb建築構造.Items.AddRange(m_建築構造)
         cmb地域指定.Items.AddRange(m_用途地域)
         cmb防火区分.Items.AddRange(m_防火区分)
-        SetComboItemHeightEx(cmb建築構造, cmb地域指定, cmb防火区分)
         lst地区.Items.AddRange(m_地区)
 
         m_cellType率.DecimalPlaces = 3

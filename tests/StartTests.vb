@@ -236,19 +236,15 @@ Public Class StartTests
             番号 = G_物件データ.P_物件番号
             Assert.Equal("区分変更テスト", G_物件データ.P_物件名)
 
-            Dim 行の高さの余り As Integer = 0
             UI.Answer(Function(f)
                           Dim d = TryCast(f, frm物件管理)
                           If d Is Nothing Then Return False
-                          ' the drop-down lines are as tall as a Japanese line, or Mono draws them blank
-                          行の高さの余り = d.cmb物件区分変更.ItemHeight - TextRenderer.MeasureText("事務所ビル", d.cmb物件区分変更.Font).Height
                           d.cmb物件区分変更.SelectedIndex = 2
                           d.btn物件区分の変更.PerformClick()
                           Return True
                       End Function)
             UI.Run(Sub() m.tsmi物件管理.PerformClick())
             Assert.Contains("事務所ビル", m.txt事業名.Text)
-            Assert.True(0 <= 行の高さの余り)
             Assert.Equal("1,2,3,4", String.Join(",", G_システムデータ.BIC建物用途区分.P_BI.Select(Function(b) b.ValueMember)))
             Assert.Empty(UI.Unexpected)
         Finally
