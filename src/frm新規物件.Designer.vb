@@ -45,6 +45,7 @@ Partial Class frm新規物件
         '
         Me.lst物件区分.Name = "lst物件区分"
         Me.lst物件区分.FormattingEnabled = True
+        Me.lst物件区分.ItemHeight = 15
         Me.lst物件区分.Location = New System.Drawing.Point(16, 36)
         Me.lst物件区分.Size = New System.Drawing.Size(180, 199)
         Me.lst物件区分.TabIndex = 0
@@ -60,6 +61,7 @@ Partial Class frm新規物件
         '
         Me.lstサンプル.Name = "lstサンプル"
         Me.lstサンプル.FormattingEnabled = True
+        Me.lstサンプル.ItemHeight = 15
         Me.lstサンプル.Location = New System.Drawing.Point(212, 36)
         Me.lstサンプル.Size = New System.Drawing.Size(260, 199)
         Me.lstサンプル.TabIndex = 1

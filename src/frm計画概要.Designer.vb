@@ -210,6 +210,7 @@ Partial Class frm計画概要
         '
         Me.lst地区.Name = "lst地区"
         Me.lst地区.FormattingEnabled = True
+        Me.lst地区.ItemHeight = 15
         Me.lst地区.Location = New System.Drawing.Point(100, 112)
         Me.lst地区.SelectionMode = System.Windows.Forms.SelectionMode.MultiSimple
         Me.lst地区.Size = New System.Drawing.Size(340, 70)
