@@ -8,26 +8,7 @@ Imports FarPoint.Win.Spread
 ''' </summary>
 Public Class CalcTests
 
-    Private Const サンプル1 As String = "サンプル賃貸マンション"
-
     ' ---- private helpers of this file ----
-
-    ''' <summary>ファイル > 新規作成: picks the sample in frm新規物件, types a name and presses OK.</summary>
-    Private Shared Sub 新規作成(サンプル As String)
-        UI.Answer(Function(f)
-                      Dim d = TryCast(f, frm新規物件)
-                      If d Is Nothing Then Return False
-                      For i = 0 To d.lst物件区分.Items.Count - 1
-                          d.lst物件区分.SelectedIndex = i
-                          If d.lstサンプル.Items.Contains(サンプル) Then Exit For
-                      Next
-                      d.lstサンプル.SelectedItem = サンプル
-                      d.txt物件名.Text = "計算テスト"
-                      d.btnOK.PerformClick()
-                      Return True
-                  End Function)
-        UI.Run(Sub() UI.Main.tsmi新規作成.PerformClick())
-    End Sub
 
     ''' <summary>Opens an input screen (open runs on the UI thread), then types one row into its grid:
     ''' pairs of column caption and text.</summary>
@@ -61,7 +42,7 @@ Public Class CalcTests
     ''' it needs.
     ''' </summary>
     Private Shared Sub 空の計画(計算年 As String, Optional 短期金利0 As Boolean = True)
-        新規作成(サンプル1)
+        新規作成("計算テスト")
         UI.Run(Sub()
                    Dim shts As New List(Of clsShtData)(G_frm事業費.Sht事業費)
                    shts.AddRange({G_frm事業資金.Sht自己資金, G_frm事業資金.Sht敷金保証金, G_frm事業資金.Sht長期借入金, G_frm事業資金.Sht建設協力金,
@@ -101,7 +82,7 @@ Public Class CalcTests
     Public Sub 全計算はサンプルの全行を年度列付きで結果表に出す()
         UI.Reset()
         Dim m = UI.Main
-        新規作成(サンプル1)
+        新規作成("計算テスト")
         全計算()
         UI.Run(Sub()
                    Dim s = m.FpSpdMain.Sheets(0)
@@ -172,7 +153,7 @@ Public Class CalcTests
     Public Sub 再計算は半自動行に打ち込んだ値を合計に含める()
         UI.Reset()
         Dim m = UI.Main
-        新規作成(サンプル1)
+        新規作成("計算テスト")
         営業支出入力(2, "処理区分", "半自動")
         画面入力(Sub() m.tsmi租税公課.PerformClick(), G_frm租税公課.FpSpd租税公課, G_frm租税公課.Sht租税公課, 1, "処理区分", "半自動")
         画面入力(Sub() m.tsmi租税公課.PerformClick(), G_frm租税公課.FpSpd租税公課, G_frm租税公課.Sht租税公課, 2, "処理区分", "空白行")
@@ -199,7 +180,7 @@ Public Class CalcTests
     Public Sub クリアは結果表を空にし結果の出力を止める()
         UI.Reset()
         Dim m = UI.Main
-        新規作成(サンプル1)
+        新規作成("計算テスト")
         全計算()
         UI.Run(Sub() m.tsmiクリア.PerformClick())
         UI.Run(Sub()
@@ -219,7 +200,7 @@ Public Class CalcTests
     Public Sub 全計算は誤った入力行を名指しして何も計算しない()
         UI.Reset()
         Dim m = UI.Main
-        新規作成(サンプル1)
+        新規作成("計算テスト")
         営業収入入力(2, "1年度", "150")
         Dim seen As New List(Of String)
         UI.AnswerMessage("OK", seen)

@@ -13,16 +13,7 @@ Public Class OutputTests
     Private Shared Function 計算済み() As frmMain
         Dim m = UI.Main
         UI.Reset()
-        UI.Answer(Function(f)
-                      Dim d = TryCast(f, frm新規物件)
-                      If d Is Nothing Then Return False
-                      d.lst物件区分.SelectedIndex = 0
-                      d.lstサンプル.SelectedIndex = 0
-                      d.txt物件名.Text = "出力テスト"
-                      d.btnOK.PerformClick()
-                      Return True
-                  End Function)
-        UI.Run(Sub() m.tsmi新規作成.PerformClick())
+        新規作成("出力テスト")
         UI.Run(Sub() m.tsmi全計算.PerformClick())
         Assert.True(GLB.項目MaxIdx > 0 AndAlso GLB.計算年 > 0, m.StStatusLbl.Text)
         Return m

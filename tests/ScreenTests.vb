@@ -4,48 +4,12 @@ Imports zenvatro.Global変数
 
 ''' <summary>
 ''' The plan file jobs and the input screens, run from the main window's menus as a user runs them.
-''' Private helpers below answer the program's own dialogs (frm新規物件, frm物件管理,
+''' UI's helpers and the private ones below answer the program's own dialogs (frm新規物件, frm物件管理,
 ''' frm稼働率表一覧表示) and type into grids through the grid a user edits.
 ''' </summary>
 Public Class ScreenTests
 
     '--- helpers -----------------------------------------------------------------------------
-
-    ''' <summary>ファイル > 新規作成: picks building type and sample in frm新規物件, types the name, OK.</summary>
-    Private Shared Sub 新規作成(名前 As String, Optional サンプル As String = "サンプル賃貸マンション", Optional 区分 As Integer = 0)
-        UI.Answer(Function(f)
-                      Dim d = TryCast(f, frm新規物件)
-                      If d Is Nothing Then Return False
-                      d.lst物件区分.SelectedIndex = 区分
-                      d.lstサンプル.SelectedItem = サンプル
-                      d.txt物件名.Text = 名前
-                      d.btnOK.PerformClick()
-                      Return True
-                  End Function)
-        Dim m = UI.Main
-        UI.Run(Sub() m.tsmi新規作成.PerformClick())
-    End Sub
-
-    ''' <summary>Answers the next frm物件管理 with a name, a plan number and then its button.</summary>
-    Private Shared Sub 物件管理(名前 As String, 番号 As Integer, ボタン As Func(Of frm物件管理, Button), Optional 終了 As Boolean = False)
-        UI.Answer(Function(f)
-                      Dim d = TryCast(f, frm物件管理)
-                      If d Is Nothing Then Return False
-                      d.txt物件名.Text = 名前
-                      d.txtEx番号.Text = 番号.ToString
-                      d.BeginInvoke(Sub()
-                                        ボタン(d).PerformClick()
-                                        If 終了 AndAlso d.Visible Then d.btn終了.PerformClick()
-                                    End Sub)
-                      Return True
-                  End Function)
-    End Sub
-
-    Private Shared Sub 名前をつけて保存(名前 As String, 番号 As Integer)
-        物件管理(名前, 番号, Function(d) d.btn新規保存)
-        Dim m = UI.Main
-        UI.Run(Sub() m.tsmi名前をつけて保存.PerformClick())
-    End Sub
 
     Private Shared Sub 開く(名前 As String, 番号 As Integer)
         物件管理(名前, 番号, Function(d) d.btn開く)

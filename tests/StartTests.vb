@@ -214,25 +214,8 @@ Public Class StartTests
         Dim 番号 As Integer = 0
         Try
             ' a saved plan, made as a user does: 新規作成 from a sample, then 名前をつけて保存
-            UI.Answer(Function(f)
-                          Dim d = TryCast(f, frm新規物件)
-                          If d Is Nothing Then Return False
-                          d.lst物件区分.SelectedIndex = 0
-                          d.lstサンプル.SelectedItem = "サンプル賃貸マンション"
-                          d.txt物件名.Text = "区分変更テスト"
-                          d.btnOK.PerformClick()
-                          Return True
-                      End Function)
-            UI.Run(Sub() m.tsmi新規作成.PerformClick())
-            UI.Answer(Function(f)
-                          Dim d = TryCast(f, frm物件管理)
-                          If d Is Nothing Then Return False
-                          d.txt物件名.Text = "区分変更テスト"
-                          d.txtEx番号.Text = "1"
-                          d.btn新規保存.PerformClick()
-                          Return True
-                      End Function)
-            UI.Run(Sub() m.tsmi名前をつけて保存.PerformClick())
+            新規作成("区分変更テスト")
+            名前をつけて保存("区分変更テスト", 1)
             番号 = G_物件データ.P_物件番号
             Assert.Equal("区分変更テスト", G_物件データ.P_物件名)
 

@@ -2,23 +2,10 @@ Imports zenvatro
 Imports zenvatro.Global変数
 
 ''' <summary>
-''' Faults found by running the program as a user does. The private helper answers frm新規物件 and
-''' frm物件管理 as the user fills them.
+''' Faults found by running the program as a user does. Plans are made with UI.新規作成, which fills
+''' frm新規物件 as a user does.
 ''' </summary>
 Public Class UserFoundTests
-
-    Private Shared Sub 新規作成(サンプル As String, Optional 区分 As Integer = 0)
-        UI.Answer(Function(f)
-                      Dim d = TryCast(f, frm新規物件)
-                      If d Is Nothing Then Return False
-                      d.lst物件区分.SelectedIndex = 区分
-                      d.lstサンプル.SelectedItem = サンプル
-                      d.txt物件名.Text = "新しい計画"
-                      d.btnOK.PerformClick()
-                      Return True
-                  End Function)
-        UI.Run(Sub() UI.Main.tsmi新規作成.PerformClick())
-    End Sub
 
     Private Shared Function 基本情報(名前 As String, 列 As String) As Object
         Using con = mdlDB.MakeConnection()
@@ -36,7 +23,7 @@ Public Class UserFoundTests
     Public Sub 空のデータは新しい計画で前の計画に上書保存されない()
         UI.Reset()
         Dim m = UI.Main
-        新規作成("サンプル事務所ビル", 2)
+        新規作成("新しい計画", "サンプル事務所ビル", 2)
         Dim 表示計画名称 As String = Nothing
         Dim 名前をつけて保存 = Sub(名前 As String)
                             UI.Answer(Function(f)
@@ -55,7 +42,7 @@ Public Class UserFoundTests
         Assert.Equal(3L, CLng(基本情報("前の計画", "物件区分CD")))
 
         ' With a saved plan open, the empty plan must not take its place on 上書保存.
-        新規作成("*空のデータ*")
+        新規作成("新しい計画", "*空のデータ*")
         UI.Run(Sub()
                    Assert.Equal("", G_frm営業収入.FpSpd営業収入_Sheet1.GetText(0, 0))
                    Assert.Equal("", G_frm不定期収支.FpSpd不定期収支.Sheets(0).GetText(0, G_frm不定期収支.Sht列名2IDX("項目名")))
@@ -75,7 +62,7 @@ Public Class UserFoundTests
                    G_frm計画概要.Hide()
                    G_物件データ.P_物件読込完了 = False
                End Sub)
-        新規作成("*空のデータ*")
+        新規作成("新しい計画", "*空のデータ*")
         UI.Run(Sub() Assert.True(G_frm計画概要.Visible))
         Assert.Empty(UI.Unexpected)
     End Sub
