@@ -258,8 +258,8 @@ Public Class cls税金計算
                 End If
 
                 '// 対象区分==課税
-                If wkFlg = True AndAlso G_Spd行書式(i).消費税処理区分 = 1 _
-                                        OrElse G_Spd行書式(i).消費税処理区分 = 2 Then
+                If wkFlg = True AndAlso (G_Spd行書式(i).消費税処理区分 = 1 _
+                                        OrElse G_Spd行書式(i).消費税処理区分 = 2) Then
                     消費税課税対象金額取得 = 消費税課税対象金額取得 + 計算値(i, prmCol)
                 End If
             End If
