@@ -83,6 +83,7 @@ Public Class clsデータ検査
         Try
             'エラーメッセージの初期化
             データクリア()
+            iSB検査.Reset(100)
             検査DS.Clear()
             If G_frm計画概要.データ検査() = False Then
                 StatusMessage(G_frm計画概要.P_エラーMSG.ToString, MessageBoxIcon.Error)
@@ -91,7 +92,7 @@ Public Class clsデータ検査
             Else
                 P_検査結果 = True
             End If
-            ' The buffer is reset only after the overview passes, so an overview error never
+            ' The overview error goes only to the status line, so it never
             ' appears in P_ErrMsg.
             iSB検査.Reset(100)
 

@@ -129,9 +129,6 @@ Public Class cls長期収支計算
     Private Function データ検査() As Boolean
         Dim strMsg As String
 
-        ' Messages left over from an earlier check must not be shown again.
-        G_検査済データ.iSB検査.Reset(100)
-
         If G_検査済データ.データ検査() Then
             Return True
         End If
