@@ -32,11 +32,13 @@ Module ETC
         End Select
 
         ' img stays empty only for a value outside MessageBoxIcon. The label then shows no icon.
+        Dim oldImg As Image = G_frmMain.StStatusLbl.Image
         If 0 < img.Length Then
             G_frmMain.StStatusLbl.Image = Bitmap.FromFile(img)
         Else
             G_frmMain.StStatusLbl.Image = Nothing
         End If
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
     End Sub
 
@@ -236,8 +238,8 @@ Module ETC
         Dim newBI() As BoxItem
 
         If prmFilterHash IsNot Nothing Then
-            ' With a filter, the result has one slot per filter key. Each key must match at most
-            ' one item. Fewer matches leave trailing Nothing slots.
+            ' With a filter, the result starts with one slot per filter key. Each key must match at
+            ' most one item. Unused slots are trimmed after the copy.
             ub = prmFilterHash.Count - 1
         Else
             ' Empty input with no filter gives ub -1, an empty array.
@@ -256,6 +258,7 @@ Module ETC
                 newBI(PP(cntr)) = New BoxItem(prmBI(idx).DisplayMember, prmBI(idx).ValueMember)
             End If
         Next
+        ReDim Preserve newBI(cntr + If(bln検索, 1, 0))
 
         If bln検索 Then
             ' cntr is still -1 only when nothing was copied. The extra slot then reads "なし"
