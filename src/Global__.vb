@@ -184,21 +184,17 @@ Module Spread共通
                         End If
                     Next c
                 Else
-                    ' Otherwise the result is set at every row whose checked columns are all
-                    ' empty, and the last such row wins. Example: rows 0-2 filled, row 3 empty,
-                    ' row 4 filled, row 5 empty gives 4. With no empty row the result stays -1.
+                    ' Otherwise the result is set at every row where any checked column has
+                    ' text, and the last such row wins. Example: rows 0-2 filled, row 3 empty,
+                    ' row 4 filled, row 5 empty gives 4. With no filled row the result stays -1.
                     Dim empty As Boolean = True
                     For c As Integer = 0 To chkCol.GetUpperBound(0)
                         If .Cells(r, chkCol(c)).Text <> "" Then
                             empty = False
                         End If
                     Next c
-                    If empty Then
-                        If r = 0 Then
-                            GetUsedLastRowEx = 0
-                        Else
-                            GetUsedLastRowEx = r - 1
-                        End If
+                    If Not empty Then
+                        GetUsedLastRowEx = r
                     End If
                 End If
             Next r
@@ -319,9 +315,9 @@ Module Spread共通
 
         For r As Integer = prmFromRow1 To prmFromRow2
             For c As Integer = prmFromCol1 To prmFromCol2
-                ' The target is offset by the source index itself, not by prmFromRow1. Copying
-                ' rows 5-7 with prmToRow 0 writes rows 5-7. Only text is copied.
-                prmToSheet.Cells(prmToRow + r, prmToCol + c).Text = prmFromSheet.Cells(r, c).Text
+                ' The target is offset by the distance from prmFromRow1 and prmFromCol1. Copying
+                ' rows 5-7 with prmToRow 0 writes rows 0-2. Only text is copied.
+                prmToSheet.Cells(prmToRow + r - prmFromRow1, prmToCol + c - prmFromCol1).Text = prmFromSheet.Cells(r, c).Text
             Next c
         Next r
     End Sub
@@ -348,7 +344,7 @@ Module Spread共通
             ' rest packed left from prmToCol.
             For Each kvp As KeyValuePair(Of String, Integer) In prm列名2IDX
                 If prm非表示 Is Nothing OrElse False = ExistIn(Of String)(kvp.Key, prm非表示) Then
-                    prmToSheet.Cells(prmToRow + fromRow, prmToCol + toCol).Text = prmFromSheet.Cells(fromRow, kvp.Value).Text
+                    prmToSheet.Cells(prmToRow + fromRow - prmFromRow1, prmToCol + toCol).Text = prmFromSheet.Cells(fromRow, kvp.Value).Text
                     PP(toCol)
                 End If
             Next kvp
