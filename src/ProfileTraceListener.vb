@@ -29,4 +29,11 @@ Public Class ProfileTraceListener : Inherits Diagnostics.TraceListener
         NeedIndent = True
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso m_StreamWriter IsNot Nothing Then
+            m_StreamWriter.Close()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 End Class
