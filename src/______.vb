@@ -592,7 +592,7 @@ Public Class cls出力書式設定
 
     Public Sub 自動計算部クリア()
         Try
-            For CntRow As Integer = 0 To m_項目MaxRow - 1
+            For CntRow As Integer = 0 To m_項目MaxRow
                 ' Only 自動 rows are cleared on the sheet, so 半自動 cells keep what the user typed.
                 ' Both kinds are zeroed in 計算値.
                 If G_Spd行書式(CntRow).処理区分 = "自動" Then
