@@ -45,9 +45,9 @@ Public Class clsContextMenuStrip
     Private m_activeRow As Integer
 
     'コピー元を保持
-    Private m_コピー元 As Integer
+    Private m_コピー元 As Integer = -1
     ''' <summary>
-    ''' True after copy, False after cut. Before any copy or cut, the source is row 0 and the mode
+    ''' True after copy, False after cut. Before any copy or cut, there is no source (-1) and the mode
     ''' is cut.
     ''' </summary>
     Private m_コピー中 As Boolean
@@ -184,6 +184,7 @@ Public Class clsContextMenuStrip
         '明細部の範囲内である場合
         If m_activeRow >= m_FromRow Then
             If m_ToRow < m_activeRow Then Exit Sub
+            If m_コピー元 < 0 Then Exit Sub
             'コピーだった場合
             If m_コピー中 Then
                 CopyLine(m_Sheet, m_コピー元, m_activeRow)

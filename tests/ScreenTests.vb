@@ -93,6 +93,16 @@ Public Class ScreenTests
                    Assert.Equal("大規模修繕工事", G_frm不定期収支.FpSpd不定期収支.Sheets(0).GetText(0, G_frm不定期収支.Sht列名2IDX("項目名")))
                    Assert.Equal("定率法", G_frm減価償却.FpSpd減価償却_Sheet1.GetText(3, 6))
                    Assert.Equal(28, G_frm稼働率等.FpSpd稼働率等_Sheet1.RowCount)
+                   UI.Main.tsmi営業収入.PerformClick()
+               End Sub)
+        ' 貼付 on row 6 before anything is copied or cut changes no row.
+        UI.Run(Sub()
+                   Dim spd = G_frm営業収入.FpSpd営業収入
+                   Dim g As DataGridView = spd.Controls.OfType(Of DataGridView)().First()
+                   GetType(DataGridView).GetMethod("OnCellMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g,
+                       {New DataGridViewCellMouseEventArgs(0, 6, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))})
+                   spd.ContextMenuStrip.Items.OfType(Of ToolStripItem)().First(Function(i) i.Text = "貼付").PerformClick()
+                   Assert.Equal({"住宅家賃", ""}, {G_frm営業収入.FpSpd営業収入_Sheet1.GetText(0, 0), G_frm営業収入.FpSpd営業収入_Sheet1.GetText(6, 0)})
                End Sub)
         Assert.Empty(UI.Unexpected)
     End Sub
