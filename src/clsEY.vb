@@ -246,7 +246,8 @@ Public Class cls入力検査
 
                 Case Global変数.DT.Flg
                     strErrM = "真偽値を入力してくだい。"
-                    blnTmp = CBool(prmObj)
+                    Dim blnFlg As Boolean = CBool(prmObj)
+                    blnTmp = True
                 Case Global変数.DT.Str
                     blnTmp = True
             End Select
