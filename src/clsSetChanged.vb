@@ -79,15 +79,15 @@ Public Class clsSetChanged
         ElseIf TypeOf prmCtrl Is ListBox Then
             RemoveHandler CType(prmCtrl, ListBox).SelectedIndexChanged, AddressOf MySelectedIndexChanged
             AddHandler CType(prmCtrl, ListBox).SelectedIndexChanged, AddressOf MySelectedIndexChanged
-        ElseIf TypeOf prmCtrl Is ButtonBase Then
-            RemoveHandler CType(prmCtrl, ButtonBase).Click, AddressOf MyClick
-            AddHandler CType(prmCtrl, ButtonBase).Click, AddressOf MyClick
         ElseIf TypeOf prmCtrl Is CheckBox Then
             RemoveHandler CType(prmCtrl, CheckBox).CheckedChanged, AddressOf MyCheckedChanged
             AddHandler CType(prmCtrl, CheckBox).CheckedChanged, AddressOf MyCheckedChanged
         ElseIf TypeOf prmCtrl Is RadioButton Then
             RemoveHandler CType(prmCtrl, RadioButton).CheckedChanged, AddressOf MyCheckedChanged
             AddHandler CType(prmCtrl, RadioButton).CheckedChanged, AddressOf MyCheckedChanged
+        ElseIf TypeOf prmCtrl Is ButtonBase Then
+            RemoveHandler CType(prmCtrl, ButtonBase).Click, AddressOf MyClick
+            AddHandler CType(prmCtrl, ButtonBase).Click, AddressOf MyClick
         ElseIf TypeOf prmCtrl Is NumericUpDown Then
             RemoveHandler CType(prmCtrl, NumericUpDown).ValueChanged, AddressOf MyValueChanged
             AddHandler CType(prmCtrl, NumericUpDown).ValueChanged, AddressOf MyValueChanged
