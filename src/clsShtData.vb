@@ -546,7 +546,7 @@ Public Class clsShtData
             cFormula1 = String.Format("SUM(R[-{0}]C:R[-1]C)", P_合計行)
             With P_SheetView
                 .AutoCalculation = True
-                For i = 0 To m_合計列.Length - 1
+                For i = 0 To If(m_合計列 Is Nothing, -1, m_合計列.Length - 1)
                     J = m_合計列(i)
                     .Cells(P_合計行, J).Formula = cFormula1
                 Next
@@ -608,17 +608,19 @@ Public Class clsShtData
         If e.BeginPrinting = True Then
             ' Freezing is cleared while printing so the printout is not split at the frozen rows
             ' and columns.
-            Me.Frozen設定(0, 0)
+            Me.m_FrozenR = P_SheetView.FrozenRowCount
+            Me.m_FrozenC = P_SheetView.FrozenColumnCount
+            P_SheetView.FrozenRowCount = 0
+            P_SheetView.FrozenColumnCount = 0
         Else    '  印刷終了時
-            ' With no arguments the frozen rows and columns are recalculated from the current
-            ' height and heading count. The counts passed to 画面設定 are not restored.
-            Me.Frozen設定()    '**** 画面に戻ったら固定行列を設定
+            ' The frozen row and column counts in effect before printing are restored.
+            Me.Frozen設定(Me.m_FrozenR, Me.m_FrozenC)    '**** 画面に戻ったら固定行列を設定
             If P_合計有無 = True Then   '  合計行Viewがあるか
                 If P_合計行 > 0 Then
-                    Dim vc As Integer = m_Spd.GetRowViewportCount(0)
+                    Dim vc As Integer = m_Spd.GetRowViewportCount(P_SheetIndex)
                     If vc > 1 Then
                         ' Scrolls the totals viewport back to the totals row after printing.
-                        m_Spd.SetViewportTopRow(1, P_合計行)
+                        m_Spd.SetViewportTopRow(P_SheetIndex, 1, P_合計行)
                     End If
                 End If
             End If
