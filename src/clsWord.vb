@@ -73,11 +73,17 @@ Public Class clsWord
             事業費出力()
             その他出力()
             ' Prints directly, with no confirmation prompt.
-            m_中村君DOC.PrintOut()
+            m_中村君DOC.PrintOut(Background:=False)
         Catch ex As Exception
             Trace.WriteLine(ex.Message)
             ETC.StatusMessage("システムエラーです。管理者の報告してください。", MessageBoxIcon.Error)
         Finally
+            If m_中村君DOC IsNot Nothing Then
+                Dim app As Word.Application = m_中村君DOC.Application
+                m_中村君DOC.Close(Word.WdSaveOptions.wdDoNotSaveChanges)
+                m_中村君DOC = Nothing
+                If app.Documents.Count = 0 Then app.Quit()
+            End If
             G_frmMain.Cursor = Cursors.Default
         End Try
     End Sub
@@ -538,14 +544,14 @@ Public Class clsWord
             End With
             ' Row and column counts are passed explicitly rather than left for Word to infer from
             ' the text.
-            Dim wtbl As Word.Table = rng.ConvertToTable(Word.WdSeparatorType.wdSeparatorEnDash, prmRow, prmCol, , Word.WdTableFormat.wdTableFormatClassic1,
+            Dim wtbl As Word.Table = rng.ConvertToTable(" ", prmRow, prmCol, , Word.WdTableFormat.wdTableFormatClassic1,
                                                         True, True, True, True, True, False, True, False, True)
             With wtbl
                 .Rows.Alignment = Word.WdRowAlignment.wdAlignRowCenter
 
                 ' Columns from 2 onward are right-aligned and column 1 keeps its alignment. Row
                 ' indices here are 1-based, as Word table cells are.
-                For ri As Integer = 1 To prmRow + 1
+                For ri As Integer = 1 To prmRow
                     For ci As Integer = 2 To prmCol
                         .Cell(ri, ci).Range.ParagraphFormat.Alignment = Word.WdParagraphAlignment.wdAlignParagraphRight
                     Next

@@ -27,6 +27,19 @@ Namespace Microsoft.Office.Interop.Word
         wdAlignParagraphLeft
         wdAlignParagraphRight
     End Enum
+    Public Enum WdSaveOptions
+        wdDoNotSaveChanges
+    End Enum
+
+    ''' <summary>The Word program that holds the open documents. No program runs: it only lists them.</summary>
+    Public Class Application
+        Friend Shared ReadOnly Running As New Application
+        Public ReadOnly Property Documents As New List(Of Document)
+
+        Public Sub Quit()
+            Documents.Clear()
+        End Sub
+    End Class
 
     Public Class Document
         Friend ReadOnly Content As New StringBuilder(vbCr)
@@ -37,8 +50,16 @@ Namespace Microsoft.Office.Interop.Word
         Public ReadOnly Property PageSetup As New PageSetup
         Public ReadOnly Property Paragraphs As Paragraphs
 
+        Public ReadOnly Property Application As Application = Word.Application.Running
+
         Public Sub New()
             Paragraphs = New Paragraphs(Me)
+            Application.Documents.Add(Me)
+        End Sub
+
+        ''' <summary>Closes the document; nothing is saved but what SaveAs wrote.</summary>
+        Public Sub Close(Optional SaveChanges As Object = Nothing)
+            Application.Documents.Remove(Me)
         End Sub
 
         Public Function Range(Optional start As Integer = 0, Optional [end] As Integer = -1) As Range
@@ -86,9 +107,10 @@ Namespace Microsoft.Office.Interop.Word
         ''' <summary>
         ''' Prints the text on the default printer. Where no printer is installed it shows the pages in a
         ''' preview window instead. (PrintPreviewDialog needs a printer too: under Mono it only reports
-        ''' "No printers are installed". So the pages are drawn on A4-sized bitmaps.)
+        ''' "No printers are installed". So the pages are drawn on A4-sized bitmaps.) It always returns
+        ''' after printing, as Background False asks.
         ''' </summary>
-        Public Sub PrintOut()
+        Public Sub PrintOut(Optional Background As Object = Nothing)
             Dim paras() As String = Content.ToString(0, Content.Length - 1).Split(CChar(vbCr))
             Dim nextPara As Integer, nextPos As Integer
             Dim ml As Integer = CInt(PageSetup.LeftMargin * 100 / 72), mr As Integer = CInt(PageSetup.RightMargin * 100 / 72)
