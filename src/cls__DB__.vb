@@ -269,6 +269,7 @@ Public Class cls共通DB処理
         If 変更検査() Then
             If prmMsg = "" Then prmMsg = Global変数.GetMsg(Global変数.MSG.終了確認)
             If prmCaption = "" Then prmCaption = "データ編集終了の確認"
+            変更検査保存確認 = MsgBox(prmMsg, MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question, prmCaption)
             If 変更検査保存確認 = MsgBoxResult.Yes Then
                 ' Without a checker the save goes ahead. A failed check returns Cancel and leaves
                 ' the changes pending.
