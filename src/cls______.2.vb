@@ -176,7 +176,7 @@ Continue_行ループ:
                     Continue For
                 End If
                 With r
-                    If .償却年数 < 1 And 100 < .償却年数 Then
+                    If .償却年数 < 1 OrElse 100 < .償却年数 Then
                         Continue For
                     End If
 

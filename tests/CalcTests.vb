@@ -329,20 +329,22 @@ Public Class CalcTests
     ''' <summary>
     ''' 1,000 over 10 years 定額 (0.100 a year); 1,000 over 5 years 定率 (0.400, 改定償却率 0.500, 保証率 0.108):
     ''' 400, 240, 144, then 86.4 falls below the guarantee of 108, so 216 × 0.5 = 108 in year 4 and the rest
-    ''' less the 1 (thousandth) memorandum value in year 5.
+    ''' less the 1 (thousandth) memorandum value in year 5. A row of 0 years, which the input check lets
+    ''' through, is left out.
     ''' </summary>
     <Fact>
     Public Sub 減価償却は定額法と定率法で償却する()
         UI.Reset()
         Dim m = UI.Main
         空の計画("6")
-        For Each 行 In {New String() {"0", "定額", "10", "定額法"}, New String() {"1", "定率", "5", "定率法"}}
+        For Each 行 In {New String() {"0", "定額", "10", "定額法"}, New String() {"1", "定率", "5", "定率法"}, New String() {"2", "零年", "0", "定額法"}}
             画面入力(Sub() m.tsmi減価償却.PerformClick(), G_frm減価償却.FpSpd減価償却, G_frm減価償却.Sht減価償却, CInt(行(0)),
                  "項目名", 行(1), "処理区分", "自動", "金額", "1000", "導入年", "1", "償却年数", 行(2), "償却方法", 行(3))
         Next
         全計算()
         Assert.Equal({0.0, 100, 100, 100, 100, 100, 100}, 年値("減価償却-0", 0, 1, 2, 3, 4, 5, 6))
         Assert.Equal({0.0, 400, 240, 144, 108, 107.999, 0}, 年値("減価償却-1", 0, 1, 2, 3, 4, 5, 6))
+        Assert.Equal({0.0, 0}, 年値("減価償却-2", 0, 1))
         Assert.Equal(207.999, Math.Round(値("減価償却合計", 5), 3))
         Assert.Empty(UI.Unexpected)
     End Sub
