@@ -34,6 +34,7 @@ Public Class frm電卓
     Public Sub クリア()
         txtデータ読取.Text = ""
         txt合計.Text = ""
+        strOld = ""
         ' Kept on so that setting a formula in btn合計 evaluates it at once.
         FpSpdWork_Sheet1.AutoCalculation = True
 
