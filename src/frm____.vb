@@ -121,28 +121,31 @@ Public Class frmセミ計算
                             int開始列 = .FrozenColumnCount
                             bln選択セル = .Protect
                             blnAutoCalculation = .AutoCalculation
-                            ' データを取り込む
-                            .ReferenceStyle = ReferenceStyle.A1
-                            .FrozenRowCount = 0
-                            .FrozenColumnCount = 0
-                            .Protect = False
-                            .AutoCalculation = True
+                            Try
+                                ' データを取り込む
+                                .ReferenceStyle = ReferenceStyle.A1
+                                .FrozenRowCount = 0
+                                .FrozenColumnCount = 0
+                                .Protect = False
+                                .AutoCalculation = True
 
-                            'すでにあるデータをクリア
-                            ' バグなのか、.Sheets(0).ClearRangeでは書式だけがクリアされてしまい、
-                            ' データがクリアされない為に一時的にコピーして処理する
-                            Spread共通.ClearEx(FpSpd計算.Sheets(0), True)
+                                'すでにあるデータをクリア
+                                ' バグなのか、.Sheets(0).ClearRangeでは書式だけがクリアされてしまい、
+                                ' データがクリアされない為に一時的にコピーして処理する
+                                Spread共通.ClearEx(FpSpd計算.Sheets(0), True)
 
-                            ' エクセルファイルがある場合それを開く
-                            FpSpd計算.OpenExcel(Fname, FarPoint.Excel.ExcelOpenFlags.NoFlagsSet)
-                            .ReferenceStyle = enmReferenceStyle
-                            .FrozenRowCount = int開始行
-                            .FrozenColumnCount = int開始列
-                            ' 選択可能(解除)
-                            .Protect = bln選択セル
-                            .AutoCalculation = blnAutoCalculation
+                                ' エクセルファイルがある場合それを開く
+                                FpSpd計算.OpenExcel(Fname, FarPoint.Excel.ExcelOpenFlags.NoFlagsSet)
+                            Finally
+                                .ReferenceStyle = enmReferenceStyle
+                                .FrozenRowCount = int開始行
+                                .FrozenColumnCount = int開始列
+                                ' 選択可能(解除)
+                                .Protect = bln選択セル
+                                .AutoCalculation = blnAutoCalculation
+                                Global変数.G_frmMain.Cursor = Cursors.Default
+                            End Try
                         End With
-                        Global変数.G_frmMain.Cursor = Cursors.Default
                         ' Leaves the loop after one successful load. The cursor is reset just
                         ' before this.
                         Return
@@ -188,7 +191,7 @@ Public Class frmセミ計算
                             Dim Dir As String = System.IO.Path.GetDirectoryName(.FileName)
                             Dim Flg As Boolean = False
                             For Each S As String In System.IO.Directory.GetFiles(Dir)
-                                If S = Fn Then
+                                If System.IO.Path.GetFileName(S) = Fn Then
                                     Flg = True
                                     Exit For
                                 End If
@@ -223,15 +226,17 @@ Public Class frmセミ計算
                 .FrozenColumnCount = 0
                 .Protect = False
                 .AutoCalculation = True
-                FpSpd計算.SaveExcel(SaveDialog.FileName, FarPoint.Excel.ExcelSaveFlags.NoFlagsSet)
-                .ReferenceStyle = enmReferenceStyle
-                .FrozenRowCount = intFrozenRowCount
-                .FrozenColumnCount = intFrozenColumnCount
-                .Protect = booProtect
-                .AutoCalculation = booAutoCalculation
+                Try
+                    FpSpd計算.SaveExcel(SaveDialog.FileName, FarPoint.Excel.ExcelSaveFlags.NoFlagsSet)
+                Finally
+                    .ReferenceStyle = enmReferenceStyle
+                    .FrozenRowCount = intFrozenRowCount
+                    .FrozenColumnCount = intFrozenColumnCount
+                    .Protect = booProtect
+                    .AutoCalculation = booAutoCalculation
+                    Global変数.G_frmMain.Cursor = Cursors.Default
+                End Try
             End With
-
-            Global変数.G_frmMain.Cursor = Cursors.Default
         End Using
     End Sub
 
