@@ -153,6 +153,7 @@ Public Class frmパラメータ
 		m_SetChanged.P_GO = False
 
 		ClearEx(FpSpd基本計算値_Sheet1, True)
+		ClearEx(FpSpd基本計算値_Sheet2, True)
 		表示()
 
 		m_SetChanged.P_GO = True
