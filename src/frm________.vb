@@ -119,7 +119,7 @@ Public Class frm稼働率表一覧表示
                                 ' The database entry and the form fields are cleared before the
                                 ' file is removed, and the list is rebuilt afterwards.
                                 File.Delete(P_FileName)
-                                ファイル名一覧表示(False)
+                                ファイル名一覧表示(btn全表示.Text <> "全表示")
                             End With
                         End If
                     End If
@@ -179,9 +179,9 @@ Public Class frm稼働率表一覧表示
 
             Dim fn = Path.GetFileName(cfi)
             istrFiles = fn.Split("-"c)
-            ' The list shows the text before the first hyphen, so a plan name containing "-" is
-            ' cut short.
-            lst稼働率表.Items.Add(istrFiles(0))
+            ' The list shows the text before the last hyphen, so a plan name containing "-" is
+            ' kept whole.
+            lst稼働率表.Items.Add(String.Join("-", istrFiles, 0, istrFiles.Length - 1))
         Next
 
     End Sub
