@@ -757,7 +757,7 @@ Module mdlDB
     ''' <summary>
     ''' Compares FromDr's Current values with ToDr's Original values, column by column. Both rows
     ''' must belong to the same DataTable instance, otherwise the result is エラー. ToDr needs an
-    ''' Original version, so an added ToDr throws once a compared column is non-null on both sides.
+    ''' Original version, so an added ToDr throws at the first compared column.
     ''' strCols lists the columns to skip.
     ''' </summary>
     Public Function DataRow変更検査(ByVal ToDr As DataRow, ByVal FromDr As DataRow, ByVal strCols() As String) As Row変更
@@ -796,12 +796,12 @@ Module mdlDB
             If blnFlg Then
                 ' The <> below ignores the case of strings under Option Compare Text, as in
                 ' DataRow変更検査Ex.
-                If FromDr.IsNull(i) = True And ToDr.IsNull(i) = True Then
+                If FromDr.IsNull(i) = True And ToDr.IsNull(tbl.Columns(i), DataRowVersion.Original) = True Then
 
                 ElseIf FromDr.IsNull(i) = True Then
                     tRtv = Row変更.変更有
                     Exit For
-                ElseIf ToDr.IsNull(i) = True Then
+                ElseIf ToDr.IsNull(tbl.Columns(i), DataRowVersion.Original) = True Then
                     tRtv = Row変更.変更有
                     Exit For
                 ElseIf FromDr.Item(i, DataRowVersion.Current) <> ToDr.Item(i, DataRowVersion.Original) Then
