@@ -179,7 +179,7 @@ Public Module UI
                    d.btnOK.PerformClick()
                    Return True
                End Function)
-        Run(Sub() Main.tsmi新規作成.PerformClick())
+        Run(AddressOf Main.tsmi新規作成.PerformClick)
     End Sub
 
     ''' <summary>Answers the next frm物件管理 with a name, a plan number and then its button.</summary>
@@ -199,6 +199,6 @@ Public Module UI
 
     Public Sub 名前をつけて保存(名前 As String, 番号 As Integer)
         物件管理(名前, 番号, Function(d) d.btn新規保存)
-        Run(Sub() Main.tsmi名前をつけて保存.PerformClick())
+        Run(AddressOf Main.tsmi名前をつけて保存.PerformClick)
     End Sub
 End Module
