@@ -83,6 +83,8 @@ Public Class clsデータ検査
         Try
             'エラーメッセージの初期化
             データクリア()
+            ' Emptied first, so P_ErrMsg never returns an earlier check's messages. The overview error
+            ' goes only to the status line.
             iSB検査.Reset(100)
             検査DS.Clear()
             If G_frm計画概要.データ検査() = False Then
@@ -92,9 +94,6 @@ Public Class clsデータ検査
             Else
                 P_検査結果 = True
             End If
-            ' The overview error goes only to the status line, so it never
-            ' appears in P_ErrMsg.
-            iSB検査.Reset(100)
 
             '事業費点検.txt「Public Function 事業費点検()」
             If G_frm事業費.データ検査() = False Then
