@@ -250,6 +250,7 @@ Public Class frm不定期収支
                                                 G_検査済データ.P_還付消費税 += Str2Int(CellValue)
                                                 ok = True
                                             Else
+                                                ok = False
                                                 m_SBMsg.ConcFormat("不定期収支　{0} 行目のデータに誤りがあります。", row + 1)
                                                 m_SBMsg.Append("　還付消費税は事業年1年目のみ適用されます", False)
                                                 GoTo items_hosei
