@@ -531,6 +531,15 @@ Public Class frmMain
         StatusMessage("計算結果をクリアしました。", MessageBoxIcon.Information)
     End Sub
 
+    ''' <summary>
+    ''' Ctrl+C in a text box, the result sheet's cell editor included, is left to the box, which copies;
+    ''' クリア's shortcut runs only elsewhere.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+        If keyData = tsmiクリア.ShortcutKeys AndAlso TypeOf FromHandle(msg.HWnd) Is TextBoxBase Then Return False
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     Private Sub tmsiバージョン_Click(sender As System.Object, e As EventArgs) Handles tmsiバージョン.Click
         G_frmMain.ShowChild(New frmAboutBox, FormWindowState.Normal, "FixedDialog")
 

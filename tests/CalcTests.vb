@@ -182,6 +182,12 @@ Public Class CalcTests
         Dim m = UI.Main
         新規作成("計算テスト")
         全計算()
+        UI.Run(Sub()
+                   ' Ctrl+C in the plan's name box copies and leaves the results
+                   Dim msg = Message.Create(m.txt事業名.Handle, &H100, New IntPtr(Keys.C), IntPtr.Zero)
+                   GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.txt事業名, {msg, Keys.Control Or Keys.C})
+                   Assert.NotEqual("", m.FpSpdMain.Sheets(0).GetText(0, 0))
+               End Sub)
         UI.Run(Sub() m.tsmiクリア.PerformClick())
         UI.Run(Sub()
                    Dim s = m.FpSpdMain.Sheets(0)
@@ -202,12 +208,26 @@ Public Class CalcTests
         Dim m = UI.Main
         新規作成("計算テスト")
         営業収入入力(2, "1年度", "150")
+        ' a 還付消費税 row with an amount in year 1 and one in year 3 fails too
+        UI.Run(Sub() m.tsmi不定期収支.PerformClick())
+        UI.Run(Sub()
+                   Dim idx = G_frm不定期収支.Sht列名2IDX
+                   Dim spd = G_frm不定期収支.FpSpd不定期収支
+                   入力(spd, 10, idx("項目名"), "還付")
+                   入力(spd, 10, idx("収支区分"), "還付消費税")
+                   入力(spd, 10, idx("処理区分"), "自動")
+                   入力(spd, 10, idx("消費税"), "無")
+                   入力(spd, 10, idx("消費税") + 2, "100")
+                   入力(spd, 10, idx("消費税") + 4, "50")
+               End Sub)
         Dim seen As New List(Of String)
         UI.AnswerMessage("OK", seen)
         全計算()
         Assert.Single(seen)
         Assert.Contains("営業収入", seen(0))
         Assert.Contains("3行 [稼働率]", seen(0))
+        Assert.Contains("不定期収支　11 行目のデータに誤りがあります。", seen(0))
+        Assert.Contains("還付消費税は事業年1年目のみ適用されます", seen(0))
         UI.Run(Sub()
                    Assert.Contains("3行 [稼働率]", m.StStatusLbl.Text)
                    Assert.Equal("", m.FpSpdMain.Sheets(0).GetText(0, 0))
