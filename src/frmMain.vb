@@ -532,11 +532,11 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Ctrl+C in a text box, the result sheet's cell editor included, is left to the box, which copies;
-    ''' クリア's shortcut runs only elsewhere.
+    ''' Ctrl+C and Ctrl+Z in a text box, the result sheet's cell editor included, are left to the box,
+    ''' which copies or undoes; the shortcuts of クリア and 全計算 run only elsewhere.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
-        If keyData = tsmiクリア.ShortcutKeys AndAlso TypeOf FromHandle(msg.HWnd) Is TextBoxBase Then Return False
+        If (keyData = tsmiクリア.ShortcutKeys OrElse keyData = tsmi全計算.ShortcutKeys) AndAlso TypeOf FromHandle(msg.HWnd) Is TextBoxBase Then Return False
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
