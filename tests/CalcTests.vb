@@ -217,16 +217,12 @@ Public Class CalcTests
         新規作成("計算テスト")
         営業収入入力(2, "1年度", "150")
         ' a 還付消費税 row with an amount in year 1 and one in year 3 fails too
-        UI.Run(Sub() m.tsmi不定期収支.PerformClick())
+        画面入力(Sub() m.tsmi不定期収支.PerformClick(), G_frm不定期収支.FpSpd不定期収支, G_frm不定期収支.Sht不定期収支, 10,
+                 "項目名", "還付", "収支区分", "還付消費税", "処理区分", "自動", "消費税", "無")
         UI.Run(Sub()
-                   Dim idx = G_frm不定期収支.Sht列名2IDX
-                   Dim spd = G_frm不定期収支.FpSpd不定期収支
-                   入力(spd, 10, idx("項目名"), "還付")
-                   入力(spd, 10, idx("収支区分"), "還付消費税")
-                   入力(spd, 10, idx("処理区分"), "自動")
-                   入力(spd, 10, idx("消費税"), "無")
-                   入力(spd, 10, idx("消費税") + 2, "100")
-                   入力(spd, 10, idx("消費税") + 4, "50")
+                   Dim 年1 = G_frm不定期収支.Sht列名2IDX("消費税") + 2
+                   入力(G_frm不定期収支.FpSpd不定期収支, 10, 年1, "100")
+                   入力(G_frm不定期収支.FpSpd不定期収支, 10, 年1 + 2, "50")
                End Sub)
         Dim seen As New List(Of String)
         UI.AnswerMessage("OK", seen)
